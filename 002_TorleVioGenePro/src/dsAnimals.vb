@@ -1,0 +1,7 @@
+Partial Class dsAnimals
+
+    Partial Public Class AnimalsDataTable
+
+    End Class
+
+End Class

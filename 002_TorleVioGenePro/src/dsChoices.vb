@@ -1,0 +1,2 @@
+Partial Class dsChoices
+End Class

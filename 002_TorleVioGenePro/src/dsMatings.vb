@@ -1,0 +1,7 @@
+Partial Class dsMatings
+
+    Partial Class dsDPMatingsDataTable
+
+    End Class
+
+End Class

@@ -1,0 +1,472 @@
+Imports TorleVio.GenePro.modGeneral
+
+Partial Public Class xfrmMain
+	Inherits DevExpress.XtraEditors.XtraForm
+
+	Private Sub xbtnSelectAllTraits_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles xbtnSelectAllTraits.Click
+
+		Dim tp As Integer
+
+		xabgvMain.BeginDataUpdate()
+		' Unchecking the policy box runs its handler, which re-enables the trait list for manual
+		' choice.
+		xchkPolicyTraits.Checked = False
+		' Holding skipYearLoad while checking every item, and through DoEvents, stops each check
+		' from reloading, so ShowByYear runs once afterwards.
+		skipYearLoad = True
+		For tp = 0 To dsTraitList.Tables(0).Rows.Count - 1
+			xclTraits.SetItemChecked(tp, True)
+		Next
+		Application.DoEvents()
+		skipYearLoad = False
+		ShowByYear()
+		xabgvMain.EndDataUpdate()
+
+	End Sub
+
+	Private Sub xchkPolicyTraits_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles xchkPolicyTraits.CheckedChanged
+
+		Dim t, m, x As Integer
+
+		If xchkPolicyTraits.Checked = True Then
+			If didLoad = True Then xabgvMain.BeginDataUpdate()
+
+			skipYearLoad = True
+			For t = 0 To dsBPTraits.Tables(0).Rows.Count - 1
+				m = dsBPTraits.Tables(0).Rows(t).Item("TraitNum")
+				For x = 0 To xclTraits.ItemCount - 1
+					' The index x is used for both the check list and dsTraitList.Lists, so both
+					' must hold the same traits in the same order.
+					With dsTraitList.Lists.Rows(x)
+						If .Item("ID") = m Then
+							' Policy traits take the policy's Used flag, and traits not in the
+							' policy keep their current state.
+							xclTraits.SetItemChecked(x, CBool(dsBPTraits.Tables(0).Rows(t).Item("Used")))
+						End If
+					End With
+				Next
+			Next
+			Application.DoEvents()
+			skipYearLoad = False
+			ShowByYear()
+			If didLoad = True Then xabgvMain.EndDataUpdate()
+		End If
+
+		' The list is locked while the policy decides which traits are checked.
+		xclTraits.Enabled = Not xchkPolicyTraits.Checked
+
+	End Sub
+
+	Private Sub xtabMain_SelectedPageChanged(ByVal sender As Object, ByVal e As DevExpress.XtraTab.TabPageChangedEventArgs) Handles xtabMain.SelectedPageChanged
+
+		xchkPolicyRunFilter.Visible = (e.Page Is xtabAnimals)
+		xluPolicyRun.Visible = (e.Page Is xtabAnimals)
+		xchkGShowGeneral.Visible = (e.Page Is xtabAnimals)
+		xchkAhowBLUPAcc.Visible = (e.Page Is xtabAnimals)
+
+		If xtabMain.SelectedTabPage Is xtabTraitsByYear Then ShowByYear()
+		If xtabMain.SelectedTabPage Is xtabInbreeding Then ShowInbreeding()
+
+		panTraits.Visible = Not (xtabMain.SelectedTabPage Is xtabInbreeding)
+		' The single-trait picker shows only on the traits-by-year tab with the single graph page
+		' open.
+		panSelectSingleTrait.Visible = (xtabMain.SelectedTabPage Is xtabTraitsByYear) And (xtabGraph.SelectedTabPage Is xtabGraphSingle)
+		panSelectTraits.Visible = Not panSelectSingleTrait.Visible
+
+	End Sub
+
+	Private Sub xabgvMain_CustomSummaryCalculate(ByVal sender As Object, ByVal e As DevExpress.Data.CustomSummaryEventArgs) Handles xabgvMain.CustomSummaryCalculate
+
+		' These statics are shared by every summary using this handler, so each summary must run
+		' Start, Calculate and Finalize in sequence.
+		Static total As Double
+		Static cnt As Integer
+
+		If e.SummaryProcess = DevExpress.Data.CustomSummaryProcess.Calculate Then
+			' Calculation is in progress 
+			Dim currentRow As DataRow = xabgvMain.GetDataRow(e.RowHandle)
+			' Only rows whose matching "a" column is positive count toward the average, e.g. field
+			' "t12" checks "a12".
+			If currentRow IsNot Nothing AndAlso currentRow("a" & Mid(e.Item.FieldName, 2)) > 0 Then
+				' e.FieldValue holds the currently processed row value.
+				total += e.FieldValue
+				cnt += 1
+			End If
+		ElseIf e.SummaryProcess = DevExpress.Data.CustomSummaryProcess.Start Then
+			' Group summary calculation is starting. Total is initialized to 0 
+			cnt = 0
+			total = 0
+		ElseIf e.SummaryProcess = DevExpress.Data.CustomSummaryProcess.Finalize Then
+			' Average of the counted rows only, e.g. total 30 over 4 rows gives 7.5, and 0 when no
+			' row counted.
+			e.TotalValue = IIf(cnt = 0, 0, total / cnt)
+		End If
+	End Sub
+
+	Private Sub xabgvMain_ColumnFilterChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles xabgvMain.ColumnFilterChanged
+
+		ApplyAnimalListAvgs()
+
+	End Sub
+
+	Private Sub ApplyAnimalListAvgs()
+
+		Dim dr As DataRow
+		Dim t As Integer
+
+		dr = dsAverages.Tables(0).Rows(0)
+		xGVAvgs.BeginDataUpdate()
+		' Column "colt" & t shows TraitList(t - 1); its summary goes into that trait's ViewPos
+		' column, rounded to the trait's decimals.
+		For t = 1 To UBound(varGPMain.TraitList) + 1
+			dr("t" & varGPMain.TraitList(t - 1).ViewPos) = Math.Round(xabgvMain.Columns.ColumnByName("colt" & t).SummaryItem.SummaryValue, varGPMain.TraitList(t - 1).Decimals)
+		Next
+		xGVAvgs.EndDataUpdate()
+
+	End Sub
+
+
+#Region "TraitsByYear"
+
+	Private Sub xnumStartYear_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles xnumStartYear.EditValueChanged
+
+		' Start may not pass End; setting EditValue re-enters this handler, so the reload can run
+		' twice.
+		If xnumStartYear.EditValue > xnumEndYear.EditValue Then xnumStartYear.EditValue = xnumEndYear.EditValue
+		ShowByYear()
+
+	End Sub
+
+	Private Sub xnumEndYear_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles xnumEndYear.EditValueChanged
+
+		' Lowering End below Start pulls Start down to match.
+		If xnumEndYear.EditValue < xnumStartYear.EditValue Then xnumStartYear.EditValue = xnumEndYear.EditValue
+		ShowByYear()
+
+	End Sub
+
+	Private Sub xchkShowPolicyQuidelines_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles xchkShowPolicyQuidelines.CheckedChanged
+
+		chrtTraits.DrawPolicy = xchkShowPolicyQuidelines.Checked
+
+	End Sub
+
+	Private Sub xchkActive_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles xchkActive.CheckedChanged
+
+		ShowByYear()
+
+	End Sub
+
+#End Region
+
+#Region "SingleTreaitByYear"
+
+	Private Sub xtabGraph_SelectedPageChanged(ByVal sender As Object, ByVal e As DevExpress.XtraTab.TabPageChangedEventArgs)
+
+		panSelectSingleTrait.Visible = (xtabMain.SelectedTabPage Is xtabTraitsByYear) And (xtabGraph.SelectedTabPage Is xtabGraphSingle)
+		panSelectTraits.Visible = Not panSelectSingleTrait.Visible
+
+		' Forces the single-trait refresh, which still skips if no filter changed.
+		If xtabGraph.SelectedTabPage Is xtabGraphSingle Then xluSingleTrait_EditValueChanged(Nothing, Nothing)
+
+	End Sub
+
+	Private Sub xluSingleTrait_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+		Dim t As Integer
+		Dim s, TraitName, extra As String
+		Dim av, min, max, count, sDev As Object
+		Dim dr As DataRow
+
+		If didLoad = True And skipYearLoad = False Then
+			' Reload only on the single-trait page and only when a filter differs from the last
+			' load.
+			If ((xtabMain.SelectedTabPage Is xtabTraitsByYear) And (xtabGraph.SelectedTabPage Is xtabGraphSingle)) And _
+			   ((lastMale <> xchkMales.Checked) Or _
+			   (lastFemale <> xchkFemales.Checked) Or _
+			   (lastStYear <> xnumStartYear.EditValue) Or _
+			   (lastEndYear <> xnumEndYear.EditValue) Or _
+			   (lastTrait <> xluSingleTrait.EditValue) Or _
+			   (lastActive <> xchkActive.Checked)) Then
+
+				If varGPMain.CheatCheckOK(Nothing) = True Then
+
+					Dim dbComA As New OleDb.OleDbCommand("", varGPMain.GetNewCon)
+					Dim dbRead As OleDb.OleDbDataReader
+					Me.Cursor = Cursors.WaitCursor
+
+					extra = ""
+					' With both sexes or neither checked, no sex filter is added.
+					If xchkMales.Checked <> xchkFemales.Checked Then extra = "Male=" & IIf(xchkMales.Checked = True, "True", "False")
+
+					dsSingleTrait.Clear()
+					TraitName = xluSingleTrait.Text
+					s = xluSingleTrait.EditValue
+
+					' One query per year, e.g. Start 2010 and End 2012 give t = 1 to 3, years 2010
+					' to 2012.
+					For t = 1 To (xnumEndYear.EditValue - xnumStartYear.EditValue) + 1
+
+						dbComA.CommandText = "SELECT Min(D.t" & s & "),Avg(D.t" & s & "),Max(D.t" & s & "), Count(*), StDev(D.t" & s & ") FROM Animals A, AnimalDetails D WHERE " & _
+												"A.HerdID=" & varGPMain.ActiveDB & " AND A.ID=D.Animal AND D.OwnerAnimal = TRUE AND " & _
+												"(D.t" & s & "<>0 OR D.a" & s & "<>0) AND Year(D.Birthdate)=" & (xnumStartYear.EditValue + t) - 1 & _
+												IIf(xchkActive.Checked = True, " AND D.Active=True", "") & _
+												IIf(extra = "", "", " AND D." & extra)
+
+						dbRead = dbComA.ExecuteReader()
+
+						' An aggregate without GROUP BY returns one row even for an empty year,
+						' whose nulls become 0.
+						If dbRead.Read = True Then
+							av = dbRead.GetValue(1)
+							dr = dsSingleTrait.ChartData.NewChartDataRow
+							dr("Series") = 0
+							' The trait text must contain "-", and the legend is the part before
+							' it.
+							dr("Legend") = Mid(TraitName, 1, InStr(TraitName, "-") - 1)
+							dr("X") = (xnumStartYear.EditValue + t) - 1
+							dr("YMid") = IIf(IsDBNull(av) = True, 0, av)
+							max = dbRead.GetValue(2)
+							dr("YMax") = IIf(IsDBNull(max) = True, 0, max)
+							min = dbRead.GetValue(0)
+							dr("YMin") = IIf(IsDBNull(min) = True, 0, min)
+							count = dbRead.GetValue(3)
+							dr("NumAnimals") = IIf(IsDBNull(count) = True, 0, count)
+							sDev = dbRead.GetValue(4)
+							dr("StdDev") = IIf(IsDBNull(sDev) = True, 0, sDev)
+							dsSingleTrait.ChartData.Rows.Add(dr)
+						End If
+
+						dbRead.Close()
+					Next
+
+					' Stored so that an unchanged refresh skips the queries.
+					lastMale = xchkMales.Checked
+					lastFemale = xchkFemales.Checked
+					lastStYear = xnumStartYear.EditValue
+					lastEndYear = xnumEndYear.EditValue
+					lastActive = xchkActive.Checked
+					lastTrait = xluSingleTrait.EditValue
+
+					dbComA.Connection.Close()
+
+
+				End If
+			End If
+
+			' Column fitting and the cursor reset run even when no reload happened.
+			xGVTraitByYearSingle.BestFitColumns()
+		End If
+
+		Me.Cursor = Cursors.Default
+
+	End Sub
+
+#End Region
+
+#Region "Inbreeding"
+
+	Private Sub ShowInbreeding()
+
+		If didLoad = True Then
+
+			' Same caching as the single-trait view: nothing reloads unless a filter changed.
+			If ((xtabMain.SelectedTabPage Is xtabInbreeding) And _
+			   ((lastMaleIB <> xchkMales.Checked) Or _
+			   (lastFemaleIB <> xchkFemales.Checked) Or _
+			   (lastStYearIB <> xnumStartYearIB.EditValue) Or _
+			   (lastEndYearIB <> xnumEndYearIB.EditValue) Or _
+			   (lastActiveIB <> xchkActiveIB.Checked))) Then
+
+				If varGPMain.CheatCheckOK(Nothing) = True Then
+
+					Dim yr, numAnimals, numInbred, cntr As Integer
+					Dim dbComB As OleDb.OleDbCommand
+					Dim dbReadB As OleDb.OleDbDataReader
+					Dim dr As DataRow
+					Dim tot As Double
+					Dim s As String = ""
+
+					Dim arr As New SortedList
+					Dim arrR As New SortedList
+
+					dbComB = New OleDb.OleDbCommand("", varGPMain.GetNewCon)
+
+					Me.Cursor = Cursors.WaitCursor
+					If xchkMales.Checked <> xchkFemales.Checked Then s = "Male=" & IIf(xchkMales.Checked = True, "True", "False")
+
+					Me.dsInbreed.Clear()
+
+					' The table view lists years in ascending order.
+					Me.dsInbreed.Inbreed.DefaultView.Sort = "YEAR ASC"
+
+					' Each chart's SuspendLayout is paired with ResumeLayout once all rows are
+					' added.
+					xcIB.SuspendLayout()
+					dsIB.Clear()
+
+					xcAvgIB.SuspendLayout()
+					dsAvgIB.Clear()
+
+					xcIBDist.SuspendLayout()
+					dsIBDist.Clear()
+
+					xcRel.SuspendLayout()
+					dsRel.Clear()
+
+					For yr = xnumStartYearIB.EditValue To xnumEndYearIB.EditValue
+						numInbred = 0
+						numAnimals = 0
+						tot = 0
+
+						' Active animals always count, and own animals also count when active-only
+						' is unchecked.
+						dbComB.CommandText = "SELECT D.Inbreed FROM Animals A, AnimalDetails D WHERE " & _
+												"A.HerdID=" & varGPMain.ActiveDB & " AND A.ID=D.Animal AND Year(D.Birthdate)=" & yr & " AND (D.Active " & _
+												IIf(xchkActiveIB.Checked = True, "", "OR D.OwnerAnimal = TRUE") & ")" & _
+												IIf(s = "", "", " AND D." & s)
+						dbReadB = dbComB.ExecuteReader()
+						Do While dbReadB.Read
+							' An animal counts as inbred when its Inbreed value is above 0.
+							If dbReadB.GetDouble(0) > 0 Then numInbred += 1
+							numAnimals += 1
+							tot += dbReadB.GetDouble(0)
+						Loop
+						dbReadB.Close()
+
+						dr = dsIB.XYChart.NewXYChartRow()
+						dr.Item("X") = yr
+						' The chart percentage is rounded to a whole number, e.g. 3 of 8 gives 38,
+						' while the table keeps one decimal, 37.5.
+						dr.Item("Y") = IIf(numAnimals > 0, Math.Round((numInbred / numAnimals) * 100.0), 0)
+						dsIB.XYChart.Rows.Add(dr)
+
+						dr = dsAvgIB.XYChart.NewXYChartRow()
+						dr.Item("X") = yr
+						dr.Item("Y") = IIf(numAnimals > 0, Math.Round(tot / numAnimals, 1), 0)
+						dsAvgIB.XYChart.Rows.Add(dr)
+
+						dr = Me.dsInbreed.Inbreed.NewInbreedRow()
+						dr.Item("Year") = yr
+						dr.Item("NuminYear") = numAnimals
+						dr.Item("NumInbred") = numInbred
+						dr.Item("PercInbred") = IIf(numAnimals > 0, Math.Round((numInbred / numAnimals) * 100.0, 1), 0)
+						dr.Item("AVGInbreed") = IIf(numAnimals > 0, Math.Round(tot / numAnimals, 1), 0)
+						Me.dsInbreed.Inbreed.Rows.Add(dr)
+
+					Next
+
+					cntr = 0
+					dbComB.CommandText = "SELECT D.Inbreed FROM Animals A, AnimalDetails D WHERE " & _
+												"A.HerdID=" & varGPMain.ActiveDB & " AND A.ID=D.Animal AND (D.Active " & _
+												IIf(xchkActiveIB.Checked = True, "", "OR D.OwnerAnimal = TRUE") & ")" & _
+												IIf(s = "", "", " AND D." & s)
+					dbReadB = dbComB.ExecuteReader()
+					Do While dbReadB.Read
+						' Bucket key is Floor(value + 1), so 0 goes to 1 and 3.7 to 4, and
+						' SortedList keeps the keys ascending for the chart.
+						If arr.Contains(System.Math.Floor(dbReadB.GetDouble(0) + 1)) = False Then arr.Add(System.Math.Floor(dbReadB.GetDouble(0) + 1), 0)
+						arr(System.Math.Floor(dbReadB.GetDouble(0) + 1)) += 1
+						If System.Math.Floor(dbReadB.GetDouble(0) + 1) > cntr Then cntr = System.Math.Floor(dbReadB.GetDouble(0) + 1)
+					Loop
+					dbReadB.Close()
+
+					For yr = 0 To arr.Count - 1
+
+						dr = dsIBDist.XYChart.NewXYChartRow()
+						dr.Item("X") = arr.Keys(yr)
+						dr.Item("Y") = arr.Item(arr.Keys(yr))
+						dsIBDist.XYChart.Rows.Add(dr)
+
+					Next
+
+					cntr = 0
+					' Bull-cow pairs both in the active herd, kept when the bull is active or a
+					' breeding bull or the cow is active; the sex and year filters do not apply
+					' here.
+					dbComB.CommandText = "SELECT R.Relationship FROM Animals A1, Animals A2, AnimalDetails DS, AnimalDetails DD, AnimalRelationships R WHERE " & _
+											"A1.HerdID=" & varGPMain.ActiveDB & " AND A1.ID=DS.Animal AND A1.ID=R.BullID AND " & _
+											"      A2.HerdID=" & varGPMain.ActiveDB & " AND A2.ID=DD.Animal AND A2.ID=R.CowID AND " & _
+											"      (DS.Active OR DS.BreedingBull OR DD.Active)"
+					dbReadB = dbComB.ExecuteReader()
+
+					Do While dbReadB.Read
+						' Same bucketing as the inbreeding distribution.
+						If arrR.Contains(System.Math.Floor(dbReadB.GetDouble(0) + 1)) = False Then arrR.Add(System.Math.Floor(dbReadB.GetDouble(0) + 1), 0)
+						arrR(System.Math.Floor(dbReadB.GetDouble(0) + 1)) += 1
+						If System.Math.Floor(dbReadB.GetDouble(0) + 1) > cntr Then cntr = System.Math.Floor(dbReadB.GetDouble(0) + 1)
+					Loop
+					dbReadB.Close()
+
+					For yr = 0 To arrR.Count - 1
+
+						dr = dsRel.XYChart.NewXYChartRow()
+						dr.Item("X") = arrR.Keys(yr)
+						dr.Item("Y") = arrR.Item(arrR.Keys(yr))
+						dsRel.XYChart.Rows.Add(dr)
+
+					Next
+
+					' Stored so that an unchanged refresh skips the queries.
+					lastMaleIB = xchkMales.Checked
+					lastFemaleIB = xchkFemales.Checked
+					lastStYearIB = xnumStartYearIB.EditValue
+					lastEndYearIB = xnumEndYearIB.EditValue
+					lastActiveIB = xchkActiveIB.Checked
+
+					dbComB.Connection.Close()
+					xabgvInbreeding.BestFitColumns()
+
+					xcIB.ResumeLayout()
+					xcAvgIB.ResumeLayout()
+
+					xcIBDist.ResumeLayout()
+					xcRel.ResumeLayout()
+				End If
+			End If
+
+		End If
+		' Reset outside the checks because the cursor is only set once loading starts.
+		Me.Cursor = Cursors.Default
+
+	End Sub
+
+	Private Sub xnumStartYearIB_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles xnumStartYearIB.EditValueChanged
+
+		ShowInbreeding()
+
+	End Sub
+
+	Private Sub xnumEndYearIB_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles xnumEndYearIB.EditValueChanged
+
+		ShowInbreeding()
+
+	End Sub
+
+	Private Sub xchkActiveIB_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles xchkActiveIB.CheckedChanged
+
+		ShowInbreeding()
+
+	End Sub
+
+#End Region
+
+
+	Private Sub BarButtonItem4_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem4.ItemClick
+
+		Dim dbCom As New OleDb.OleDbCommand("", varGPMain.GetNewCon)
+
+		dbCom.CommandText = "UPDATE AnimalDetails D, Animals A SET D.a1=100,D.a2=100,D.a3=100,D.a4=100,D.a5=100,D.a6=100,D.a7=100,D.a8=100,D.a9=100,D.a10=100,D.a11=100,D.a12=100,D.a13=100,D.a14=100,D.a15=100,D.a16=100,D.a17=100,D.a18=100,D.a19=100,D.a20=100,D.a21=100,D.a22=100,D.a23=100,D.a24=100,D.a25=100,D.a26=100,D.a27=100,D.a28=100,D.a29=100,D.a30=100,D.a31=100,D.a32=100,D.a33=100,D.a34=100,D.a35=100,D.a36=100,D.a37=100,D.a38=100,D.a39=100,D.a40=100 WHERE D.Animal=A.ID AND A.HerdID=" & varGPMain.ActiveDB
+		dbCom.ExecuteNonQuery()
+
+		dbCom.CommandText = "UPDATE AnimalRelationships SET RELATIONSHIP = 100;"
+		dbCom.ExecuteNonQuery()
+
+		dbCom.CommandText = "UPDATE AnimalDetails SET Inbreed=100, BLUBInbreed=100"
+		dbCom.ExecuteNonQuery()
+
+		dbCom.Connection.Close()
+
+	End Sub
+
+End Class
