@@ -67,7 +67,10 @@ Public Class frmMain
                     InstallDir = "C:\Program Files (x86)\TorleVio\GenePro Mating Optimizer\"
                 End If
 
-                InstallDir = "C:\Program Files\TorleVio\Genetics\"
+                If Directory.Exists(InstallDir) = False Then
+                    InstallDir = "C:\Program Files\TorleVio\Genetics\"
+                End If
+
                 If Directory.Exists(InstallDir) = False Then
                     InstallDir = "C:\Program Files (x86)\TorleVio\Genetics\"
                 End If
