@@ -1,0 +1,54 @@
+' Stands in for System.Data.OleDb.OleDbDataAdapter: DbDataAdapter's Fill and Update (row states,
+' SourceColumn and Original values) over the OleDbCommand stand-in.
+Imports System.Data.Common
+
+Namespace Global.System.Data.OleDb
+
+    Public Class OleDbDataAdapter
+        Inherits DbDataAdapter
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(ByVal selectCommand As OleDbCommand)
+            Me.SelectCommand = selectCommand
+        End Sub
+
+        Public Shadows Property SelectCommand As OleDbCommand
+            Get
+                Return CType(MyBase.SelectCommand, OleDbCommand)
+            End Get
+            Set(ByVal value As OleDbCommand)
+                MyBase.SelectCommand = value
+            End Set
+        End Property
+
+        Public Shadows Property InsertCommand As OleDbCommand
+            Get
+                Return CType(MyBase.InsertCommand, OleDbCommand)
+            End Get
+            Set(ByVal value As OleDbCommand)
+                MyBase.InsertCommand = value
+            End Set
+        End Property
+
+        Public Shadows Property UpdateCommand As OleDbCommand
+            Get
+                Return CType(MyBase.UpdateCommand, OleDbCommand)
+            End Get
+            Set(ByVal value As OleDbCommand)
+                MyBase.UpdateCommand = value
+            End Set
+        End Property
+
+        Public Shadows Property DeleteCommand As OleDbCommand
+            Get
+                Return CType(MyBase.DeleteCommand, OleDbCommand)
+            End Get
+            Set(ByVal value As OleDbCommand)
+                MyBase.DeleteCommand = value
+            End Set
+        End Property
+    End Class
+
+End Namespace
