@@ -7,7 +7,7 @@ cd "$(dirname "$0")"
 export MONO_IOMAP=all
 dotnet build GenePro.sln -c Release -nologo -v:q || exit 1
 runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
-dlls=$(ls tests/*/bin/Release/net48/*.Tests.dll)
+dlls=$(ls tests/*/bin/Release/net48/*.Tests.dll | tr "\n" " ")
 log=$(mktemp)
 xvfb-run -a -s "-screen 0 1280x1024x24" sh -c "openbox >/dev/null 2>&1 & sleep 1; mono '$runner' $dlls -noappdomain -parallel none" 2>&1 | tee "$log"
 rc=${PIPESTATUS[0]}

@@ -39,26 +39,26 @@ Public Class Activator
             If Not System.IO.Directory.Exists(args(2) & "GenePro\Data\") Then System.IO.Directory.CreateDirectory(args(2) & "GenePro\Data\")
             If Not System.IO.Directory.Exists(args(2) & "GenePro\Layouts\") Then System.IO.Directory.CreateDirectory(args(2) & "GenePro\Layouts\")
             If Not System.IO.Directory.Exists(args(2) & "GenePro\Layouts\AutoSave\") Then System.IO.Directory.CreateDirectory(args(2) & "GenePro\Layouts\AutoSave\")
-            ' A type with no case here, such as enDBase, leaves Provider as Nothing while a file
+            ' A type with no case here, such as Shepherd, leaves Provider as Nothing while a file
             ' name is still chosen below.
             Select Case args(1)
-                Case xfrmMain.Provider.enAccess
+                Case xfrmMain.Provider.DorriFenBEEF
                     Provider = New clDorriFenBEEFDataProvider(args(2), args(3), args(4), args(5))
-                Case xfrmMain.Provider.enMSSQLServer
+                Case xfrmMain.Provider.DevisaMilk
                     ' "-" in index 4 stands for an empty value.
                     Provider = New clDevisaDataProvider(args(3), IIf(args(4) <> "-", args(4), ""), args(5))
-                Case xfrmMain.Provider.enFox
+                Case xfrmMain.Provider.DorriFenSHEEP
                     Provider = New clDorriFenSHEEPDataProvider(args(2), args(3), args(4), args(5))
             End Select
 
             Select Case args(1)
-                Case xfrmMain.Provider.enAccess ' access
+                Case xfrmMain.Provider.DorriFenBEEF ' access
                     ProvString = "BeefPro.GPD"
-                Case xfrmMain.Provider.enMSSQLServer
+                Case xfrmMain.Provider.DevisaMilk
                     ProvString = "Devisa.GPD"
-                Case xfrmMain.Provider.enDBase
+                Case xfrmMain.Provider.Shepherd
                     ProvString = "Shepherd.GPD"
-                Case xfrmMain.Provider.enFox
+                Case xfrmMain.Provider.DorriFenSHEEP
                     ProvString = "DorriFenSHEEP.GPD"
             End Select
 

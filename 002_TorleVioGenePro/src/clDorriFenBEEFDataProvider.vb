@@ -539,8 +539,8 @@ Public Class clDorriFenBEEFDataProvider
                 tbp(i).DBFieldPos = db
                 tbp(i).ViewPos = i + 1
                 tbp(i).Visible = True
-                tbp(i).Name = varGPMain.Item("tbp" & db)
-                tbp(i).Code = varGPMain.Item("tbpa" & db)
+                tbp(i).Name = varGPMain.getResString("tbp" & db)
+                tbp(i).Code = varGPMain.getResString("tbpa" & db)
                 'Some default values just in case
                 fctr = 1
                 prec = 0
@@ -614,7 +614,7 @@ Public Class clDorriFenBEEFDataProvider
                 tbp(i).D4 = v4
                 tbp(i).D5 = v5
                 tbp(i).D6 = v6
-                tbp(i).QuideLine = varGPMain.Item("bpqui" & db)
+                tbp(i).QuideLine = varGPMain.getResString("bpqui" & db)
 
                 'Increment the counter
                 i = i + 1
@@ -1103,8 +1103,8 @@ Public Class clDorriFenBEEFDataProvider
                         If Not mvar_UseEBVIndexes Then Col = "ADAPVBV" : fctr = 1
 
                 End Select
-                tbp(i).Name = varGPMain.Item("bpt" & tmp)
-                tbp(i).Code = varGPMain.Item("bpta" & tmp)
+                tbp(i).Name = varGPMain.getResString("bpt" & tmp)
+                tbp(i).Code = varGPMain.getResString("bpta" & tmp)
                 tbp(i).Decimals = prec
                 tbp(i).DBFieldPos = tmp
                 tbp(i).ViewPos = i + 1
@@ -1145,17 +1145,17 @@ Public Class clDorriFenBEEFDataProvider
                 Avg = VarCmd.ExecuteScalar()
                 tbp(i).GraphFactor = IIf(Avg Is Nothing, fctr, Avg)
 
-                tbp(i).Category = varGPMain.Item("bpcat" & catID)
-                tbp(i).Description = varGPMain.Item("bpdec" & tmp)
-                tbp(i).ExtremeNeg = varGPMain.Item("bpneg" & tmp)
-                tbp(i).ExtremePos = varGPMain.Item("bppos" & tmp)
+                tbp(i).Category = varGPMain.getResString("bpcat" & catID)
+                tbp(i).Description = varGPMain.getResString("bpdec" & tmp)
+                tbp(i).ExtremeNeg = varGPMain.getResString("bpneg" & tmp)
+                tbp(i).ExtremePos = varGPMain.getResString("bppos" & tmp)
                 tbp(i).D1 = v1
                 tbp(i).D2 = v2
                 tbp(i).D3 = v3
                 tbp(i).D4 = v4
                 tbp(i).D5 = v5
                 tbp(i).D6 = v6
-                tbp(i).QuideLine = varGPMain.Item("bpqui" & tmp)
+                tbp(i).QuideLine = varGPMain.getResString("bpqui" & tmp)
 
                 i = i + 1
             Next
@@ -1285,7 +1285,7 @@ Public Class clDorriFenBEEFDataProvider
             Trans.Commit()
 
             'Show success message
-            varGPMain.ShowMessage(clGPCommonMain.MessageTypes.SuccessfulyPosted, Nothing)
+            varGPMain.ShowMessage(clGPCommonMain.MessageTypes.ActionSuccessfull, Nothing)
 
         Catch ex1 As Exception
             varGPMain.ShowError(ex1)
@@ -1371,7 +1371,7 @@ Public Class clDorriFenBEEFDataProvider
             ' this point means nothing is saved.
             varBPMating.SaveDS(varBPIns, MatCon)
 
-            varGPMain.ShowMessage(clGPCommonMain.MessageTypes.SuccessfulyPosted, Nothing)
+            varGPMain.ShowMessage(clGPCommonMain.MessageTypes.ActionSuccessfull, Nothing)
             ' True is returned only after the save and message succeed.
             PostMatings = True
         Catch ex As Exception

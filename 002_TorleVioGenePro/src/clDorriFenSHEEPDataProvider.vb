@@ -1,7 +1,7 @@
 Option Strict Off 
 Option Explicit On
 
-Imports TorleVio.GenePro.clDataProvider
+Imports SMPTDetails = TorleVio.GenePro.clDataProvider.SMPTDetails
 Imports System.Data.OleDb
 Imports System.IO
 Imports TorleVio.GenePro.clGPCommonMain
@@ -436,7 +436,7 @@ Public Class clDorriFenSHEEPDataProvider
         ' ReDim(32) makes indexes 0 to 32, one slot for each of the 33 iterations.
         ReDim vTraits(32)
         For i = 1 To 33
-            vTraits(k) = New TraitDef
+            vTraits(k) = New clDataProvider.TraitDef
 
             j = i
             varSort = 1.0#
@@ -768,7 +768,7 @@ Public Class clDorriFenSHEEPDataProvider
                 ComAccess.ExecuteNonQuery()
             Next
             TransComAccess.Commit()
-            varGPMain.ShowMessage(MessageTypes.InfoMessage, Nothing)
+            varGPMain.ShowMessage(MessageTypes.ActionSuccessfull, Nothing)
         Catch ex As Exception
             varGPMain.ShowError(ex)
             ' Rollback is wrapped because it can throw itself, for example when the transaction is
@@ -839,7 +839,7 @@ Public Class clDorriFenSHEEPDataProvider
             ' after this call.
             Call varBPMating.SaveDS(varBPIns, BCon)
 
-            Call varGPMain.ShowMessage(MessageTypes.InfoMessage, Nothing)
+            Call varGPMain.ShowMessage(MessageTypes.ActionSuccessfull, Nothing)
             PostMatings = True
         Catch ex As Exception
             varGPMain.ShowError(ex)

@@ -833,6 +833,13 @@ SkipRow:
         Next i
     End Sub
 
+    ''' <summary>
+    ''' All animals of the herd and the external ones: both sexes, active or not.
+    ''' </summary>
+    Public Sub LoadQuickAnimals(ByRef ds As dsQuickAnimals)
+        LoadQuickAnimals(ds, True, True, True, True)
+    End Sub
+
     Public Sub LoadQuickAnimals(ByRef ds As dsQuickAnimals, ByVal Cows As Boolean, ByVal Bulls As Boolean, ByVal Active As Boolean, ByVal NonActive As Boolean, Optional ByVal BreedingBulls As Boolean = False)
         Dim Where As String = ""
         Dim dbCon As New OleDbCommand("", GetNewCon)
@@ -1821,6 +1828,8 @@ SkipRow:
         Really100Sure
         PrintPregnantAnimals
         EmptyHerd
+        RegisterUser
+        LastSync
     End Enum
 
     ''' <summary>
@@ -1840,6 +1849,28 @@ SkipRow:
         OptimalSolutionNotFound2
         DevisaPostMatingNotSupported
         NoAnimalsSelected
+    End Enum
+
+    ''' <summary>
+    ''' The providers' MailType, from BBSysInfo's mail flags (clMAPIFileMailer sends 0 through
+    ''' Simple MAPI, 1 through SMTP and 2 through Outlook).
+    ''' </summary>
+    Public Enum MailTypes
+        NoMail = 0
+        SMTPMail = 1
+        OutLookMail = 2
+    End Enum
+
+    Public Enum BBSubType
+        None
+    End Enum
+
+    ''' <summary>
+    ''' Databanks.Service_BLUP values of the BLUP services whose values are in BLUBValues.
+    ''' </summary>
+    Public Enum Service_BLUPTypes
+        ARC = 0
+        NewZealand = -85000
     End Enum
 
     Public Enum Breeds

@@ -63,7 +63,7 @@ Public Class clMAPIFileMailer
             End If
             ' False converts to 0, so the success message shows only when Send returns 0.
             If ret = False And varGPMain.data.ShowMailSuccess Then
-                varGPMain.ShowMessage(clGPCommonMain.MessageTypes.EmailSuccessfullySent)
+                varGPMain.ShowMessage(clGPCommonMain.MessageTypes.MailSuccess)
             End If
 
         ElseIf varGPMain.data.MailType = 2 Then
@@ -106,7 +106,7 @@ Public Class clMAPIFileMailer
                 If mailItem.Send Then
                     ' Success
                     If varGPMain.data.ShowMailSuccess Then
-                        varGPMain.ShowMessage(clGPCommonMain.MessageTypes.EmailSuccessfullySent)
+                        varGPMain.ShowMessage(clGPCommonMain.MessageTypes.MailSuccess)
                     End If
                 Else
                     Throw New System.Exception("")
@@ -156,7 +156,7 @@ Public Class clMAPIFileMailer
                 smtp.Send(sndMail)
 
                 'Always show dialog
-                varGPMain.ShowMessage(clGPCommonMain.MessageTypes.EmailSuccessfullySent)
+                varGPMain.ShowMessage(clGPCommonMain.MessageTypes.MailSuccess)
 
             Catch ex As Exception
                 ' Callers get a plain Exception that holds only the message.

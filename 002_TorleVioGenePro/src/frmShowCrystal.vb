@@ -146,7 +146,7 @@ Public Class frmShowCrystal
             oRpt.SetParameterValue("pAppName", varGPMain.appName)
             oRpt.SetParameterValue("pHerdName", varGPMain.herdName)
             ' The registered user name is shown after the translated label from resource "22".
-            oRpt.SetParameterValue("pRegUser", varGPMain.GetResStr("22") & " " & varGPMain.regUser)
+            oRpt.SetParameterValue("pRegUser", varGPMain.getResString("22") & " " & varGPMain.regUser)
         Catch ex As Exception
             ' Dit is eintlik 'n geval van g'n parameter nie, want jy kon tog die 
             ' generaliewe nie wysig nie. Soos in g'n reports wat die parameters gebruik nie
@@ -415,13 +415,13 @@ Public Class frmShowCrystal
                 ' the item belongs to and if the language parameter is used
                 If TypeOf (objList.GetByIndex(i)) Is Array Then
                     ' "[NL]" in a resource string becomes a line break in the report text.
-                    txt = Replace(varGPMain.GetResStr(objList.GetByIndex(i)(1)), "[NL]", ControlChars.CrLf)
+                    txt = Replace(varGPMain.getResString(objList.GetByIndex(i)(1)), "[NL]", ControlChars.CrLf)
                     rObjs = oRpt.ReportDefinition.ReportObjects
                     oRepO = DirectCast(rObjs.Item(objList.GetByIndex(i)(0)), CrystalDecisions.CrystalReports.Engine.SubreportObject).OpenSubreport(objList.GetByIndex(i)(0))
 
                 Else
                     ' just get the language translation for this control
-                    txt = Replace(varGPMain.GetResStr(objList.GetByIndex(i)), "[NL]", ControlChars.CrLf)
+                    txt = Replace(varGPMain.getResString(objList.GetByIndex(i)), "[NL]", ControlChars.CrLf)
                     oRepO = oRpt
                 End If
 

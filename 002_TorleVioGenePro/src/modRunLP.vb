@@ -30,10 +30,10 @@ Module modRunLP
             Case lpsolve_msgmask.MSG_MILPFEASIBLE
                 ' Restarts the count for each new solve. Every improved solution then adds one.
                 SolutionCount = 1
-                frm.lblInfo.Text = varGPMain.GetStringFromID(267) & " (" & Round(get_objective(lp), 2) & "), " & varGPMain.GetStringFromID(269)
+                frm.lblInfo.Text = varGPMain.getResString(267) & " (" & Round(get_objective(lp), 2) & "), " & varGPMain.getResString(269)
             Case lpsolve_msgmask.MSG_MILPBETTER
                 SolutionCount = SolutionCount + 1
-                frm.lblInfo.Text = varGPMain.GetStringFromID(268) & " (#" & SolutionCount & " = " & Round(get_objective(lp), 2) & "), " & varGPMain.GetStringFromID(269)
+                frm.lblInfo.Text = varGPMain.getResString(268) & " (#" & SolutionCount & " = " & Round(get_objective(lp), 2) & "), " & varGPMain.getResString(269)
             Case lpsolve_msgmask.MSG_LPOPTIMAL
                 frm.lblInfo.Text = ""
         End Select

@@ -5,13 +5,13 @@ Public Class xfrmAbout
 
     ' This runs before the assignments below, so they override anything it sets on the same
     ' controls.
-    varGPMain.LoadResStrings(, Me)
+    varGPMain.LoadResStrings("", Me)
 
     ' The title and the version label both take appName, replacing the designer texts.
     Me.Text = varGPMain.appName
     lblVer.Text = varGPMain.appName
 
-    xlnkLicence.Text = varGPMain.lgGetResString(167)
+    xlnkLicence.Text = varGPMain.getResString(167)
     ' This text is also the address passed to ShowBrowser, so it must stay a full URL.
     web.Text = "http://www.dorrifen.example"
 
@@ -34,7 +34,7 @@ Public Class xfrmAbout
   End Sub
 
   Private Sub xlnkLicence_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles xlnkLicence.LinkClicked
-    lbl1.Text = varGPMain.lgGetResString(168)
+    lbl1.Text = varGPMain.getResString(168)
     ' txtLicence and m share the same location and size, so swapping their visibility changes the
     ' text in one area.
     txtLicence.Visible = True

@@ -48,7 +48,7 @@ Public Class xfrmCompactAndRepair
                 ' backup copy is kept.
                 File.Delete(NewDBName)
                 Result = True
-                If ShowConfirmation Then varGPMain.ShowMessage(clGPCommonMain.MessageTypes.Information, Nothing)
+                If ShowConfirmation Then varGPMain.ShowMessage(clGPCommonMain.MessageTypes.ActionSuccessfull, Nothing)
             Catch ex As Exception
                 If ShowError Then
                     varGPMain.ShowError(ex)

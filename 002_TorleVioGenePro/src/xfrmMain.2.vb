@@ -3,6 +3,92 @@ Imports TorleVio.GenePro.modGeneral
 Partial Public Class xfrmMain
 	Inherits DevExpress.XtraEditors.XtraForm
 
+	Private Sub xfrmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+
+		varGPMain.LoadResStrings("", Me)
+		varGPMain.LoadResStrings("", New ArrayList(New Object() {xGBGeneral, xGBExtra, xgbBLUP, colAnimal, colMale, colBirthdate, colDamID, colSireID, colInbreed, colRegNumber, colPriSection}))
+		Me.Text = varGPMain.appName & " - " & varGPMain.herdName
+
+		varGPMain.LoadQuickTraitList(dsTraitList, False)
+		varGPMain.LoadQuickAnimals(dsQA, True, True, True, True)
+		varGPMain.LoadSettings()
+		xbciFilterEBVType.Checked = varGPMain.Settings.FilterEBVType
+		varGPMain.LoadQuickBreedPolicies(dsPolicyList)
+		varGPMain.LoadQuickPolicyRuns(dsPolicyRuns)
+		varGPMain.SelectFirstxLU(xluPolicies, dsPolicyList)
+		varGPMain.SelectFirstxLU(xluPolicyRun, dsPolicyRuns)
+		varGPMain.SelectFirstxLU(xluSingleTrait, dsTraitList)
+
+		SetupBreedingValueColumns()
+		chrtTraits.SetChartData(dsChartTraits)
+		dsAverages.AnimalDetails.Rows.Add(dsAverages.AnimalDetails.NewRow())
+
+	End Sub
+
+	''' <summary>
+	''' The year ranges span the years of birth of the herd's animals.
+	''' </summary>
+	Private Sub SetYearRanges()
+
+		Dim dbCom As New OleDb.OleDbCommand("SELECT Min(Year(D.Birthdate)), Max(Year(D.Birthdate)) FROM Animals A, AnimalDetails D WHERE A.ID=D.Animal AND A.HerdID=?", varGPMain.GetNewCon)
+		Dim dbRead As OleDb.OleDbDataReader
+		Dim firstYear As Integer = Today.Year
+		Dim lastYear As Integer = Today.Year
+
+		dbCom.Parameters.Add("HerdID", OleDb.OleDbType.Integer).Value = varGPMain.ActiveDB
+		dbRead = dbCom.ExecuteReader()
+		If dbRead.Read() AndAlso Not IsDBNull(dbRead.GetValue(0)) Then
+			firstYear = dbRead.GetValue(0)
+			lastYear = dbRead.GetValue(1)
+		End If
+		dbRead.Close()
+		dbCom.Connection.Close()
+		xnumEndYear.EditValue = lastYear
+		xnumStartYear.EditValue = firstYear
+		xnumEndYearIB.EditValue = lastYear
+		xnumStartYearIB.EditValue = firstYear
+
+	End Sub
+
+	''' <summary>
+	''' Runs once when the window is first shown, and again after restart is set: a new herd is
+	''' synced from the host first (an existing one when the user agrees), then its animals are
+	''' listed.
+	''' </summary>
+	Private Sub xfrmMain_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+
+		If didStart = False Or restart = True Then
+			didStart = True
+			restart = False
+
+			If varGPMain.data.IsNewHerd OrElse varGPMain.Confirm(clGPCommonMain.ConfirmTypes.SyncData) Then
+				Using frm As New xfrmSync
+					frm.ShowDialog(Me)
+				End Using
+				varGPMain.LoadQuickAnimals(dsQA, True, True, True, True)
+			End If
+
+			LoadAnimals()
+			SetYearRanges()
+			didLoad = True
+			' Every trait is shown at first.
+			xbtnSelectAllTraits_Click(Nothing, Nothing)
+		End If
+
+	End Sub
+
+	''' <summary>
+	''' Lists the herd's animals in the banded grid, with the averages of the listed animals.
+	''' </summary>
+	Private Sub LoadAnimals()
+
+		dsAnimals.Clear()
+		daAnimals.SelectCommand.Parameters(0).Value = varGPMain.ActiveDB
+		daAnimals.Fill(dsAnimals)
+		ApplyAnimalListAvgs()
+
+	End Sub
+
 	Private Sub xbtnSelectAllTraits_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles xbtnSelectAllTraits.Click
 
 		Dim tp As Integer
@@ -128,6 +214,167 @@ Partial Public Class xfrmMain
 
 #Region "TraitsByYear"
 
+	''' <summary>
+	''' Shows the columns of the ticked traits in both grids and, on the traits-by-year tab, charts
+	''' each ticked trait's minimum, average and maximum by year of birth, one series a trait.
+	''' </summary>
+	Private Sub ShowByYear()
+
+		Dim t, x, series As Integer
+		Dim yr As Decimal
+		Dim ticked As New ArrayList
+		Dim shown As Boolean
+		Dim dr As DataRow
+		Dim dbRead As OleDb.OleDbDataReader
+
+		If didLoad = False Or skipYearLoad = True Then Exit Sub
+		If varGPMain.CheatCheckOK(Nothing) = False Then Exit Sub
+
+		' The check list holds the visible traits in dsTraitList's order, by DBFieldPos.
+		For x = 0 To xclTraits.ItemCount - 1
+			If xclTraits.GetItemChecked(x) Then ticked.Add(CInt(dsTraitList.Lists.Rows(x).Item("ID")))
+		Next
+
+		For t = 1 To UBound(varGPMain.TraitList) + 1
+			shown = ticked.Contains(varGPMain.TraitList(t - 1).DBFieldPos)
+			xabgvMain.Columns.ColumnByName("colt" & t).Visible = shown
+			xabgvMain.Columns.ColumnByName("cola" & t).Visible = shown And xchkAhowBLUPAcc.Checked
+			xGVAvgs.Columns.ColumnByName("colavg" & t).Visible = shown
+		Next
+
+		If xtabMain.SelectedTabPage Is xtabTraitsByYear Then
+
+			Dim dbCom As New OleDb.OleDbCommand("", varGPMain.GetNewCon)
+			Me.Cursor = Cursors.WaitCursor
+			dsChartTraits.Clear()
+			chrtTraits.BeginUpdate()
+
+			For x = 0 To xclTraits.ItemCount - 1
+				If xclTraits.GetItemChecked(x) Then
+					With dsTraitList.Lists.Rows(x)
+						t = .Item("ID")
+						For yr = xnumStartYear.EditValue To xnumEndYear.EditValue
+							dbCom.CommandText = "SELECT Min(D.t" & t & "),Avg(D.t" & t & "),Max(D.t" & t & "), Count(*), StDev(D.t" & t & ") FROM Animals A, AnimalDetails D WHERE " & _
+												"A.HerdID=? AND A.ID=D.Animal AND D.OwnerAnimal = TRUE AND (D.t" & t & "<>0 OR D.a" & t & "<>0) AND Year(D.Birthdate)=?" & _
+												IIf(xchkActive.Checked = True, " AND D.Active=True", "") & _
+												IIf(xchkMales.Checked <> xchkFemales.Checked, " AND D.Male=?", "")
+							dbCom.Parameters.Clear()
+							dbCom.Parameters.Add("HerdID", OleDb.OleDbType.Integer).Value = varGPMain.ActiveDB
+							dbCom.Parameters.Add("Yr", OleDb.OleDbType.Integer).Value = CInt(yr)
+							dbCom.Parameters.Add("Male", OleDb.OleDbType.Boolean).Value = xchkMales.Checked
+							dbRead = dbCom.ExecuteReader()
+							If dbRead.Read = True Then
+								dr = dsChartTraits.ChartData.NewChartDataRow
+								dr("Series") = series
+								dr("Legend") = .Item("Code")
+								dr("X") = yr
+								dr("YMin") = IIf(IsDBNull(dbRead.GetValue(0)), 0, dbRead.GetValue(0))
+								dr("YMid") = IIf(IsDBNull(dbRead.GetValue(1)), 0, dbRead.GetValue(1))
+								dr("YMax") = IIf(IsDBNull(dbRead.GetValue(2)), 0, dbRead.GetValue(2))
+								dr("NumAnimals") = dbRead.GetValue(3)
+								dr("StdDev") = IIf(IsDBNull(dbRead.GetValue(4)), 0, dbRead.GetValue(4))
+								dsChartTraits.ChartData.Rows.Add(dr)
+							End If
+							dbRead.Close()
+						Next
+						chrtTraits.Legend(series) = .Item("Code")
+						' The policy's guidelines for this trait, drawn when asked for.
+						For Each bp As DataRow In dsBPTraits.BreedPolicyTraits.Select("TraitNum=" & t)
+							chrtTraits.PolicyRange(series, ucChart.PolicyValType.Minimum) = bp("MinVal")
+							chrtTraits.PolicyRange(series, ucChart.PolicyValType.Optimal) = bp("Optimal")
+							chrtTraits.PolicyRange(series, ucChart.PolicyValType.Maximum) = bp("MaxVal")
+						Next
+						series += 1
+					End With
+				End If
+			Next
+
+			chrtTraits.NumSeries = series
+			chrtTraits.EndUpdate()
+			dbCom.Connection.Close()
+			xGVTraitsByYear.BestFitColumns()
+			Me.Cursor = Cursors.Default
+
+		End If
+
+		xluSingleTrait_EditValueChanged(Nothing, Nothing)
+
+	End Sub
+
+	''' <summary>
+	''' Points colt#, cola# and cols# at the tN, aN and sN fields of TraitList(# - 1), N being its
+	''' DBFieldPos, captioned with its code and shown in ViewPos order; numbers past the trait
+	''' list stay hidden. The averages grid gets a colavg# column on t&lt;ViewPos&gt;, the field
+	''' ApplyAnimalListAvgs fills.
+	''' </summary>
+	Private Sub SetupBreedingValueColumns()
+
+		Dim t As Integer
+		Dim col As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+		Dim order As New SortedList
+
+		xgbBLUP.Columns.Clear()
+		For t = GridBand2.Columns.Count - 1 To 1 Step -1
+			xGVAvgs.Columns.Remove(GridBand2.Columns(t))
+			GridBand2.Columns.RemoveAt(t)
+		Next
+
+		For t = 1 To MaxTraits
+			For Each prefix As String In New String() {"colt", "cola", "cols"}
+				xabgvMain.Columns.ColumnByName(prefix & t).Visible = False
+			Next
+		Next
+
+		For t = 1 To UBound(varGPMain.TraitList) + 1
+			order.Add(varGPMain.TraitList(t - 1).ViewPos * 100 + t, t)
+		Next
+
+		For Each t In order.Values
+			With varGPMain.TraitList(t - 1)
+				For Each prefix As String In New String() {"colt", "cola", "cols"}
+					col = xabgvMain.Columns.ColumnByName(prefix & t)
+					col.FieldName = Mid(prefix, 4) & .DBFieldPos
+					col.Caption = .Code & IIf(prefix = "colt", "", " " & Mid(prefix, 4))
+					xgbBLUP.Columns.Add(col)
+				Next
+				col = xabgvMain.Columns.ColumnByName("colt" & t)
+				col.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+				col.DisplayFormat.FormatString = "n" & .Decimals
+				col.SummaryItem.DisplayFormat = "{0:n" & .Decimals & "}"
+
+				col = New DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+				col.Name = "colavg" & t
+				col.FieldName = "t" & .ViewPos
+				col.Caption = .Code
+				col.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+				col.DisplayFormat.FormatString = "n" & .Decimals
+				xGVAvgs.Columns.Add(col)
+				GridBand2.Columns.Add(col)
+			End With
+		Next
+
+	End Sub
+
+	Private Sub xluPolicies_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles xluPolicies.EditValueChanged
+
+		' The policy's traits give the trait ticks and the chart's guidelines.
+		dsBPTraits.Clear()
+		If xluPolicies.EditValue IsNot Nothing Then
+			daBPTraits.SelectCommand.Parameters(0).Value = xluPolicies.EditValue
+			daBPTraits.Fill(dsBPTraits)
+			varGPMain.SortPolicyTraits(dsBPTraits)
+			varGPMain.LinkBreedAVG(dsBPTraits)
+		End If
+
+		If xchkPolicyTraits.Checked Then
+			xchkPolicyTraits_CheckedChanged(Nothing, Nothing)
+		Else
+			ShowByYear()
+		End If
+
+	End Sub
+
+
 	Private Sub xnumStartYear_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles xnumStartYear.EditValueChanged
 
 		' Start may not pass End; setting EditValue re-enters this handler, so the reload can run
@@ -161,7 +408,7 @@ Partial Public Class xfrmMain
 
 #Region "SingleTreaitByYear"
 
-	Private Sub xtabGraph_SelectedPageChanged(ByVal sender As Object, ByVal e As DevExpress.XtraTab.TabPageChangedEventArgs)
+	Private Sub xtabGraph_SelectedPageChanged(ByVal sender As Object, ByVal e As DevExpress.XtraTab.TabPageChangedEventArgs) Handles xtabGraph.SelectedPageChanged
 
 		panSelectSingleTrait.Visible = (xtabMain.SelectedTabPage Is xtabTraitsByYear) And (xtabGraph.SelectedTabPage Is xtabGraphSingle)
 		panSelectTraits.Visible = Not panSelectSingleTrait.Visible
@@ -171,7 +418,7 @@ Partial Public Class xfrmMain
 
 	End Sub
 
-	Private Sub xluSingleTrait_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub xluSingleTrait_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles xluSingleTrait.EditValueChanged
 
 		Dim t As Integer
 		Dim s, TraitName, extra As String

@@ -30,7 +30,7 @@ Partial Public Class xfrmMain
                         cDir = Dir()   ' Get next entry.
                     Loop
                 Else
-                    MsgBox(varGPMain.strText("428"), MsgBoxStyle.Exclamation, varGPMain.strText("427"))
+                    MsgBox(varGPMain.getResString("428"), MsgBoxStyle.Exclamation, varGPMain.getResString("427"))
                 End If
             Else
                 ' A file already present with the server's name counts as current and is opened

@@ -440,7 +440,7 @@ Partial Public Class xfrmPolicyRunSetup
                     dsEBVs.XYChart.Rows.Add(newrow)
 
                     newrow = dsEBVs.XYChart.NewXYChartRow
-                    newrow.Item("SeriesName") = varGPMain.GetCaption(364)
+                    newrow.Item("SeriesName") = varGPMain.getResString(364)
                     newrow.Item("XStr") = varGPMain.TraitList(i).Code
                     newrow.Item("Y") = r("ProgenyAvg") * genericFactor
                     If varGPMain.data.UseEBVIndexes Then
@@ -450,7 +450,7 @@ Partial Public Class xfrmPolicyRunSetup
                     dsEBVs.XYChart.Rows.Add(newrow)
 
                     newrow = dsEBVs.XYChart.NewXYChartRow
-                    newrow.Item("SeriesName") = varGPMain.GetCaption(368)
+                    newrow.Item("SeriesName") = varGPMain.getResString(368)
                     newrow.Item("XStr") = varGPMain.TraitList(i).Code
                     newrow.Item("Y") = varGPMain.TraitList(i).HerdAvg * genericFactor
                     If varGPMain.data.UseEBVIndexes Then
@@ -462,7 +462,7 @@ Partial Public Class xfrmPolicyRunSetup
                     ' The breed average series is only shown when indexes are off.
                     If varGPMain.data.UseEBVIndexes = False Then
                         newrow = dsEBVs.XYChart.NewXYChartRow
-                        newrow.Item("SeriesName") = varGPMain.GetCaption(369)
+                        newrow.Item("SeriesName") = varGPMain.getResString(369)
                         newrow.Item("XStr") = varGPMain.TraitList(i).Code
                         newrow.Item("Y") = varGPMain.TraitList(i).BreedAvg * genericFactor
                         newrow.Item("SortOrder") = varGPMain.TraitList(i).ViewPos * 4 + 3

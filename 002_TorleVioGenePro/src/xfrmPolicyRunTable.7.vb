@@ -149,7 +149,7 @@ Partial Public Class xfrmPolicyRunTable
     If e.Button = MouseButtons.Right Then
       ' The extra columns appear only after a right-click on this label and entering the expected
       ' text. The input is uppercased, so the case typed does not matter.
-      If UCase(InputBox(varGPMain.GetResStr(370), varGPMain.GetResStr(371))) = "TW" Then
+      If UCase(InputBox(varGPMain.getResString(370), varGPMain.getResString(371))) = "TW" Then
         Dim i As Integer
         For i = 1 To 30
           ' This shows the column in all 30 bands, including bands hidden for lack of a sire.

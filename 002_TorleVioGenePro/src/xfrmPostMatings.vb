@@ -46,15 +46,15 @@ Public Class xfrmPostMatings
             Dim _Row As DataRow
             _Row = dsMatingType.Lists.NewListsRow
             _Row.Item("ID") = -2001
-            _Row.Item("Name") = .ResString("31")
+            _Row.Item("Name") = .getResString("31")
             dsMatingType.Lists.AddListsRow(_Row)
             _Row = dsMatingType.Lists.NewListsRow
             _Row.Item("ID") = -2002
-            _Row.Item("Name") = .ResString("32")
+            _Row.Item("Name") = .getResString("32")
             dsMatingType.Lists.AddListsRow(_Row)
             _Row = dsMatingType.Lists.NewListsRow
             _Row.Item("ID") = -2003
-            _Row.Item("Name") = .ResString("33")
+            _Row.Item("Name") = .getResString("33")
             dsMatingType.Lists.AddListsRow(_Row)
         End With
         ' The loop relies on this sort to make each male's rows adjacent, so each male is listed
@@ -254,7 +254,7 @@ Public Class xfrmPostMatings
         If Cows.Count > 0 Then
             varGPMain.data.ShowGroupMove(Me, Cows)
         Else
-            varGPMain.ShowError(clGPCommonMain.ErrMsgTypes.NoSelectCowsError, Nothing)
+            varGPMain.ShowError(clGPCommonMain.ErrMsgTypes.NoAnimalsSelected, Nothing)
         End If
     End Sub
 

@@ -57,7 +57,7 @@ Public Class xfrmRunLP
         ' tick closes the dialog anyway.
         If StopPressed Then  'Button pushed twice = quit
             modRunLP.LPDone = True
-            varGPMain.ShowMessage(clGPCommonMain.MessageTypes.WarningCall, Nothing)
+            varGPMain.ShowMessage(clGPCommonMain.MessageTypes.LPStopped, Nothing)
         End If
 
         StopPressed = True

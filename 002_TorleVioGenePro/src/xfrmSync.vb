@@ -46,7 +46,7 @@ Public Class xfrmSync
                     mycmd.ExecuteNonQuery()
                     Confirmed = True
                 Else
-                    Confirmed = varGPMain.Confirm(clGPCommonMain.ConfirmTypes.LastSync, dtl)
+                    Confirmed = varGPMain.Confirm(clGPCommonMain.ConfirmTypes.LastSync, New Object() {dtl})
                 End If
             End If
             ' If the user declines, nothing is written; the connection is closed and the form

@@ -399,7 +399,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Dim c = TryCast(dc.Tag, GridColumn)
             If c Is Nothing Then Return
             Dim v = e.Value
-            If TypeOf dc Is DataGridViewTextBoxColumn AndAlso v IsNot Nothing AndAlso Not IsDBNull(v) Then
+            If Not TypeOf dc Is DataGridViewCheckBoxColumn AndAlso v IsNot Nothing AndAlso Not IsDBNull(v) Then
                 If c.DisplayFormat.FormatString <> "" Then
                     e.Value = c.DisplayFormat.GetDisplayText(v)
                     e.FormattingApplied = True

@@ -1,0 +1,6 @@
+''' <summary>
+''' The event data that IUniqueIDConsumer.PropertyNotifyHandler takes.
+''' </summary>
+Public Class PropertyNotifyEventArgs
+    Inherits EventArgs
+End Class

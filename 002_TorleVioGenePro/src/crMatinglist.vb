@@ -1,0 +1,9 @@
+Imports CrystalDecisions.CrystalReports.Engine
+
+''' <summary>
+''' The report frmShowCrystal shows for its ReportTypes of the same name; its layout is the
+''' report engine's.
+''' </summary>
+Public Class crMatinglist
+    Inherits ReportClass
+End Class

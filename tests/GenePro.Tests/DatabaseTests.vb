@@ -1,0 +1,31 @@
+Imports TorleVio.GenePro
+Imports Xunit
+
+' The GenePro database jobs through clGPCommonMain and the sync form, on SQLite through the
+' OleDb stand-in.
+Public Class DatabaseTests
+
+    <Fact>
+    Public Sub OpeningTheTemplateUpgradesItToVersion26AndRegistersTheHerd()
+        Dim herd As New TestHerd
+        Dim ds As New dsLists
+        herd.GPMain.LoadDataset(ds, SQL:="SELECT ID, Name FROM Herds")
+        Assert.Equal(26, CInt(herd.Scalar("SELECT DBVer FROM GPSysInfo")))
+        Assert.Equal("Test herd", ds.Lists.Rows(0)("Name"))
+        Assert.Equal(herd.GPMain.ActiveDB, CInt(ds.Lists.Rows(0)("ID")))
+    End Sub
+
+    <Fact>
+    Public Sub SyncWritesTheHerdsAnimalsAndLinksParents()
+        Dim herd As New TestHerd
+        herd.Sync()
+        Assert.Equal(4L, CLng(herd.Scalar("SELECT Count(*) FROM Animals WHERE DBID>0")))
+        ' The calf's parents are relinked by a multi-table UPDATE from their host IDs.
+        Assert.Equal(herd.Scalar("SELECT ID FROM Animals WHERE IDnr='C001'"), herd.Scalar("SELECT DamID FROM Animals WHERE IDnr='C003'"))
+        Assert.Equal(herd.Scalar("SELECT ID FROM Animals WHERE IDnr='B001'"), herd.Scalar("SELECT SireID FROM Animals WHERE IDnr='C003'"))
+        ' The trait definitions go through the sync form's adapter.
+        Assert.Equal(20L, CLng(herd.Scalar("SELECT Count(*) FROM Traits WHERE SourceType=1")))
+        Assert.Equal(2.0, CDbl(herd.Scalar("SELECT D.t1 FROM Animals A, AnimalDetails D WHERE A.ID=D.Animal AND A.IDnr='C002'")))
+    End Sub
+
+End Class
