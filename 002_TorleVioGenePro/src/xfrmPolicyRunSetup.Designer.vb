@@ -70,5 +70,6 @@ Partial Class xfrmPolicyRunSetup
     Friend WithEvents xgbBlockProg1 As DevExpress.XtraGrid.Views.BandedGrid.GridBand
     Friend WithEvents xgbObjective2 As DevExpress.XtraGrid.Views.BandedGrid.GridBand
     Friend WithEvents xgbBlockProg2 As DevExpress.XtraGrid.Views.BandedGrid.GridBand
-    Private WithEvents MatingsMenu As clMatingsPopupMenu
+    ' MatingsMenu is declared in xfrmPolicyRunSetup.2.vb, with its initial menu:
+    'Private WithEvents MatingsMenu As clMatingsPopupMenu
 End Class
