@@ -28,4 +28,14 @@ Public Class DatabaseTests
         Assert.Equal(2.0, CDbl(herd.Scalar("SELECT D.t1 FROM Animals A, AnimalDetails D WHERE A.ID=D.Animal AND A.IDnr='C002'")))
     End Sub
 
+    <Fact>
+    Public Sub CompactAndRepairKeepsTheDataAndLeavesNoCopies()
+        Dim herd As New TestHerd
+        herd.Sync()
+        Assert.True(herd.GPMain.CompactDatabase(False, False))
+        Assert.Equal(4L, CLng(herd.Scalar("SELECT Count(*) FROM Animals WHERE DBID>0")))
+        Assert.Empty(IO.Directory.GetFiles(herd.DataPath & "GenePro/Data", "*.BAK"))
+        Assert.Empty(IO.Directory.GetFiles(herd.DataPath & "GenePro/Data", "*.TMP"))
+    End Sub
+
 End Class

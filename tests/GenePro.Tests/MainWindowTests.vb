@@ -50,4 +50,20 @@ Public Class MainWindowTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub TraitOptionsSavedForTheHerdHideATrait()
+        Dim herd As New TestHerd
+        Using frm As New xfrmEBVFilterOptions
+            frm.Show()
+            DirectCast(frm.Controls.Find("xclTraits", True)(0), CheckedListBox).SetItemChecked(1, False)
+            DirectCast(frm.Controls.Find("xbtnSave", True)(0), Button).PerformClick()
+            Assert.True(frm.DidSave)
+        End Using
+        Dim ds As New dsLists
+        herd.GPMain.LoadQuickTraitList(ds)
+        Assert.Equal(19, ds.Lists.Count)
+        Assert.DoesNotContain(2, ds.Lists.Select(Function(r) CInt(r("ID"))))
+        Assert.Equal(1L, CLng(herd.Scalar("SELECT Count(*) FROM SavedStuff")))
+    End Sub
+
 End Class
