@@ -261,7 +261,7 @@ Partial Public Class xfrmMain
 							dbCom.Parameters.Clear()
 							dbCom.Parameters.Add("HerdID", OleDb.OleDbType.Integer).Value = varGPMain.ActiveDB
 							dbCom.Parameters.Add("Yr", OleDb.OleDbType.Integer).Value = CInt(yr)
-							dbCom.Parameters.Add("Male", OleDb.OleDbType.Boolean).Value = xchkMales.Checked
+							If xchkMales.Checked <> xchkFemales.Checked Then dbCom.Parameters.Add("Male", OleDb.OleDbType.Boolean).Value = xchkMales.Checked
 							dbRead = dbCom.ExecuteReader()
 							If dbRead.Read = True Then
 								dr = dsChartTraits.ChartData.NewChartDataRow
