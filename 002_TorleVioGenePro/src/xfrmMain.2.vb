@@ -78,14 +78,192 @@ Partial Public Class xfrmMain
 	End Sub
 
 	''' <summary>
-	''' Lists the herd's animals in the banded grid, with the averages of the listed animals.
+	''' Lists the herd's animals in the banded grid, with the averages of the listed animals. Only
+	''' the ticked kinds (males, females, breeding bulls) are listed, every animal when none is
+	''' ticked, and with the policy-run filter on only the animals of the chosen run.
 	''' </summary>
 	Private Sub LoadAnimals()
 
+		Dim kinds As String = ""
+		Dim filter As String = ""
+		Dim cmd As New OleDb.OleDbCommand("", oleCon)
+
+		cmd.Parameters.Add("HerdID", OleDb.OleDbType.Integer).Value = varGPMain.ActiveDB
+		If xchkMales.Checked Then
+			kinds = kinds & " OR D.Male=?"
+			cmd.Parameters.Add("Male", OleDb.OleDbType.Boolean).Value = True
+		End If
+		If xchkFemales.Checked Then
+			kinds = kinds & " OR D.Male=?"
+			cmd.Parameters.Add("Female", OleDb.OleDbType.Boolean).Value = False
+		End If
+		If xchkBreedingBulls.Checked Then
+			kinds = kinds & " OR D.BreedingBull=?"
+			cmd.Parameters.Add("BreedingBull", OleDb.OleDbType.Boolean).Value = True
+		End If
+		If kinds <> "" Then filter = " AND (" & Mid(kinds, 5) & ")"
+		If xchkPolicyRunFilter.Checked Then
+			filter = filter & " AND (A.ID IN (SELECT Animal FROM PolicyRunBulls WHERE PolicyRunID=?) OR A.ID IN (SELECT Animal FROM PolicyRunCows WHERE PolicyRunID=?))"
+			cmd.Parameters.Add("RunBulls", OleDb.OleDbType.Integer).Value = If(xluPolicyRun.EditValue, -1)
+			cmd.Parameters.Add("RunCows", OleDb.OleDbType.Integer).Value = If(xluPolicyRun.EditValue, -1)
+		End If
+		' The designer's query stays the base; the filters go before its ORDER BY.
+		cmd.CommandText = Replace(OleDbSelectCommand1.CommandText, " ORDER BY", filter & " ORDER BY")
+
 		dsAnimals.Clear()
-		daAnimals.SelectCommand.Parameters(0).Value = varGPMain.ActiveDB
+		daAnimals.SelectCommand = cmd
 		daAnimals.Fill(dsAnimals)
 		ApplyAnimalListAvgs()
+
+	End Sub
+
+	Private Sub xchkMales_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles xchkMales.CheckedChanged, xchkFemales.CheckedChanged, xchkBreedingBulls.CheckedChanged
+
+		LoadAnimals()
+		ShowByYear()
+		ShowInbreeding()
+
+	End Sub
+
+	Private Sub xchkPolicyRunFilter_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles xchkPolicyRunFilter.CheckedChanged
+
+		xluPolicyRun.Enabled = xchkPolicyRunFilter.Checked
+		LoadAnimals()
+
+	End Sub
+
+	Private Sub xluPolicyRun_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles xluPolicyRun.EditValueChanged
+
+		If xchkPolicyRunFilter.Checked Then LoadAnimals()
+
+	End Sub
+
+	Private Sub xchkGShowGeneral_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles xchkGShowGeneral.CheckedChanged
+
+		xGBGeneral.Visible = xchkGShowGeneral.Checked
+		xGBExtra.Visible = xchkGShowGeneral.Checked
+
+	End Sub
+
+	''' <summary>
+	''' ShowByYear shows the ticked traits' columns, and their accuracies while xchkAhowBLUPAcc is
+	''' ticked.
+	''' </summary>
+	Private Sub xclTraits_ItemCheck(ByVal sender As Object, ByVal e As System.EventArgs) Handles xclTraits.ItemCheck, xchkAhowBLUPAcc.CheckedChanged
+
+		xabgvMain.BeginDataUpdate()
+		ShowByYear()
+		xabgvMain.EndDataUpdate()
+
+	End Sub
+
+	Private Sub xbciFilterEBVType_CheckedChanged(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles xbciFilterEBVType.CheckedChanged
+
+		' While ticked, the policy and policy-run lists hold only those of the provider's EBV type.
+		varGPMain.Settings.FilterEBVType = xbciFilterEBVType.Checked
+		varGPMain.SaveSettings(True)
+		varGPMain.LoadQuickBreedPolicies(dsPolicyList)
+		varGPMain.LoadQuickPolicyRuns(dsPolicyRuns)
+		varGPMain.SelectFirstxLU(xluPolicies, dsPolicyList)
+		varGPMain.SelectFirstxLU(xluPolicyRun, dsPolicyRuns)
+		xluPolicies_EditValueChanged(Nothing, Nothing)
+
+	End Sub
+
+	''' <summary>
+	''' Works out the inbreeding of each of the herd's animals from its parents and stores it.
+	''' </summary>
+	Private Sub xbbiCalcInbreeding_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles xbbiCalcInbreeding.ItemClick
+
+		Dim ib As New clInbreed
+		Dim dbCom As New OleDb.OleDbCommand("SELECT ID, DamID, SireID FROM Animals WHERE HerdID=?", varGPMain.GetNewCon)
+		Dim updCom As New OleDb.OleDbCommand("UPDATE AnimalDetails SET Inbreed=? WHERE Animal=?", dbCom.Connection)
+		Dim anis As New ArrayList
+		Dim dbRead As OleDb.OleDbDataReader
+
+		Me.Cursor = Cursors.WaitCursor
+		dbCom.Parameters.Add("HerdID", OleDb.OleDbType.Integer).Value = varGPMain.ActiveDB
+		dbRead = dbCom.ExecuteReader()
+		Do While dbRead.Read
+			anis.Add(New Integer() {dbRead.GetInt32(0), dbRead.GetInt32(1), dbRead.GetInt32(2)})
+		Loop
+		dbRead.Close()
+		dbCom.Parameters.Clear()
+
+		updCom.Parameters.Add("Inbreed", OleDb.OleDbType.Double)
+		updCom.Parameters.Add("Animal", OleDb.OleDbType.Integer)
+		For Each ani As Integer() In anis
+			updCom.Parameters(0).Value = ib.CalcNewInbreedPerc(dbCom, ani(1), ani(2), False)
+			updCom.Parameters(1).Value = ani(0)
+			updCom.ExecuteNonQuery()
+		Next
+		dbCom.Connection.Close()
+
+		' Forces the inbreeding tab to reload.
+		lastStYearIB = -1
+		LoadAnimals()
+		ShowInbreeding()
+		Me.Cursor = Cursors.Default
+
+	End Sub
+
+	''' <summary>
+	''' Works out the relationship of each of the herd's bull-cow pairs into AnimalRelationships:
+	''' Calculate adds the pairs not there yet, Recalculate All replaces the herd's pairs.
+	''' </summary>
+	Private Sub xbbiRecalcRelations_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles xbbiRecalcRelations.ItemClick, xbbiCalcRelationsships.ItemClick
+
+		If varGPMain.Confirm(clGPCommonMain.ConfirmTypes.CalcAllRelationsNow) = False Then Exit Sub
+
+		Dim ib As New clInbreed
+		Dim dbCom As New OleDb.OleDbCommand("", varGPMain.GetNewCon)
+		Dim dbRead As OleDb.OleDbDataReader
+		Dim bulls As New ArrayList
+		Dim cows As New ArrayList
+		Dim done As New ArrayList
+
+		Me.Cursor = Cursors.WaitCursor
+		dbCom.Parameters.Add("HerdID", OleDb.OleDbType.Integer).Value = varGPMain.ActiveDB
+		If e.Item Is xbbiRecalcRelations Then
+			dbCom.CommandText = "DELETE R.* FROM AnimalRelationships R INNER JOIN Animals A ON R.BullID=A.ID WHERE A.HerdID=?"
+			dbCom.ExecuteNonQuery()
+			dbCom.CommandText = "DELETE R.* FROM AnimalRelationships R INNER JOIN Animals A ON R.CowID=A.ID WHERE A.HerdID=?"
+			dbCom.ExecuteNonQuery()
+		End If
+
+		dbCom.CommandText = "SELECT R.BullID, R.CowID FROM AnimalRelationships R, Animals A WHERE R.BullID=A.ID AND A.HerdID=?"
+		dbRead = dbCom.ExecuteReader()
+		Do While dbRead.Read
+			done.Add(dbRead.GetInt32(0) & "_" & dbRead.GetInt32(1))
+		Loop
+		dbRead.Close()
+
+		dbCom.CommandText = "SELECT A.ID, D.Male FROM Animals A, AnimalDetails D WHERE A.ID=D.Animal AND A.HerdID=?"
+		dbRead = dbCom.ExecuteReader()
+		Do While dbRead.Read
+			If dbRead.GetBoolean(1) Then bulls.Add(dbRead.GetInt32(0)) Else cows.Add(dbRead.GetInt32(0))
+		Loop
+		dbRead.Close()
+		dbCom.Parameters.Clear()
+
+		' With IsRelation set, CalcNewInbreedPerc stores the pair itself.
+		For Each bull As Integer In bulls
+			For Each cow As Integer In cows
+				If Not done.Contains(bull & "_" & cow) Then ib.CalcNewInbreedPerc(dbCom, cow, bull, True)
+			Next
+		Next
+		dbCom.Connection.Close()
+
+		' Forces the inbreeding tab, whose relationship chart reads these rows, to reload.
+		lastStYearIB = -1
+		ShowInbreeding()
+		Me.Cursor = Cursors.Default
+
+	End Sub
+
+	Private Sub xbbiFExit_ItemClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles xbbiFExit.ItemClick, xbtnExit.Click
+
+		If varGPMain.Confirm(clGPCommonMain.ConfirmTypes.ExitGeneProNow) Then Me.Close()
 
 	End Sub
 

@@ -604,6 +604,7 @@ Partial Class xfrmMain
         Me.xchkGShowGeneral.Properties.Caption = "Show general information"
         Me.xchkGShowGeneral.Size = New System.Drawing.Size(170, 19)
         Me.xchkGShowGeneral.TabIndex = 5
+        Me.xchkGShowGeneral.Checked = True
         Me.xchkGShowGeneral.Tag = "skip"
         Me.xchkAhowBLUPAcc.Location = New System.Drawing.Point(850, 5)
         Me.xchkAhowBLUPAcc.Name = "xchkAhowBLUPAcc"

@@ -646,6 +646,14 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
+        ''' <summary>Raised, as DevExpress does, once an item's new check state is in place.</summary>
+        Public Shadows Event ItemCheck As EventHandler
+
+        Protected Overrides Sub OnItemCheck(ByVal ice As System.Windows.Forms.ItemCheckEventArgs)
+            MyBase.OnItemCheck(ice)
+            If IsHandleCreated Then BeginInvoke(New MethodInvoker(Sub() RaiseEvent ItemCheck(Me, EventArgs.Empty)))
+        End Sub
+
         Public ReadOnly Property ItemCount As Integer
             Get
                 Return Items.Count

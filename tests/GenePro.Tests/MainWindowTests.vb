@@ -66,4 +66,103 @@ Public Class MainWindowTests
         Assert.Equal(1L, CLng(herd.Scalar("SELECT Count(*) FROM SavedStuff")))
     End Sub
 
+    ''' <summary>
+    ''' Opens the main window as Activator.Show does on the test herd with two more generations
+    ''' (generations.sql), once its six animals are listed; beforeShow runs on the host data first.
+    ''' </summary>
+    Private Shared Function OpenOnGenerations(herd As TestHerd, Optional beforeShow As Action = Nothing) As xfrmMain
+        TestHerd.Sqlite(herd.HostDB, IO.Path.Combine(TestHerd.GeneProDir, "generations.sql"))
+        If beforeShow IsNot Nothing Then beforeShow()
+        Call New Activator().Show(False)
+        Dim frm = Application.OpenForms.OfType(Of xfrmMain).Single()
+        WaitFor(Function() Grid(frm, "GridControl1").RowCount = 6)
+        Return frm
+    End Function
+
+    Private Shared Function Listed(frm As Form) As String()
+        Dim animals = Grid(frm, "GridControl1")
+        Return Enumerable.Range(0, animals.RowCount).Select(Function(h) animals.GetDataRow(h)("FarmCode").ToString()).OrderBy(Function(s) s).ToArray()
+    End Function
+
+    Private Shared Sub Tick(frm As Form, name As String)
+        DirectCast(frm.Controls.Find(name, True)(0), DevExpress.XtraEditors.CheckEdit).Checked = True
+    End Sub
+
+    Private Shared Sub Click(frm As xfrmMain, barItem As String)
+        DirectCast(GetType(xfrmMain).GetProperty(barItem, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).GetValue(frm), DevExpress.XtraBars.BarItem).PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub MalesOnlyListsOnlyTheMales()
+        Dim herd As New TestHerd
+        Using TestHerd.AnswerDialogs()
+            Using frm = OpenOnGenerations(herd)
+                Tick(frm, "xchkMales")
+                Assert.Equal({"B001", "B002"}, Listed(frm))
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PolicyRunFilterListsOnlyTheRunsAnimals()
+        Dim herd As New TestHerd
+        Dim makeRun = Sub()
+                          herd.Sync()
+                          herd.Scalar("INSERT INTO BreedPolicies (Name, SourceType) VALUES ('Ease', 1)")
+                          herd.Scalar("INSERT INTO PolicyRuns (PolicyID, Name, HerdID) SELECT Max(ID), 'Spring run', " & herd.GPMain.ActiveDB & " FROM BreedPolicies")
+                          herd.Scalar("INSERT INTO PolicyRunBulls (PolicyRunID, Animal) SELECT R.ID, A.ID FROM PolicyRuns R, Animals A WHERE A.IDnr='B002'")
+                          herd.Scalar("INSERT INTO PolicyRunCows (PolicyRunID, Animal) SELECT R.ID, A.ID FROM PolicyRuns R, Animals A WHERE A.IDnr IN ('C001', 'C003')")
+                      End Sub
+        Using TestHerd.AnswerDialogs()
+            Using frm = OpenOnGenerations(herd, makeRun)
+                Tick(frm, "xchkPolicyRunFilter")
+                Assert.Equal({"B002", "C001", "C003"}, Listed(frm))
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CalculateInbreedingStoresAnEighthForTheCalfOfHalfSibs()
+        Dim herd As New TestHerd
+        Using TestHerd.AnswerDialogs()
+            Using frm = OpenOnGenerations(herd)
+                Click(frm, "xbbiCalcInbreeding")
+                ' Percent, as the host's InbreedPers: C005's parents B002 and C003 share their sire.
+                Assert.Equal(12.5, CDbl(herd.Scalar("SELECT D.Inbreed FROM Animals A, AnimalDetails D WHERE A.ID=D.Animal AND A.IDnr='C005'")))
+                Assert.Equal(0.0, CDbl(herd.Scalar("SELECT D.Inbreed FROM Animals A, AnimalDetails D WHERE A.ID=D.Animal AND A.IDnr='C003'")))
+                Dim animals = Grid(frm, "GridControl1")
+                Dim c005 = Enumerable.Range(0, animals.RowCount).Select(Function(h) animals.GetDataRow(h)).Single(Function(r) r("FarmCode").ToString() = "C005")
+                Assert.Equal(12.5, CDbl(c005("Inbreed")))
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RelationshipsFillAnimalRelationshipsForEveryBullAndCow()
+        Dim herd As New TestHerd
+        Using TestHerd.AnswerDialogs()
+            Using frm = OpenOnGenerations(herd)
+                Click(frm, "xbbiRecalcRelations")
+                Assert.Equal(8L, CLng(herd.Scalar("SELECT Count(*) FROM AnimalRelationships")))
+                Assert.Equal(12.5, CDbl(herd.Scalar("SELECT R.Relationship FROM AnimalRelationships R, Animals B, Animals C WHERE R.BullID=B.ID AND R.CowID=C.ID AND B.IDnr='B002' AND C.IDnr='C003'")))
+                ' Calculate adds only the pairs that are missing.
+                Click(frm, "xbbiCalcRelationsships")
+                Assert.Equal(8L, CLng(herd.Scalar("SELECT Count(*) FROM AnimalRelationships")))
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ExitClosesTheWindowOnceConfirmed()
+        Dim herd As New TestHerd
+        Using TestHerd.AnswerDialogs()
+            Using frm = OpenOnGenerations(herd)
+                DirectCast(frm.Controls.Find("xbtnExit", True)(0), Button).PerformClick()
+                Assert.True(frm.IsDisposed OrElse Not frm.Visible)
+                Assert.Empty(Application.OpenForms.OfType(Of xfrmMain))
+            End Using
+        End Using
+    End Sub
+
+
 End Class

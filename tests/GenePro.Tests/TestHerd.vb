@@ -46,13 +46,16 @@ Public Class TestHerd
     End Sub
 
     ''' <summary>
-    ''' Until disposed, accepts every owner dialog (OK, first owner) that the program opens.
+    ''' Until disposed, accepts every owner dialog (OK, first owner) and message box (Yes) that the
+    ''' program opens.
     ''' </summary>
     Public Shared Function AnswerDialogs() As IDisposable
         Dim t As New Timer With {.Interval = 200}
         AddHandler t.Tick, Sub()
                                For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
                                    If TypeOf f Is xfrmDorriFenOwner AndAlso f.Visible Then f.DialogResult = DialogResult.OK
+                                   ' Mono's message box is a form of its own: Yes to every question.
+                                   If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then f.DialogResult = DialogResult.Yes
                                Next
                            End Sub
         t.Start()
