@@ -19,6 +19,8 @@ Partial Public Class xfrmMain
 		varGPMain.SelectFirstxLU(xluPolicyRun, dsPolicyRuns)
 		varGPMain.SelectFirstxLU(xluSingleTrait, dsTraitList)
 
+		' The registration saved in GenePro.ini gives the registration date.
+		varGPMain.CheckRegistration("", "")
 		SetupBreedingValueColumns()
 		chrtTraits.SetChartData(dsChartTraits)
 		dsAverages.AnimalDetails.Rows.Add(dsAverages.AnimalDetails.NewRow())
@@ -58,16 +60,20 @@ Partial Public Class xfrmMain
 	Private Sub xfrmMain_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
 
 		If didStart = False Or restart = True Then
+			' A new herd is synced at the first start; on a restart the user is asked, unless the
+			' herd was just emptied.
+			Dim syncNow As Boolean = (didStart = False And varGPMain.data.IsNewHerd)
 			didStart = True
 			restart = False
 
-			If varGPMain.data.IsNewHerd OrElse varGPMain.Confirm(clGPCommonMain.ConfirmTypes.SyncData) Then
+			If syncNow OrElse (Not didEmpty AndAlso varGPMain.Confirm(clGPCommonMain.ConfirmTypes.SyncData)) Then
 				Using frm As New xfrmSync
 					frm.ShowDialog(Me)
 				End Using
 				varGPMain.LoadQuickAnimals(dsQA, True, True, True, True)
 			End If
 
+			didEmpty = False
 			LoadAnimals()
 			SetYearRanges()
 			didLoad = True
@@ -876,6 +882,155 @@ Partial Public Class xfrmMain
 
 #End Region
 
+
+#Region "HerdTools"
+
+	''' <summary>
+	''' Starts the window again on the active herd, as its first start did: the herd's lists are
+	''' reloaded and, unless it was just emptied, a sync from the host is offered.
+	''' </summary>
+	Private Sub RestartOnHerd()
+
+		Me.Text = varGPMain.appName & " - " & varGPMain.herdName
+		varGPMain.LoadQuickAnimals(dsQA, True, True, True, True)
+		varGPMain.LoadQuickPolicyRuns(dsPolicyRuns)
+		varGPMain.SelectFirstxLU(xluPolicyRun, dsPolicyRuns)
+		lastStYearIB = -1
+		restart = True
+		xfrmMain_Activated(Me, EventArgs.Empty)
+
+	End Sub
+
+	Private Sub xbbiChangeHerd_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles xbbiChangeHerd.ItemClick
+
+		Using frm As New xfrmSelectHerd
+			If frm.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
+		End Using
+
+		Dim dbCom As New OleDb.OleDbCommand("SELECT Name FROM Herds WHERE ID=?", varGPMain.GetNewCon)
+		dbCom.Parameters.Add("ID", OleDb.OleDbType.Integer).Value = varGPMain.ActiveDB
+		varGPMain.herdName = dbCom.ExecuteScalar()
+		dbCom.Connection.Close()
+		RestartOnHerd()
+
+	End Sub
+
+	''' <summary>
+	''' Deletes a herd's animals, their details, groups and relationships, and its policy runs with
+	''' their rows, as the sync does before it fills an empty herd. The placeholder animal -1 stays.
+	''' </summary>
+	Private Sub EmptyHerd(ByVal cmd As OleDb.OleDbCommand, ByVal HerdID As Integer)
+
+		cmd.Parameters.Clear()
+		cmd.Parameters.Add("HerdID", OleDb.OleDbType.Integer).Value = HerdID
+		For Each sql As String In New String() {
+			"DELETE d.* FROM PolicyRunBlocks d INNER JOIN PolicyRuns R ON d.PolicyRunID=R.ID WHERE R.HerdID=?",
+			"DELETE d.* FROM PolicyRunBulls d INNER JOIN PolicyRuns R ON d.PolicyRunID=R.ID WHERE R.HerdID=?",
+			"DELETE d.* FROM PolicyRunCows d INNER JOIN PolicyRuns R ON d.PolicyRunID=R.ID WHERE R.HerdID=?",
+			"DELETE d.* FROM PolicyRunDetails d INNER JOIN PolicyRuns R ON d.PolicyRunID=R.ID WHERE R.HerdID=?",
+			"DELETE R.* FROM PolicyRuns R WHERE R.HerdID=?",
+			"DELETE R.* FROM AnimalRelationships R INNER JOIN Animals A ON R.BullID=A.ID WHERE A.HerdID=?",
+			"DELETE R.* FROM AnimalRelationships R INNER JOIN Animals A ON R.CowID=A.ID WHERE A.HerdID=?",
+			"DELETE G.* FROM AnimalGroups G INNER JOIN Animals A ON G.Animal=A.ID WHERE A.ID<>-1 AND A.HerdID=?",
+			"DELETE D.* FROM AnimalDetails D INNER JOIN Animals A ON D.Animal=A.ID WHERE A.ID<>-1 AND A.HerdID=?",
+			"DELETE A.* FROM Animals A WHERE A.ID<>-1 AND A.HerdID=?"}
+			cmd.CommandText = sql
+			cmd.ExecuteNonQuery()
+		Next
+
+	End Sub
+
+	''' <summary>
+	''' Empty Current Herd empties the active herd, Empty Database every herd, each after its
+	''' question and a second one.
+	''' </summary>
+	Private Sub xbbiEmptyHerd_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles xbbiEmptyHerd.ItemClick, xbbiEmptyDatabase.ItemClick
+
+		Dim herds As New ArrayList
+		Dim dbCom As New OleDb.OleDbCommand("SELECT ID FROM Herds", Nothing)
+		Dim dbRead As OleDb.OleDbDataReader
+
+		If varGPMain.Confirm(IIf(e.Item Is xbbiEmptyHerd, clGPCommonMain.ConfirmTypes.EmptyHerd, clGPCommonMain.ConfirmTypes.EmptyDatabase)) = False Then Exit Sub
+		If varGPMain.Confirm(clGPCommonMain.ConfirmTypes.Really100Sure) = False Then Exit Sub
+
+		dbCom.Connection = varGPMain.GetNewCon
+		If e.Item Is xbbiEmptyHerd Then
+			herds.Add(varGPMain.ActiveDB)
+		Else
+			dbRead = dbCom.ExecuteReader()
+			Do While dbRead.Read
+				herds.Add(dbRead.GetInt32(0))
+			Loop
+			dbRead.Close()
+		End If
+		dbCom.Transaction = dbCom.Connection.BeginTransaction()
+		For Each herd As Integer In herds
+			EmptyHerd(dbCom, herd)
+		Next
+		dbCom.Transaction.Commit()
+		dbCom.Connection.Close()
+
+		didEmpty = True
+		varGPMain.ShowMessage(clGPCommonMain.MessageTypes.ActionSuccessfull)
+		RestartOnHerd()
+
+	End Sub
+
+	Private Sub xbbiEditAnimals_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles xbbiEditAnimals.ItemClick
+
+		Using frm As New xfrmExternalAnimals
+			frm.ShowDialog(Me)
+		End Using
+		' The animals outside the herd are parents in the lists.
+		varGPMain.LoadQuickAnimals(dsQA, True, True, True, True)
+		LoadAnimals()
+
+	End Sub
+
+	Private Sub xbbiCompact_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles xbbiCompact.ItemClick
+
+		varGPMain.CompactDatabase(True)
+
+	End Sub
+
+	''' <summary>
+	''' Copies the database, compacted first where that works, into GPSysInfo's BackupFolder under
+	''' its name and the time.
+	''' </summary>
+	Private Sub xbbiBackup_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles xbbiBackup.ItemClick
+
+		Dim dbCom As New OleDb.OleDbCommand("SELECT BackupFolder FROM GPSysInfo ORDER BY ID ASC", varGPMain.GetNewCon)
+		Dim folder As String = dbCom.ExecuteScalar().ToString()
+		Dim compacted As Boolean
+
+		dbCom.Connection.Close()
+		Try
+			compacted = varGPMain.CompactDatabase(False, False)
+			IO.File.Copy(varGPMain.DBLocation, IO.Path.Combine(folder, IO.Path.GetFileNameWithoutExtension(varGPMain.DBLocation) & " " & Format(Now, "yyyy-MM-dd HH.mm.ss") & IO.Path.GetExtension(varGPMain.DBLocation)))
+			varGPMain.ShowMessage(IIf(compacted, clGPCommonMain.MessageTypes.BackupMade, clGPCommonMain.MessageTypes.BackupMadeNoCompact))
+		Catch ex As Exception
+			varGPMain.ShowError(ex)
+		End Try
+
+	End Sub
+
+	Private Sub xbbiRegistration_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles xbbiRegistration.ItemClick
+
+		Using frm As New xfrmRegister
+			frm.ShowDialog(Me)
+		End Using
+
+	End Sub
+
+	Private Sub xbbiAbout_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles xbbiAbout.ItemClick
+
+		Using frm As New xfrmAbout
+			frm.ShowDialog(Me)
+		End Using
+
+	End Sub
+
+#End Region
 
 	Private Sub BarButtonItem4_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem4.ItemClick
 

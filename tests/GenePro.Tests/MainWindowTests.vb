@@ -8,11 +8,11 @@ Imports Xunit
 ' by year of birth.
 Public Class MainWindowTests
 
-    Private Shared Function Grid(frm As Form, name As String) As Views.Grid.GridView
+    Friend Shared Function Grid(frm As Form, name As String) As Views.Grid.GridView
         Return DirectCast(DirectCast(frm.Controls.Find(name, True)(0), GridControl).MainView, Views.Grid.GridView)
     End Function
 
-    Private Shared Sub WaitFor(done As Func(Of Boolean))
+    Friend Shared Sub WaitFor(done As Func(Of Boolean))
         Dim until = Now.AddSeconds(30)
         While Not done() AndAlso Now < until
             Application.DoEvents()
@@ -79,7 +79,7 @@ Public Class MainWindowTests
         Return frm
     End Function
 
-    Private Shared Function Listed(frm As Form) As String()
+    Friend Shared Function Listed(frm As Form) As String()
         Dim animals = Grid(frm, "GridControl1")
         Return Enumerable.Range(0, animals.RowCount).Select(Function(h) animals.GetDataRow(h)("FarmCode").ToString()).OrderBy(Function(s) s).ToArray()
     End Function
@@ -88,7 +88,7 @@ Public Class MainWindowTests
         DirectCast(frm.Controls.Find(name, True)(0), DevExpress.XtraEditors.CheckEdit).Checked = True
     End Sub
 
-    Private Shared Sub Click(frm As xfrmMain, barItem As String)
+    Friend Shared Sub Click(frm As xfrmMain, barItem As String)
         DirectCast(GetType(xfrmMain).GetProperty(barItem, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).GetValue(frm), DevExpress.XtraBars.BarItem).PerformClick()
     End Sub
 

@@ -47,15 +47,16 @@ Public Class TestHerd
 
     ''' <summary>
     ''' Until disposed, accepts every owner dialog (OK, first owner) and message box (Yes) that the
-    ''' program opens.
+    ''' program opens; a form that answer handles (returns True for) is left to it.
     ''' </summary>
-    Public Shared Function AnswerDialogs() As IDisposable
+    Public Shared Function AnswerDialogs(Optional answer As Func(Of Form, Boolean) = Nothing) As IDisposable
         Dim t As New Timer With {.Interval = 200}
         AddHandler t.Tick, Sub()
                                For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
-                                   If TypeOf f Is xfrmDorriFenOwner AndAlso f.Visible Then f.DialogResult = DialogResult.OK
-                                   ' Mono's message box is a form of its own: Yes to every question.
-                                   If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then f.DialogResult = DialogResult.Yes
+                                   If Not f.Visible OrElse (answer IsNot Nothing AndAlso answer(f)) Then Continue For
+                                   If TypeOf f Is xfrmDorriFenOwner Then f.DialogResult = DialogResult.OK
+                                   ' Mono's message box is a form of its own.
+                                   If f.GetType().Name = "MessageBoxForm" Then f.DialogResult = DialogResult.Yes
                                Next
                            End Sub
         t.Start()
