@@ -16,7 +16,7 @@ Public Class TestHerd
     Public ReadOnly HostDB As String
     Public ReadOnly GPMain As clGPCommonMain
 
-    Public Sub New()
+    Public Sub New(Optional lang As clGPCommonMain.LangTypes = clGPCommonMain.LangTypes.English)
         DataPath = Path.Combine(Path.GetTempPath(), "gp" & Guid.NewGuid.ToString("N")) & "/"
         Directory.CreateDirectory(DataPath & "GenePro/Data")
         HostDB = DataPath & "host.db"
@@ -26,7 +26,7 @@ Public Class TestHerd
         Dim gpd = DataPath & "GenePro/Data/BeefPro.GPD"
         File.Copy(Path.Combine(RepoRoot, "002_TorleVioGenePro/src/bin/Release/net48/templates/template1.GPD"), gpd)
         Dim provider As New clDorriFenBEEFDataProvider(DataPath, HostDB, "", 1)
-        GPMain = New clGPCommonMain(xfrmMain.Provider.DorriFenBEEF, clGPCommonMain.LangTypes.English, GeneProDir,
+        GPMain = New clGPCommonMain(xfrmMain.Provider.DorriFenBEEF, lang, GeneProDir,
                                     "Provider=Microsoft.Jet.OLEDB.4.0;Password='';User ID=Admin;Data Source=" & gpd & "; Mode=ReadWrite", provider, gpd)
     End Sub
 

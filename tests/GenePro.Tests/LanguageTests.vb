@@ -1,0 +1,29 @@
+Imports System.Globalization
+Imports System.IO
+Imports System.Resources
+Imports TorleVio.GenePro
+Imports Xunit
+
+' GenePro started in Afrikaans (Activator's language 1) reads its texts from the
+' "GPResources.Afrikaans" set of GPResources.dll.
+Public Class LanguageTests
+
+    Private Shared Function Keys(lang As String) As List(Of String)
+        Dim dll = Reflection.Assembly.LoadFile(Path.Combine(TestHerd.GeneProDir, "GPResources.dll"))
+        Dim rs = New ResourceManager("GPResources." & lang, dll).GetResourceSet(CultureInfo.InvariantCulture, True, False)
+        Return rs.Cast(Of DictionaryEntry).Select(Function(e) CStr(e.Key)).OrderBy(Function(k) k, StringComparer.Ordinal).ToList()
+    End Function
+
+    <Fact>
+    Public Sub AfrikaansHoldsEveryEnglishKeyAndTranslatesAForm()
+        Assert.Equal(Keys("English"), Keys("Afrikaans"))
+
+        Dim herd As New TestHerd(clGPCommonMain.LangTypes.Afrikaans)
+        Using frm As New xfrmMyostatinInfo
+            frm.Show()
+            Assert.Equal("Dubbelbespiering", frm.Text)
+            Assert.Equal("Verlaat", frm.Controls.Find("xbtnExit", True)(0).Text)
+        End Using
+    End Sub
+
+End Class
