@@ -7,12 +7,13 @@ Module modMain
     <STAThread>
     Function Main(ByVal args() As String) As Integer
         If args.Length < 8 Then
-            Console.Error.WriteLine("Usage: GeneProHost <language 0|1> <DB type 1|4> <host folder> <host DB file> <DB password> <databank ID> <name> <activation key> [<GenePro folder>]")
+            Console.Error.WriteLine("Usage: GeneProHost <language 0|1> <DB type 1|3|4> <host folder> <host DB file> <DB password> <databank ID> <name> <activation key> [<GenePro folder>]")
             Return 2
         End If
 
         Dim host As New HostMain(Trim(Replace(args(3), "*", " ")))
-        If Not IO.File.Exists(host.DBFile) Then host.CreateDB(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "hostdb.sql"))
+        ' DB type 3 is a Devisa database, the others DorriFen ones.
+        If Not IO.File.Exists(host.DBFile) Then host.CreateDB(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, If(Trim(args(1)) = "3", "devisadb.sql", "hostdb.sql")))
         Dim mating As New HostMating(host)
 
         Dim gp As New TorleVio.GenePro.Activator
