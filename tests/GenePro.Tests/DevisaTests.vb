@@ -1,6 +1,4 @@
 Imports System.IO
-Imports System.Threading
-Imports DevExpress.XtraGrid
 Imports TorleVio.GenePro
 Imports Xunit
 
@@ -23,20 +21,17 @@ Public Class DevisaTests
     End Function
 
     ''' <summary>
-    ''' Until disposed, accepts the databank dialog as it stands and closes every message box,
-    ''' keeping its text (Mono's message box form holds it in msgbox_text).
+    ''' Accepts the databank dialog as it stands and closes every message box, keeping its text
+    ''' (Mono's message box form holds it in msgbox_text).
     ''' </summary>
     Private Shared Function AnswerDialogs(messages As List(Of String)) As IDisposable
-        Dim t As New Windows.Forms.Timer With {.Interval = 200}
-        AddHandler t.Tick, Sub()
-                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
-                                   Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                                   If text IsNot Nothing AndAlso f.Visible Then messages.Add(CStr(text.GetValue(f)))
-                                   If (text IsNot Nothing OrElse TypeOf f Is xfrmSelectDevisaDB) AndAlso f.Visible Then f.DialogResult = DialogResult.OK
-                               Next
-                           End Sub
-        t.Start()
-        Return t
+        Return TestHerd.AnswerDialogs(Function(f)
+                                          Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                          If text IsNot Nothing Then messages.Add(CStr(text.GetValue(f)))
+                                          If text Is Nothing AndAlso Not TypeOf f Is xfrmSelectDevisaDB Then Return False
+                                          f.DialogResult = DialogResult.OK
+                                          Return True
+                                      End Function)
     End Function
 
     <Fact>
@@ -46,12 +41,8 @@ Public Class DevisaTests
             Call New Activator().Show(False)
             Dim frm = Application.OpenForms.OfType(Of xfrmMain).Single()
             Try
-                Dim animals = DirectCast(DirectCast(frm.Controls.Find("GridControl1", True)(0), GridControl).MainView, Views.Grid.GridView)
-                Dim until = Now.AddSeconds(30)
-                While animals.RowCount <> 4 AndAlso Now < until
-                    Application.DoEvents()
-                    Thread.Sleep(20)
-                End While
+                Dim animals = MainWindowTests.Grid(frm, "GridControl1")
+                MainWindowTests.WaitFor(Function() animals.RowCount = 4)
                 Dim rows = Enumerable.Range(0, animals.RowCount).Select(Function(h) animals.GetDataRow(h)).ToDictionary(Function(r) r("FarmCode").ToString())
                 Assert.Equal({"B001", "K001", "K002", "K003"}, rows.Keys.OrderBy(Function(k) k))
                 Assert.Equal(250.0F, rows("K003")("t1"))
