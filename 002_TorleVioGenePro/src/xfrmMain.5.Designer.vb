@@ -435,49 +435,70 @@ Partial Class xfrmMain
         Me.xbmFile.Caption = "&File"
         Me.xbmFile.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.xbbiChangeHerd), New DevExpress.XtraBars.LinkPersistInfo(Me.xbbiCompact, True), New DevExpress.XtraBars.LinkPersistInfo(Me.xbbiBackup), New DevExpress.XtraBars.LinkPersistInfo(Me.xbbiEmptyHerd, True), New DevExpress.XtraBars.LinkPersistInfo(Me.xbbiEmptyDatabase), New DevExpress.XtraBars.LinkPersistInfo(Me.xbbiFExit, True)})
         Me.xbmFile.Name = "xbmFile"
+        Me.xbmFile.Tag = "429"
         Me.xbmActions.Caption = "&Actions"
         Me.xbmActions.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.xbbiBreedingPolicies), New DevExpress.XtraBars.LinkPersistInfo(Me.xbbiCalcMatings), New DevExpress.XtraBars.LinkPersistInfo(Me.xbbiEditAnimals, True), New DevExpress.XtraBars.LinkPersistInfo(Me.xbbiCalcInbreeding, True), New DevExpress.XtraBars.LinkPersistInfo(Me.xbbiCalcRelationsships), New DevExpress.XtraBars.LinkPersistInfo(Me.xbbiRecalcRelations)})
         Me.xbmActions.Name = "xbmActions"
+        Me.xbmActions.Tag = "430"
         Me.xbmOptions.Caption = "&Options"
         Me.xbmOptions.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.xbciFilterEBVType), New DevExpress.XtraBars.LinkPersistInfo(Me.xbciFilterEBVs)})
         Me.xbmOptions.Name = "xbmOptions"
+        Me.xbmOptions.Tag = "431"
         Me.xbmAbout.Caption = "A&bout"
         Me.xbmAbout.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.xbbiManual), New DevExpress.XtraBars.LinkPersistInfo(Me.xbbiRegistration, True), New DevExpress.XtraBars.LinkPersistInfo(Me.xbbiAbout)})
         Me.xbmAbout.Name = "xbmAbout"
+        Me.xbmAbout.Tag = "432"
         Me.xbbiChangeHerd.Caption = "Change Active Herd..."
         Me.xbbiChangeHerd.Name = "xbbiChangeHerd"
+        Me.xbbiChangeHerd.Tag = "433"
         Me.xbbiCompact.Caption = "Compact && Repair Database"
         Me.xbbiCompact.Name = "xbbiCompact"
+        Me.xbbiCompact.Tag = "434"
         Me.xbbiBackup.Caption = "Backup Database"
         Me.xbbiBackup.Name = "xbbiBackup"
+        Me.xbbiBackup.Tag = "435"
         Me.xbbiEmptyHerd.Caption = "Empty Current Herd..."
         Me.xbbiEmptyHerd.Name = "xbbiEmptyHerd"
+        Me.xbbiEmptyHerd.Tag = "436"
         Me.xbbiEmptyDatabase.Caption = "Empty Database..."
         Me.xbbiEmptyDatabase.Name = "xbbiEmptyDatabase"
+        Me.xbbiEmptyDatabase.Tag = "437"
         Me.xbbiFExit.Caption = "E&xit"
         Me.xbbiFExit.Name = "xbbiFExit"
+        Me.xbbiFExit.Tag = "438"
         Me.xbbiBreedingPolicies.Caption = "Breeding Policies..."
         Me.xbbiBreedingPolicies.Name = "xbbiBreedingPolicies"
+        Me.xbbiBreedingPolicies.Tag = "439"
         Me.xbbiCalcMatings.Caption = "Mating Calculations..."
         Me.xbbiCalcMatings.Name = "xbbiCalcMatings"
+        Me.xbbiCalcMatings.Tag = "440"
         Me.xbbiEditAnimals.Caption = "Add, Edit && Delete Animals not in Herd..."
         Me.xbbiEditAnimals.Name = "xbbiEditAnimals"
+        Me.xbbiEditAnimals.Tag = "441"
         Me.xbbiCalcInbreeding.Caption = "Calculate Inbreeding"
         Me.xbbiCalcInbreeding.Name = "xbbiCalcInbreeding"
+        Me.xbbiCalcInbreeding.Tag = "442"
         Me.xbbiCalcRelationsships.Caption = "Calculate Relationships"
         Me.xbbiCalcRelationsships.Name = "xbbiCalcRelationsships"
+        Me.xbbiCalcRelationsships.Tag = "443"
         Me.xbbiRecalcRelations.Caption = "Recalculate All Relationships"
         Me.xbbiRecalcRelations.Name = "xbbiRecalcRelations"
+        Me.xbbiRecalcRelations.Tag = "444"
         Me.xbciFilterEBVType.Caption = "List Only Policies of the Herd's EBV Type"
         Me.xbciFilterEBVType.Name = "xbciFilterEBVType"
+        Me.xbciFilterEBVType.Tag = "445"
         Me.xbciFilterEBVs.Caption = "Breeding Value Display Options..."
         Me.xbciFilterEBVs.Name = "xbciFilterEBVs"
+        Me.xbciFilterEBVs.Tag = "446"
         Me.xbbiManual.Caption = "Manual"
         Me.xbbiManual.Name = "xbbiManual"
+        Me.xbbiManual.Tag = "427"
         Me.xbbiRegistration.Caption = "Registration..."
         Me.xbbiRegistration.Name = "xbbiRegistration"
+        Me.xbbiRegistration.Tag = "447"
         Me.xbbiAbout.Caption = "About GenePro..."
         Me.xbbiAbout.Name = "xbbiAbout"
+        Me.xbbiAbout.Tag = "448"
         Me.BarButtonItem1.Caption = "BarButtonItem1"
         Me.BarButtonItem1.Name = "BarButtonItem1"
         Me.BarButtonItem1.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
@@ -522,7 +543,7 @@ Partial Class xfrmMain
         Me.Label1.Location = New System.Drawing.Point(6, 9)
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(94, 16)
-        Me.Label1.Tag = "skip"
+        Me.Label1.Tag = "449"
         Me.Label1.Text = "Breeding policy:"
         Me.xluPolicies.Location = New System.Drawing.Point(102, 6)
         Me.xluPolicies.Name = "xluPolicies"
@@ -538,19 +559,19 @@ Partial Class xfrmMain
         Me.xbtnEditBreedingPolicies.Name = "xbtnEditBreedingPolicies"
         Me.xbtnEditBreedingPolicies.Size = New System.Drawing.Size(130, 27)
         Me.xbtnEditBreedingPolicies.TabIndex = 2
-        Me.xbtnEditBreedingPolicies.Tag = "skip"
+        Me.xbtnEditBreedingPolicies.Tag = "450"
         Me.xbtnEditBreedingPolicies.Text = "Breeding Policies"
         Me.xbtnBreedPolicyRuns.Location = New System.Drawing.Point(504, 3)
         Me.xbtnBreedPolicyRuns.Name = "xbtnBreedPolicyRuns"
         Me.xbtnBreedPolicyRuns.Size = New System.Drawing.Size(150, 27)
         Me.xbtnBreedPolicyRuns.TabIndex = 3
-        Me.xbtnBreedPolicyRuns.Tag = "skip"
+        Me.xbtnBreedPolicyRuns.Tag = "451"
         Me.xbtnBreedPolicyRuns.Text = "Mating Calculations"
         Me.xbtnExit.Dock = System.Windows.Forms.DockStyle.Right
         Me.xbtnExit.Name = "xbtnExit"
         Me.xbtnExit.Size = New System.Drawing.Size(100, 34)
         Me.xbtnExit.TabIndex = 4
-        Me.xbtnExit.Tag = "skip"
+        Me.xbtnExit.Tag = "44"
         Me.xbtnExit.Text = "Exit"
         Me.Panel3.Controls.Add(Me.xchkMales)
         Me.Panel3.Controls.Add(Me.xchkFemales)
@@ -569,25 +590,25 @@ Partial Class xfrmMain
         Me.xchkMales.Properties.Caption = "Males"
         Me.xchkMales.Size = New System.Drawing.Size(70, 19)
         Me.xchkMales.TabIndex = 0
-        Me.xchkMales.Tag = "skip"
+        Me.xchkMales.Tag = "452"
         Me.xchkFemales.Location = New System.Drawing.Point(80, 5)
         Me.xchkFemales.Name = "xchkFemales"
         Me.xchkFemales.Properties.Caption = "Females"
         Me.xchkFemales.Size = New System.Drawing.Size(80, 19)
         Me.xchkFemales.TabIndex = 1
-        Me.xchkFemales.Tag = "skip"
+        Me.xchkFemales.Tag = "453"
         Me.xchkBreedingBulls.Location = New System.Drawing.Point(164, 5)
         Me.xchkBreedingBulls.Name = "xchkBreedingBulls"
         Me.xchkBreedingBulls.Properties.Caption = "Breeding bulls"
         Me.xchkBreedingBulls.Size = New System.Drawing.Size(110, 19)
         Me.xchkBreedingBulls.TabIndex = 2
-        Me.xchkBreedingBulls.Tag = "skip"
+        Me.xchkBreedingBulls.Tag = "454"
         Me.xchkPolicyRunFilter.Location = New System.Drawing.Point(284, 5)
         Me.xchkPolicyRunFilter.Name = "xchkPolicyRunFilter"
         Me.xchkPolicyRunFilter.Properties.Caption = "Animals of mating calculation:"
         Me.xchkPolicyRunFilter.Size = New System.Drawing.Size(180, 19)
         Me.xchkPolicyRunFilter.TabIndex = 3
-        Me.xchkPolicyRunFilter.Tag = "skip"
+        Me.xchkPolicyRunFilter.Tag = "455"
         Me.xluPolicyRun.Enabled = False
         Me.xluPolicyRun.Location = New System.Drawing.Point(466, 4)
         Me.xluPolicyRun.Name = "xluPolicyRun"
@@ -605,13 +626,13 @@ Partial Class xfrmMain
         Me.xchkGShowGeneral.Size = New System.Drawing.Size(170, 19)
         Me.xchkGShowGeneral.TabIndex = 5
         Me.xchkGShowGeneral.Checked = True
-        Me.xchkGShowGeneral.Tag = "skip"
+        Me.xchkGShowGeneral.Tag = "456"
         Me.xchkAhowBLUPAcc.Location = New System.Drawing.Point(850, 5)
         Me.xchkAhowBLUPAcc.Name = "xchkAhowBLUPAcc"
         Me.xchkAhowBLUPAcc.Properties.Caption = "Show accuracies"
         Me.xchkAhowBLUPAcc.Size = New System.Drawing.Size(130, 19)
         Me.xchkAhowBLUPAcc.TabIndex = 6
-        Me.xchkAhowBLUPAcc.Tag = "skip"
+        Me.xchkAhowBLUPAcc.Tag = "457"
         Me.Panel4.Controls.Add(Me.xchkFilter)
         Me.Panel4.Controls.Add(Me.xbtnChangeFilter)
         Me.Panel4.Dock = System.Windows.Forms.DockStyle.Right
@@ -623,12 +644,12 @@ Partial Class xfrmMain
         Me.xchkFilter.Properties.Caption = "Filter"
         Me.xchkFilter.Size = New System.Drawing.Size(80, 19)
         Me.xchkFilter.TabIndex = 0
-        Me.xchkFilter.Tag = "skip"
+        Me.xchkFilter.Tag = "458"
         Me.xbtnChangeFilter.Location = New System.Drawing.Point(88, 2)
         Me.xbtnChangeFilter.Name = "xbtnChangeFilter"
         Me.xbtnChangeFilter.Size = New System.Drawing.Size(116, 25)
         Me.xbtnChangeFilter.TabIndex = 1
-        Me.xbtnChangeFilter.Tag = "skip"
+        Me.xbtnChangeFilter.Tag = "459"
         Me.xbtnChangeFilter.Text = "Change Filter..."
         Me.panTraits.Controls.Add(Me.panSelectTraits)
         Me.panTraits.Controls.Add(Me.panSelectSingleTrait)
@@ -646,7 +667,7 @@ Partial Class xfrmMain
         Me.Label11.Dock = System.Windows.Forms.DockStyle.Top
         Me.Label11.Name = "Label11"
         Me.Label11.Size = New System.Drawing.Size(220, 20)
-        Me.Label11.Tag = "skip"
+        Me.Label11.Tag = "460"
         Me.Label11.Text = "Trait:"
         Me.xluSingleTrait.Dock = System.Windows.Forms.DockStyle.Top
         Me.xluSingleTrait.Name = "xluSingleTrait"
@@ -669,14 +690,14 @@ Partial Class xfrmMain
         Me.Label2.Dock = System.Windows.Forms.DockStyle.Top
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(220, 20)
-        Me.Label2.Tag = "skip"
+        Me.Label2.Tag = "461"
         Me.Label2.Text = "Traits:"
         Me.xchkPolicyTraits.Dock = System.Windows.Forms.DockStyle.Top
         Me.xchkPolicyTraits.Name = "xchkPolicyTraits"
         Me.xchkPolicyTraits.Properties.Caption = "Traits of the breeding policy"
         Me.xchkPolicyTraits.Size = New System.Drawing.Size(220, 19)
         Me.xchkPolicyTraits.TabIndex = 0
-        Me.xchkPolicyTraits.Tag = "skip"
+        Me.xchkPolicyTraits.Tag = "462"
         Me.xclTraits.DataSource = Me.bsTraits
         Me.xclTraits.DisplayMember = "Description"
         Me.xclTraits.Dock = System.Windows.Forms.DockStyle.Fill
@@ -688,7 +709,7 @@ Partial Class xfrmMain
         Me.xbtnSelectAllTraits.Name = "xbtnSelectAllTraits"
         Me.xbtnSelectAllTraits.Size = New System.Drawing.Size(220, 27)
         Me.xbtnSelectAllTraits.TabIndex = 2
-        Me.xbtnSelectAllTraits.Tag = "skip"
+        Me.xbtnSelectAllTraits.Tag = "463"
         Me.xbtnSelectAllTraits.Text = "Select All Traits"
         Me.bsTraits.DataMember = "Lists"
         Me.bsTraits.DataSource = Me.dsTraitList
@@ -706,6 +727,7 @@ Partial Class xfrmMain
         Me.xtabAnimals.Controls.Add(Me.Splitter2)
         Me.xtabAnimals.Controls.Add(Me.xGCAvgs)
         Me.xtabAnimals.Name = "xtabAnimals"
+        Me.xtabAnimals.Tag = "464"
         Me.xtabAnimals.Text = "Animals"
         Me.GridControl1.DataSource = Me.dsAnimals.AnimalDetails
         Me.GridControl1.Dock = System.Windows.Forms.DockStyle.Fill
@@ -1857,17 +1879,19 @@ Partial Class xfrmMain
         Me.xGVAvgs.OptionsCustomization.AllowColumnMoving = False
         Me.xGVAvgs.OptionsCustomization.AllowGroup = False
         Me.xGVAvgs.OptionsView.ShowGroupPanel = False
-        Me.GridBand2.Caption = "Averages"
+        Me.GridBand2.Caption = "Averages {=cr1_12"
         Me.GridBand2.Columns.Add(Me.colAverages)
         Me.GridBand2.Name = "GridBand2"
         Me.colAverages.Caption = "Averages"
         Me.colAverages.FieldName = "FarmCode"
         Me.colAverages.Name = "colAverages"
+        Me.colAverages.Tag = "cr1_12"
         Me.colAverages.Visible = True
         Me.colAverages.Width = 184
         Me.xtabTraitsByYear.Controls.Add(Me.xtabGraph)
         Me.xtabTraitsByYear.Controls.Add(Me.Panel1)
         Me.xtabTraitsByYear.Name = "xtabTraitsByYear"
+        Me.xtabTraitsByYear.Tag = "465"
         Me.xtabTraitsByYear.Text = "Traits by Year"
         Me.Panel1.Controls.Add(Me.Label3)
         Me.Panel1.Controls.Add(Me.xnumStartYear)
@@ -1882,7 +1906,7 @@ Partial Class xfrmMain
         Me.Label3.Location = New System.Drawing.Point(6, 9)
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(64, 16)
-        Me.Label3.Tag = "skip"
+        Me.Label3.Tag = "466"
         Me.Label3.Text = "From year:"
         Me.xnumEndYear.EditValue = New Decimal(New Integer() {2025, 0, 0, 0})
         Me.xnumEndYear.Location = New System.Drawing.Point(216, 6)
@@ -1903,20 +1927,20 @@ Partial Class xfrmMain
         Me.Label4.Location = New System.Drawing.Point(154, 9)
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(60, 16)
-        Me.Label4.Tag = "skip"
+        Me.Label4.Tag = "467"
         Me.Label4.Text = "To year:"
         Me.xchkActive.Location = New System.Drawing.Point(300, 7)
         Me.xchkActive.Name = "xchkActive"
         Me.xchkActive.Properties.Caption = "Active animals only"
         Me.xchkActive.Size = New System.Drawing.Size(150, 19)
         Me.xchkActive.TabIndex = 4
-        Me.xchkActive.Tag = "skip"
+        Me.xchkActive.Tag = "468"
         Me.xchkShowPolicyQuidelines.Location = New System.Drawing.Point(456, 7)
         Me.xchkShowPolicyQuidelines.Name = "xchkShowPolicyQuidelines"
         Me.xchkShowPolicyQuidelines.Properties.Caption = "Show policy guidelines"
         Me.xchkShowPolicyQuidelines.Size = New System.Drawing.Size(170, 19)
         Me.xchkShowPolicyQuidelines.TabIndex = 5
-        Me.xchkShowPolicyQuidelines.Tag = "skip"
+        Me.xchkShowPolicyQuidelines.Tag = "469"
         Me.xtabGraph.Dock = System.Windows.Forms.DockStyle.Fill
         Me.xtabGraph.Name = "xtabGraph"
         Me.xtabGraph.TabIndex = 1
@@ -1926,6 +1950,7 @@ Partial Class xfrmMain
         Me.xtabAllGraph.Controls.Add(Me.Splitter3)
         Me.xtabAllGraph.Controls.Add(Me.xGCTraitByYear)
         Me.xtabAllGraph.Name = "xtabAllGraph"
+        Me.xtabAllGraph.Tag = "470"
         Me.xtabAllGraph.Text = "All Traits"
         Me.chrtTraits.Dock = System.Windows.Forms.DockStyle.Fill
         Me.chrtTraits.Name = "chrtTraits"
@@ -1993,16 +2018,19 @@ Partial Class xfrmMain
         Me.colLegend.Caption = "Trait"
         Me.colLegend.FieldName = "Legend"
         Me.colLegend.Name = "colLegend"
+        Me.colLegend.Tag = "cr1_3"
         Me.colLegend.Visible = True
         Me.colLegend.VisibleIndex = 0
         Me.colX.Caption = "Year"
         Me.colX.FieldName = "X"
         Me.colX.Name = "colX"
+        Me.colX.Tag = "471"
         Me.colX.Visible = True
         Me.colX.VisibleIndex = 1
         Me.colNumAnimals.Caption = "Animals"
         Me.colNumAnimals.FieldName = "NumAnimals"
         Me.colNumAnimals.Name = "colNumAnimals"
+        Me.colNumAnimals.Tag = "464"
         Me.colNumAnimals.Visible = True
         Me.colNumAnimals.VisibleIndex = 2
         Me.colYMin.Caption = "Minimum"
@@ -2010,6 +2038,7 @@ Partial Class xfrmMain
         Me.colYMin.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.colYMin.FieldName = "YMin"
         Me.colYMin.Name = "colYMin"
+        Me.colYMin.Tag = "cr1_9"
         Me.colYMin.Visible = True
         Me.colYMin.VisibleIndex = 3
         Me.colYMid.Caption = "Average"
@@ -2017,6 +2046,7 @@ Partial Class xfrmMain
         Me.colYMid.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.colYMid.FieldName = "YMid"
         Me.colYMid.Name = "colYMid"
+        Me.colYMid.Tag = "cr1_5"
         Me.colYMid.Visible = True
         Me.colYMid.VisibleIndex = 4
         Me.colYMax.Caption = "Maximum"
@@ -2024,6 +2054,7 @@ Partial Class xfrmMain
         Me.colYMax.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.colYMax.FieldName = "YMax"
         Me.colYMax.Name = "colYMax"
+        Me.colYMax.Tag = "cr1_11"
         Me.colYMax.Visible = True
         Me.colYMax.VisibleIndex = 5
         Me.colStdDev.Caption = "Std Dev"
@@ -2031,12 +2062,14 @@ Partial Class xfrmMain
         Me.colStdDev.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.colStdDev.FieldName = "StdDev"
         Me.colStdDev.Name = "colStdDev"
+        Me.colStdDev.Tag = "cr1_6"
         Me.colStdDev.Visible = True
         Me.colStdDev.VisibleIndex = 6
         Me.xtabGraphSingle.Controls.Add(Me.xcSingleTrait)
         Me.xtabGraphSingle.Controls.Add(Me.Splitter8)
         Me.xtabGraphSingle.Controls.Add(Me.xGCTraitByYearSingle)
         Me.xtabGraphSingle.Name = "xtabGraphSingle"
+        Me.xtabGraphSingle.Tag = "472"
         Me.xtabGraphSingle.Text = "Single Trait"
         Series1.ArgumentDataMember = "X"
         Series1.ValueDataMembers.AddRange(New String() {"YMin"})
@@ -2072,16 +2105,19 @@ Partial Class xfrmMain
         Me.colLegend2.Caption = "Trait"
         Me.colLegend2.FieldName = "Legend"
         Me.colLegend2.Name = "colLegend2"
+        Me.colLegend2.Tag = "cr1_3"
         Me.colLegend2.Visible = True
         Me.colLegend2.VisibleIndex = 0
         Me.colX2.Caption = "Year"
         Me.colX2.FieldName = "X"
         Me.colX2.Name = "colX2"
+        Me.colX2.Tag = "471"
         Me.colX2.Visible = True
         Me.colX2.VisibleIndex = 1
         Me.colNumAnimals2.Caption = "Animals"
         Me.colNumAnimals2.FieldName = "NumAnimals"
         Me.colNumAnimals2.Name = "colNumAnimals2"
+        Me.colNumAnimals2.Tag = "464"
         Me.colNumAnimals2.Visible = True
         Me.colNumAnimals2.VisibleIndex = 2
         Me.colYMin2.Caption = "Minimum"
@@ -2089,6 +2125,7 @@ Partial Class xfrmMain
         Me.colYMin2.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.colYMin2.FieldName = "YMin"
         Me.colYMin2.Name = "colYMin2"
+        Me.colYMin2.Tag = "cr1_9"
         Me.colYMin2.Visible = True
         Me.colYMin2.VisibleIndex = 3
         Me.colYMid2.Caption = "Average"
@@ -2096,6 +2133,7 @@ Partial Class xfrmMain
         Me.colYMid2.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.colYMid2.FieldName = "YMid"
         Me.colYMid2.Name = "colYMid2"
+        Me.colYMid2.Tag = "cr1_5"
         Me.colYMid2.Visible = True
         Me.colYMid2.VisibleIndex = 4
         Me.colYMax2.Caption = "Maximum"
@@ -2103,6 +2141,7 @@ Partial Class xfrmMain
         Me.colYMax2.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.colYMax2.FieldName = "YMax"
         Me.colYMax2.Name = "colYMax2"
+        Me.colYMax2.Tag = "cr1_11"
         Me.colYMax2.Visible = True
         Me.colYMax2.VisibleIndex = 5
         Me.colStdDev2.Caption = "Std Dev"
@@ -2110,12 +2149,14 @@ Partial Class xfrmMain
         Me.colStdDev2.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.colStdDev2.FieldName = "StdDev"
         Me.colStdDev2.Name = "colStdDev2"
+        Me.colStdDev2.Tag = "cr1_6"
         Me.colStdDev2.Visible = True
         Me.colStdDev2.VisibleIndex = 6
         Me.xtabInbreeding.Controls.Add(Me.panInbreed2)
         Me.xtabInbreeding.Controls.Add(Me.Splitter4)
         Me.xtabInbreeding.Controls.Add(Me.panInbreed1)
         Me.xtabInbreeding.Name = "xtabInbreeding"
+        Me.xtabInbreeding.Tag = "cr3_13"
         Me.xtabInbreeding.Text = "Inbreeding"
         Me.panInbreed1.Controls.Add(Me.panInbreedGrid)
         Me.panInbreed1.Controls.Add(Me.panIBParams)
@@ -2135,7 +2176,7 @@ Partial Class xfrmMain
         Me.Label5.Location = New System.Drawing.Point(6, 9)
         Me.Label5.Name = "Label5"
         Me.Label5.Size = New System.Drawing.Size(64, 16)
-        Me.Label5.Tag = "skip"
+        Me.Label5.Tag = "466"
         Me.Label5.Text = "From year:"
         Me.xnumEndYearIB.EditValue = New Decimal(New Integer() {2025, 0, 0, 0})
         Me.xnumEndYearIB.Location = New System.Drawing.Point(216, 6)
@@ -2156,14 +2197,14 @@ Partial Class xfrmMain
         Me.Label6.Location = New System.Drawing.Point(154, 9)
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(60, 16)
-        Me.Label6.Tag = "skip"
+        Me.Label6.Tag = "467"
         Me.Label6.Text = "To year:"
         Me.xchkActiveIB.Location = New System.Drawing.Point(6, 33)
         Me.xchkActiveIB.Name = "xchkActiveIB"
         Me.xchkActiveIB.Properties.Caption = "Active animals only"
         Me.xchkActiveIB.Size = New System.Drawing.Size(200, 19)
         Me.xchkActiveIB.TabIndex = 4
-        Me.xchkActiveIB.Tag = "skip"
+        Me.xchkActiveIB.Tag = "468"
         Me.panInbreedGrid.Controls.Add(Me.xGCInbreedYear)
         Me.panInbreedGrid.Dock = System.Windows.Forms.DockStyle.Fill
         Me.panInbreedGrid.Name = "panInbreedGrid"
@@ -2180,7 +2221,7 @@ Partial Class xfrmMain
         Me.xabgvInbreeding.Name = "xabgvInbreeding"
         Me.xabgvInbreeding.OptionsCustomization.AllowGroup = False
         Me.xabgvInbreeding.OptionsView.ShowGroupPanel = False
-        Me.xgbInbreeeding.Caption = "Inbreeding by Year"
+        Me.xgbInbreeeding.Caption = "Inbreeding by Year {=473"
         Me.xgbInbreeeding.Columns.Add(Me.colYear)
         Me.xgbInbreeeding.Columns.Add(Me.colNuminYear)
         Me.xgbInbreeeding.Columns.Add(Me.colNumInbred)
@@ -2190,26 +2231,31 @@ Partial Class xfrmMain
         Me.colYear.Caption = "Year"
         Me.colYear.FieldName = "Year"
         Me.colYear.Name = "colYear"
+        Me.colYear.Tag = "471"
         Me.colYear.Visible = True
         Me.colNuminYear.Caption = "Animals"
         Me.colNuminYear.FieldName = "NuminYear"
         Me.colNuminYear.Name = "colNuminYear"
+        Me.colNuminYear.Tag = "464"
         Me.colNuminYear.Visible = True
         Me.colNumInbred.Caption = "Inbred"
         Me.colNumInbred.FieldName = "NumInbred"
         Me.colNumInbred.Name = "colNumInbred"
+        Me.colNumInbred.Tag = "474"
         Me.colNumInbred.Visible = True
         Me.colPercInbred.Caption = "% Inbred"
         Me.colPercInbred.DisplayFormat.FormatString = "n1"
         Me.colPercInbred.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.colPercInbred.FieldName = "PercInbred"
         Me.colPercInbred.Name = "colPercInbred"
+        Me.colPercInbred.Tag = "475"
         Me.colPercInbred.Visible = True
         Me.colAVGInbreed.Caption = "Average Inbreeding %"
         Me.colAVGInbreed.DisplayFormat.FormatString = "n1"
         Me.colAVGInbreed.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.colAVGInbreed.FieldName = "AVGInbreed"
         Me.colAVGInbreed.Name = "colAVGInbreed"
+        Me.colAVGInbreed.Tag = "476"
         Me.colAVGInbreed.Visible = True
         Me.Splitter4.Location = New System.Drawing.Point(340, 0)
         Me.Splitter4.Name = "Splitter4"
@@ -2239,7 +2285,7 @@ Partial Class xfrmMain
         Me.Label9.Dock = System.Windows.Forms.DockStyle.Top
         Me.Label9.Name = "Label9"
         Me.Label9.Size = New System.Drawing.Size(420, 20)
-        Me.Label9.Tag = "skip"
+        Me.Label9.Tag = "477"
         Me.Label9.Text = "Inbred animals per year (%)"
         Series4.ArgumentDataMember = "X"
         Series4.ValueDataMembers.AddRange(New String() {"Y"})
@@ -2262,7 +2308,7 @@ Partial Class xfrmMain
         Me.Label8.Dock = System.Windows.Forms.DockStyle.Top
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(218, 20)
-        Me.Label8.Tag = "skip"
+        Me.Label8.Tag = "478"
         Me.Label8.Text = "Average inbreeding per year (%)"
         Series5.ArgumentDataMember = "X"
         Series5.ValueDataMembers.AddRange(New String() {"Y"})
@@ -2286,7 +2332,7 @@ Partial Class xfrmMain
         Me.Label10.Dock = System.Windows.Forms.DockStyle.Top
         Me.Label10.Name = "Label10"
         Me.Label10.Size = New System.Drawing.Size(420, 20)
-        Me.Label10.Tag = "skip"
+        Me.Label10.Tag = "479"
         Me.Label10.Text = "Animals per inbreeding % (rounded up)"
         Series6.ArgumentDataMember = "X"
         Series6.ValueDataMembers.AddRange(New String() {"Y"})
@@ -2309,7 +2355,7 @@ Partial Class xfrmMain
         Me.Label7.Dock = System.Windows.Forms.DockStyle.Top
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(218, 20)
-        Me.Label7.Tag = "skip"
+        Me.Label7.Tag = "480"
         Me.Label7.Text = "Bull-cow pairs per relationship % (rounded up)"
         Series7.ArgumentDataMember = "X"
         Series7.ValueDataMembers.AddRange(New String() {"Y"})
