@@ -7,6 +7,8 @@ Partial Public Class xfrmMain
 
 		varGPMain.LoadResStrings("", Me)
 		varGPMain.LoadResStrings("", New ArrayList(New Object() {xGBGeneral, xGBExtra, xgbBLUP, colAnimal, colMale, colBirthdate, colDamID, colSireID, colInbreed, colRegNumber, colPriSection}))
+		varGPMain.LoadResStrings("", New ArrayList(New Object() {xbmFile, xbmActions, xbmOptions, xbmAbout, xbbiChangeHerd, xbbiCompact, xbbiBackup, xbbiEmptyHerd, xbbiEmptyDatabase, xbbiFExit, xbbiBreedingPolicies, xbbiCalcMatings, xbbiEditAnimals, xbbiCalcInbreeding, xbbiCalcRelationsships, xbbiRecalcRelations, xbciFilterEBVType, xbciFilterEBVs, xbbiManual, xbbiRegistration, xbbiAbout}))
+		varGPMain.LoadResStrings("", New ArrayList(New Object() {xtabAnimals, xtabTraitsByYear, xtabAllGraph, xtabGraphSingle, xtabInbreeding, GridBand2, colAverages, colLegend, colX, colNumAnimals, colYMin, colYMid, colYMax, colStdDev, colLegend2, colX2, colNumAnimals2, colYMin2, colYMid2, colYMax2, colStdDev2, xgbInbreeeding, colYear, colNuminYear, colNumInbred, colPercInbred, colAVGInbreed}))
 		Me.Text = varGPMain.appName & " - " & varGPMain.herdName
 
 		varGPMain.LoadQuickTraitList(dsTraitList, False)
