@@ -24,6 +24,14 @@ Public Class LanguageTests
             Assert.Equal("Dubbelbespiering", frm.Text)
             Assert.Equal("Verlaat", frm.Controls.Find("xbtnExit", True)(0).Text)
         End Using
+        Using TestHerd.AnswerDialogs()
+            Call New Activator().Show(False)
+            Using main = Application.OpenForms.OfType(Of xfrmMain).Single()
+                Assert.Equal("&Lêer", main.MainMenuStrip.Items(0).Text)
+                Assert.Equal("Teeltbeleide", main.Controls.Find("xbtnEditBreedingPolicies", True)(0).Text)
+                main.Close()
+            End Using
+        End Using
     End Sub
 
 End Class
