@@ -14,7 +14,7 @@ rc=${PIPESTATUS[0]}
 total=0; bad=0; skipped=0
 while read -r t e f s; do
   total=$((total + t)); bad=$((bad + e + f)); skipped=$((skipped + s))
-done < <(sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\), Skipped: \([0-9]*\).*/\1 \2 \3 \4/p' "$log")
+done < <(sed -n 's/.*Total: *\([0-9]*\), Errors: *\([0-9]*\), Failed: *\([0-9]*\), Skipped: *\([0-9]*\).*/\1 \2 \3 \4/p' "$log")
 rm -f "$log"
 echo "$((total - bad - skipped)) passed, $bad failed, $skipped skipped"
 [ "$rc" -eq 0 ] && [ "$bad" -eq 0 ] && [ "$total" -gt 0 ]
