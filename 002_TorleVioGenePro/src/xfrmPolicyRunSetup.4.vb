@@ -502,5 +502,66 @@ Partial Public Class xfrmPolicyRunSetup
 
     End Function
 
+    ''' <summary>
+    ''' Adds a node to a mating tree: id is the animal (or a root: -100 used, -101 not used),
+    ''' parent the node it hangs under and text what the tree shows.
+    ''' </summary>
+    Private Sub AddMatingPair(ByRef ds As dsMatingPairs, ByVal parent As Integer, ByVal id As Integer, ByVal text As String)
+        Dim newRow As DataRow = ds.MatingPairs.NewRow()
+        newRow("ID") = id
+        newRow("Parent") = parent
+        newRow("IDnr") = text
+        ds.MatingPairs.Rows.Add(newRow)
+    End Sub
+
+    ''' <summary>
+    ''' Turns the dam's row at damPos of the mating list into the row of her calf by the sire at
+    ''' sirePos: the calf's breeding value for each trait is the average of its parents', and
+    ''' missing when either parent lacks it. With SetSire the row is also put under the sire
+    ''' (SireID, a female row sorted after the sire's own rows); UseMoveList works on dsMoveMating.
+    ''' </summary>
+    Private Sub SetCalfBreedValues(ByVal sirePos As Integer, ByVal damPos As Integer, ByVal SetSire As Boolean, ByVal UseMoveList As Boolean)
+        Dim sire As DataRow = dsMatingList.AnimalDetails.Rows(sirePos)
+        Dim list As dsAnimalDetails = If(UseMoveList, dsMoveMating, dsMatingList)
+        Dim calf As DataRow = list.AnimalDetails.Rows(damPos)
+
+        If SetSire Then
+            calf("SireID") = sire("Animal")
+            calf("Male") = False
+            calf("sortPos") = 5
+        End If
+        For t As Integer = 1 To 50
+            If IsDBNull(calf("t" & t)) Or IsDBNull(sire("t" & t)) Then
+                calf("t" & t) = DBNull.Value
+            Else
+                calf("t" & t) = (calf("t" & t) + sire("t" & t)) / 2
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The share of an animal's offspring that inherit a myostatin mutation from it: none for a
+    ''' clean animal (0), half for a carrier (1), all for a double muscled one (2).
+    ''' </summary>
+    Private Function ConvertMyostatinToPerc(ByVal GenomMyostatin As Object) As Integer
+        If IsDBNull(GenomMyostatin) OrElse GenomMyostatin Is Nothing Then Return 0
+        Select Case CInt(GenomMyostatin)
+            Case 1
+                Return 50
+            Case 2
+                Return 100
+            Case Else
+                Return 0
+        End Select
+    End Function
+
+    ''' <summary>
+    ''' Shows how far the calculation is: step stepNo of the 17 on the progress bar.
+    ''' </summary>
+    Private Sub ShowProgressMessage(ByVal stepNo As Integer)
+        xPG.Position = stepNo
+        lblProgressMessage.Text = stepNo & " / " & xPG.Properties.Maximum
+        System.Windows.Forms.Application.DoEvents()
+    End Sub
 
 End Class

@@ -1,0 +1,41 @@
+Imports DevExpress.XtraBars
+
+Partial Public Class xfrmPolicyRunSetup
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    ''' <summary>
+    ''' Prints the camp card: for every cow of the calculation its bulls, best first by total
+    ''' probability (Calc b{n}i), at most ten, each with its error bits, trait probabilities and
+    ''' whether it was chosen. The calculation table form calls this too (sender 1, e Nothing).
+    ''' </summary>
+    Friend Sub xbbiPrintList2_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles xbbiPrintList2.ItemClick
+        Dim ds As New dsRepBullSelection
+        Dim nBulls As Integer = bulls.AnimalDetails.Rows.Count
+
+        For Each cDB As DataRow In dsCalc.Calc.Rows
+            Dim newRow As DataRow = ds.RepBullSelection.NewRow()
+            newRow("IDnr") = xrluAnimal2.GetDisplayText(cDB("Cow"))
+            Dim order As New List(Of Integer)
+            For b As Integer = 1 To nBulls
+                order.Add(b)
+            Next
+            order.Sort(Function(x, y) CDbl(IIf(IsDBNull(cDB("b" & y & "i")), 0, cDB("b" & y & "i"))).CompareTo(CDbl(IIf(IsDBNull(cDB("b" & x & "i")), 0, cDB("b" & x & "i")))))
+            For k As Integer = 1 To Math.Min(10, order.Count)
+                Dim nStr As String = "b" & order(k - 1)
+                newRow("Bull" & k) = xrluAnimal2.GetDisplayText(bulls.AnimalDetails.Rows(order(k - 1) - 1)("Animal"))
+                newRow("Error" & k) = cDB(nStr & "err").ToString
+                newRow("I" & k) = cDB(nStr & "s").ToString
+                newRow("P" & k) = cDB(nStr & "i")
+                newRow("S" & k) = Not IsDBNull(cDB(nStr & "ao")) AndAlso cDB(nStr & "ao") = 1
+            Next
+            ds.RepBullSelection.Rows.Add(newRow)
+        Next
+
+        Dim extra As New ArrayList
+        extra.Add(xtxtName.Text)
+        extra.Add(xluPolicy.Text)
+        extra.Add(xnumMaxBulls.Value)
+        Dim frm As New frmShowCrystal(frmShowCrystal.ReportTypes.CampCard, CurPolicyRunID, frmShowCrystal.ShowType.Show, , , , ds, extra)
+    End Sub
+
+End Class
