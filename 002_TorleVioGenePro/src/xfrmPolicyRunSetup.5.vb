@@ -4,6 +4,68 @@ Partial Public Class xfrmPolicyRunSetup
     Inherits DevExpress.XtraEditors.XtraForm
 
     ''' <summary>
+    ''' Fills the lists the pages pick from (policies, runs, the herd's bulls and cows, traits)
+    ''' and opens the run the form was started with, else the first run.
+    ''' </summary>
+    Private Sub xfrmPolicyRunSetup_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        varGPMain.LoadQuickBreedPolicies(dsPolicyList)
+        varGPMain.LoadQuickPolicyRuns(dsPolicyRuns)
+        varGPMain.LoadQuickAnimals(dsBullList, False, True, True, False, True)
+        varGPMain.LoadQuickAnimals(dsCowList, True, False, True, False)
+        varGPMain.LoadQuickAnimals(dsQA, True, True, True, True)
+        varGPMain.LoadQuickTraitList(dsTraitList)
+
+        varGPMain.SelectFirstxLU(xluPolicyRun, dsPolicyRuns, "ID", 0, -999, StartPolicyID)
+        ActionStep = 1
+    End Sub
+
+    ''' <summary>
+    ''' Opens the chosen run: its settings row, bulls, cows, blocked pairs and saved matings, and
+    ''' clears the results of the run shown before.
+    ''' </summary>
+    Private Sub xluPolicyRun_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles xluPolicyRun.EditValueChanged
+        If xluPolicyRun.EditValue Is Nothing OrElse IsDBNull(xluPolicyRun.EditValue) Then Exit Sub
+
+        CurPolicyRunID = xluPolicyRun.EditValue
+        daPolicyRuns.SelectCommand.Parameters(0).Value = CurPolicyRunID
+        daBulls.SelectCommand.Parameters(0).Value = CurPolicyRunID
+        daCows.SelectCommand.Parameters(0).Value = CurPolicyRunID
+        daBlocks.SelectCommand.Parameters(0).Value = CurPolicyRunID
+        daDetails.SelectCommand.Parameters(0).Value = CurPolicyRunID
+
+        dsPolicyRun.Clear()
+        daPolicyRuns.Fill(dsPolicyRun)
+        dsBulls.Clear()
+        daBulls.Fill(dsBulls)
+        dsCows.Clear()
+        daCows.Fill(dsCows)
+        dsBlocks.Clear()
+        daBlocks.Fill(dsBlocks)
+        For Each r As DataRow In dsBlocks.PolicyRunBlocks.Rows
+            r("Description") = xrluAnimal.GetDisplayText(r("Bull")) & " x " & xrluAnimal.GetDisplayText(r("Cow"))
+        Next
+        dsBlocks.AcceptChanges()
+        dsDetails.Clear()
+        daDetails.Fill(dsDetails)
+
+        If dsPolicyRun.Tables("PolicyRuns").Rows.Count > 0 Then
+            With dsPolicyRun.Tables("PolicyRuns").Rows(0)
+                xtxtName.EditValue = .Item("Name")
+                xluPolicy.EditValue = .Item("PolicyID")
+            End With
+        End If
+
+        dsCalc.Clear()
+        dsMatingList.Clear()
+        dsBullMatings.Clear()
+        dsCowMatings.Clear()
+        dsEBVs.Clear()
+
+        Saved = True
+        lblModified.Visible = False
+    End Sub
+
+    ''' <summary>
     ''' Prints the camp card: for every cow of the calculation its bulls, best first by total
     ''' probability (Calc b{n}i), at most ten, each with its error bits, trait probabilities and
     ''' whether it was chosen. The calculation table form calls this too (sender 1, e Nothing).
