@@ -6,6 +6,8 @@ set -u
 cd "$(dirname "$0")"
 export MONO_IOMAP=all
 dotnet build GenePro.sln -c Release -nologo -v:q || exit 1
+# The manual server's stand-in: hosts entry and trusted certificate (as root).
+bash stubs/ManualServer/setup.sh || exit 1
 runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
 dlls=$(ls tests/*/bin/Release/net48/*.Tests.dll | tr "\n" " ")
 log=$(mktemp)
