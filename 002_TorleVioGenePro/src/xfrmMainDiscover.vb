@@ -53,8 +53,9 @@ Partial Public Class xfrmMain
 
     Private Shared Function IsManualFileName(ByVal strName As String) As Boolean
         ' The returned name is joined to the program folder, so any invalid file-name character
-        ' (path separators included), a "." or ".." name, or a non-.pdf name is rejected.
-        If String.IsNullOrEmpty(strName) OrElse strName.IndexOfAny(IO.Path.GetInvalidFileNameChars()) >= 0 Then
+        ' (path separators included, and "\", which joins paths here on every system), a "." or
+        ' ".." name, or a non-.pdf name is rejected.
+        If String.IsNullOrEmpty(strName) OrElse strName.IndexOfAny(IO.Path.GetInvalidFileNameChars()) >= 0 OrElse strName.Contains("\") Then
             Return False
         End If
         Return strName.Trim() <> "." AndAlso strName.Trim() <> ".." AndAlso strName.EndsWith(".pdf", StringComparison.OrdinalIgnoreCase)
