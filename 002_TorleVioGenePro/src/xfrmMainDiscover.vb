@@ -38,17 +38,27 @@ Partial Public Class xfrmMain
                 blnDownloaded = True
             End If
             If blnDownloaded Then
-                Process.Start(strPath & "\" & strReturns(1))
+                OpenDocument(strPath & "\" & strReturns(1))
             End If
             blnDownloaded = False
         Else
             ''If there is no internet try loading the local file
             cDir = Dir(strPath & "\" & "*" & Mid(strModuleName, 1, 4) & "*" & IIf(sender Is Nothing, "Handleiding", "Manual") & "*.pdf")    ' Retrieve the first entry.
             If cDir <> "" Then
-                Process.Start(strPath & "\" & cDir)
+                OpenDocument(strPath & "\" & cDir)
             End If
         End If
 
+    End Sub
+
+    ' Hands a document to the desktop to open. Mono's Process.Start no longer passes a file on to
+    ' xdg-open, so on Linux xdg-open is called itself, with the path's "\" made "/".
+    Private Shared Sub OpenDocument(ByVal strFile As String)
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            Process.Start(New ProcessStartInfo("xdg-open", """" & strFile.Replace("\", "/") & """") With {.UseShellExecute = False})
+        Else
+            Process.Start(strFile)
+        End If
     End Sub
 
     Private Shared Function IsManualFileName(ByVal strName As String) As Boolean
