@@ -15,4 +15,8 @@ if [ ! -f "$out/manualserver.pfx" ]; then
   openssl pkcs12 -export -legacy -passout pass: -inkey "$out/manualserver.key" -in "$out/manualserver.crt" -out "$out/manualserver.pfx"
   rm "$out/manualserver.key"
 fi
-cert-sync --quiet --user "$out/manualserver.crt"
+# Mono's TLS trusts the PEM files of the user's store named by subject hash; a copy replaces a
+# certificate made for the same name before (cert-sync would drop both).
+trust="$HOME/.config/.mono/new-certs/Trust"
+mkdir -p "$trust"
+cp "$out/manualserver.crt" "$trust/$(openssl x509 -hash -noout -in "$out/manualserver.crt").0"

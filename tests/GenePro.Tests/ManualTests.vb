@@ -22,11 +22,14 @@ Public Class ManualTests
         File.Copy(Path.Combine(TestHerd.RepoRoot, "stubs/ManualServer/manuals/gn/eng/GeneticsManual.pdf"), manuals & "gn/eng/GeneticsManual.pdf")
         Dim server As New ManualServer.ManualServer(manuals, Path.Combine(TestHerd.RepoRoot, "stubs/ManualServer/bin/Release/net48/manualserver.pfx"))
         server.Start()
+        ' A failed request shows its message box: closed, so the test fails rather than waits.
         Try
-            Dim wb As New clDorriFenWebClient(Nothing)
-            Dim answer = wb.ExecuteHTTPFunction("getmanualname&module=gn&lang=eng")
-            Assert.Equal({"ok", "GeneticsManual.pdf"}, answer)
-            Assert.True(wb.DownloadFile("getmanual&module=gn&lang=eng", herd.DataPath & answer(1), "Manual"))
+            Using TestHerd.AnswerDialogs()
+                Dim wb As New clDorriFenWebClient(Nothing)
+                Dim answer = wb.ExecuteHTTPFunction("getmanualname&module=gn&lang=eng")
+                Assert.Equal({"ok", "GeneticsManual.pdf"}, answer)
+                Assert.True(wb.DownloadFile("getmanual&module=gn&lang=eng", herd.DataPath & answer(1), "Manual"))
+            End Using
         Finally
             server.Stop()
         End Try
