@@ -10,6 +10,8 @@ Public Class xfrmAbout
     ' The title and the version label both take appName, replacing the designer texts.
     Me.Text = varGPMain.appName
     lblVer.Text = varGPMain.appName
+    ' The registered user is shown in the title, after the program's name and version.
+    Me.Text &= " - " & varGPMain.getResString("22") & " " & varGPMain.regUser
 
     xlnkLicence.Text = varGPMain.getResString(167)
     ' This text is also the address passed to ShowBrowser, so it must stay a full URL.

@@ -124,7 +124,7 @@ Public Class HerdToolsTests
         Dim version As String = Nothing
         Dim answer = Function(f As Form)
                          If Not TypeOf f Is xfrmAbout Then Return False
-                         version = Control(Of Label)(f, "lblVer").Text
+                         version = Control(Of Label)(f, "lblVer").Text & " / " & f.Text
                          f.Close()
                          Return True
                      End Function
@@ -134,6 +134,7 @@ Public Class HerdToolsTests
             End Using
         End Using
         Assert.Contains("v12-12-2025", version)
+        Assert.EndsWith("Registered to: not registered", version)
     End Sub
 
 End Class
