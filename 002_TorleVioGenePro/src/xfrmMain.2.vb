@@ -168,11 +168,7 @@ Partial Public Class xfrmMain
 		' While ticked, the policy and policy-run lists hold only those of the provider's EBV type.
 		varGPMain.Settings.FilterEBVType = xbciFilterEBVType.Checked
 		varGPMain.SaveSettings(True)
-		varGPMain.LoadQuickBreedPolicies(dsPolicyList)
-		varGPMain.LoadQuickPolicyRuns(dsPolicyRuns)
-		varGPMain.SelectFirstxLU(xluPolicies, dsPolicyList)
-		varGPMain.SelectFirstxLU(xluPolicyRun, dsPolicyRuns)
-		xluPolicies_EditValueChanged(Nothing, Nothing)
+		ReloadPolicies()
 
 	End Sub
 
@@ -882,6 +878,31 @@ Partial Public Class xfrmMain
 
 #End Region
 
+
+	''' <summary>
+	''' Opens the breeding-policy editor on the chosen policy; the policy and policy-run lists
+	''' follow what it saved.
+	''' </summary>
+	Private Sub xbbiBreedingPolicies_ItemClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles xbbiBreedingPolicies.ItemClick, xbtnEditBreedingPolicies.Click
+
+		Using frm As New xfrmTraits(xluPolicies.EditValue)
+			frm.ShowDialog(Me)
+		End Using
+		ReloadPolicies()
+
+	End Sub
+
+	Private Sub ReloadPolicies()
+
+		Dim policy As Object = xluPolicies.EditValue
+
+		varGPMain.LoadQuickBreedPolicies(dsPolicyList)
+		varGPMain.LoadQuickPolicyRuns(dsPolicyRuns)
+		varGPMain.SelectFirstxLU(xluPolicies, dsPolicyList, "ID", 0, -999, policy)
+		varGPMain.SelectFirstxLU(xluPolicyRun, dsPolicyRuns)
+		xluPolicies_EditValueChanged(Nothing, Nothing)
+
+	End Sub
 
 #Region "HerdTools"
 

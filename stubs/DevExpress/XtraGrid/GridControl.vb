@@ -64,6 +64,7 @@ Namespace DevExpress.XtraGrid
             AddHandler Grid.MouseUp, Sub(s, e) OnMouseUp(New MouseEventArgs(e.Button, e.Clicks, e.X + Grid.Left, e.Y + Grid.Top, e.Delta))
             AddHandler Grid.MouseDown, Sub(s, e) OnMouseDown(New MouseEventArgs(e.Button, e.Clicks, e.X + Grid.Left, e.Y + Grid.Top, e.Delta))
             AddHandler List.ListChanged, Sub(s, e) If View IsNot Nothing Then View.OnListChanged(e)
+            AddHandler Grid.CurrentCellChanged, Sub(s, e) If View IsNot Nothing Then View.OnFocusedRowChanged()
         End Sub
 
         Private ReadOnly Property View As GridView

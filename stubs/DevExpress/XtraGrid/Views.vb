@@ -103,6 +103,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public ReadOnly Property OptionsSelection As New GridOptionsSelection
         Public Event CustomSummaryCalculate As CustomSummaryEventHandler
         Public Event ColumnFilterChanged As EventHandler
+        Public Event FocusedRowChanged As EventHandler
+        Private mFocused As Integer = Invalid
 
         Public Sub New()
             Columns = New GridColumnCollection(Me)
@@ -159,6 +161,12 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 Return TryCast(Grid.CurrentCell.OwningColumn.Tag, GridColumn)
             End Get
         End Property
+
+        Friend Sub OnFocusedRowChanged()
+            If FocusedRowHandle = mFocused Then Return
+            mFocused = FocusedRowHandle
+            RaiseEvent FocusedRowChanged(Me, EventArgs.Empty)
+        End Sub
 
         ''' <summary>Writes the edited cell and row to the data source.</summary>
         Public Sub UpdateCurrentRow()

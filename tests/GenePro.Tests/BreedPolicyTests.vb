@@ -1,0 +1,36 @@
+Imports TorleVio.GenePro
+Imports Xunit
+
+' Breeding policies: the editor (xfrmTraits) opened from the main window.
+Public Class BreedPolicyTests
+
+    <Fact>
+    Public Sub APolicyMadeInTheEditorIsSavedAndListedInTheMainWindow()
+        Dim herd As New TestHerd
+        Dim traitNum As Integer = -1
+        Dim answer = Function(f As Form)
+                         If Not TypeOf f Is xfrmTraits OrElse traitNum <> -1 Then Return False
+                         traitNum = 0
+                         f.Controls.Find("xtxtName", True)(0).Text = "Calving ease"
+                         DirectCast(f.Controls.Find("xbtnAdd", True)(0), Button).PerformClick()
+                         Dim traits = MainWindowTests.Grid(f, "xGCTraits")
+                         traitNum = CInt(traits.GetDataRow(traits.FocusedRowHandle)("TraitNum"))
+                         DirectCast(f.Controls.Find("xnumMax", True)(0), DevExpress.XtraEditors.SpinEdit).Value = 3
+                         DirectCast(f.Controls.Find("xbtnSave", True)(0), Button).PerformClick()
+                         DirectCast(f.Controls.Find("xbtnExit", True)(0), Button).PerformClick()
+                         Return True
+                     End Function
+        Using TestHerd.AnswerDialogs(answer)
+            Call New Activator().Show(False)
+            Using frm = Application.OpenForms.OfType(Of xfrmMain).Single()
+                MainWindowTests.WaitFor(Function() MainWindowTests.Grid(frm, "GridControl1").RowCount = 4)
+                DirectCast(frm.Controls.Find("xbtnEditBreedingPolicies", True)(0), Button).PerformClick()
+                Dim policies = DirectCast(DirectCast(frm.Controls.Find("xluPolicies", True)(0), DevExpress.XtraEditors.LookUpEdit).Properties.DataSource, DataTable)
+                Assert.Equal({"Calving ease"}, policies.Rows.Cast(Of DataRow).Select(Function(r) r("Name").ToString()))
+            End Using
+        End Using
+        Assert.Equal(3.0, CDbl(herd.Scalar("SELECT T.MaxVal FROM BreedPolicies P, BreedPolicyTraits T WHERE P.ID=T.PolicyID AND P.Name='Calving ease' AND T.TraitNum=" & traitNum)))
+        Assert.Equal(20L, CLng(herd.Scalar("SELECT Count(*) FROM BreedPolicyTraits")))
+    End Sub
+
+End Class
