@@ -6,6 +6,8 @@ set -u
 cd "$(dirname "$0")"
 export MONO_IOMAP=all
 dotnet build GenePro.sln -c Release -nologo -v:q || exit 1
+# The manual server's stand-in: hosts entry and trusted certificate (as root).
+bash stubs/ManualServer/setup.sh || exit 1
 runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
 dlls=$(ls tests/*/bin/Release/net48/*.Tests.dll | tr "\n" " ")
 log=$(mktemp)
@@ -14,7 +16,7 @@ rc=${PIPESTATUS[0]}
 total=0; bad=0; skipped=0
 while read -r t e f s; do
   total=$((total + t)); bad=$((bad + e + f)); skipped=$((skipped + s))
-done < <(sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\), Skipped: \([0-9]*\).*/\1 \2 \3 \4/p' "$log")
+done < <(sed -n 's/.*Total: *\([0-9]*\), Errors: *\([0-9]*\), Failed: *\([0-9]*\), Skipped: *\([0-9]*\).*/\1 \2 \3 \4/p' "$log")
 rm -f "$log"
 echo "$((total - bad - skipped)) passed, $bad failed, $skipped skipped"
 [ "$rc" -eq 0 ] && [ "$bad" -eq 0 ] && [ "$total" -gt 0 ]
