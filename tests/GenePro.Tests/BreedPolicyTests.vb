@@ -8,16 +8,20 @@ Public Class BreedPolicyTests
     Public Sub APolicyMadeInTheEditorIsSavedAndListedInTheMainWindow()
         Dim herd As New TestHerd
         Dim traitNum As Integer = -1
+        ' The editor is worked from its own message loop, where the timer answers its message boxes.
         Dim answer = Function(f As Form)
                          If Not TypeOf f Is xfrmTraits OrElse traitNum <> -1 Then Return False
                          traitNum = 0
-                         f.Controls.Find("xtxtName", True)(0).Text = "Calving ease"
-                         DirectCast(f.Controls.Find("xbtnAdd", True)(0), Button).PerformClick()
-                         Dim traits = MainWindowTests.Grid(f, "xGCTraits")
-                         traitNum = CInt(traits.GetDataRow(traits.FocusedRowHandle)("TraitNum"))
-                         DirectCast(f.Controls.Find("xnumMax", True)(0), DevExpress.XtraEditors.SpinEdit).Value = 3
-                         DirectCast(f.Controls.Find("xbtnSave", True)(0), Button).PerformClick()
-                         DirectCast(f.Controls.Find("xbtnExit", True)(0), Button).PerformClick()
+                         f.BeginInvoke(New MethodInvoker(
+                             Sub()
+                                 f.Controls.Find("xtxtName", True)(0).Text = "Calving ease"
+                                 DirectCast(f.Controls.Find("xbtnAdd", True)(0), Button).PerformClick()
+                                 Dim traits = MainWindowTests.Grid(f, "xGCTraits")
+                                 traitNum = CInt(traits.GetDataRow(traits.FocusedRowHandle)("TraitNum"))
+                                 DirectCast(f.Controls.Find("xnumMax", True)(0), DevExpress.XtraEditors.SpinEdit).Value = 3
+                                 DirectCast(f.Controls.Find("xbtnSave", True)(0), Button).PerformClick()
+                                 DirectCast(f.Controls.Find("xbtnExit", True)(0), Button).PerformClick()
+                             End Sub))
                          Return True
                      End Function
         Using TestHerd.AnswerDialogs(answer)
