@@ -894,6 +894,19 @@ Partial Public Class xfrmMain
 
 	End Sub
 
+	''' <summary>
+	''' Opens the mating calculations on the chosen policy; the policy and policy-run lists follow
+	''' what was saved there.
+	''' </summary>
+	Private Sub xbbiCalcMatings_ItemClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles xbbiCalcMatings.ItemClick, xbtnBreedPolicyRuns.Click
+
+		Using frm As New xfrmPolicyRunSetup(If(xluPolicies.EditValue, 0))
+			frm.ShowDialog(Me)
+		End Using
+		ReloadPolicies()
+
+	End Sub
+
 	Private Sub ReloadPolicies()
 
 		Dim policy As Object = xluPolicies.EditValue
