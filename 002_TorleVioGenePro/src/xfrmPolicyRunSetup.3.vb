@@ -3170,6 +3170,7 @@ Partial Public Class xfrmPolicyRunSetup
         Me.Name = "xfrmPolicyRunSetup"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Mating Calculation"
+        Me.Tag = "451"
         CType(Me.dsPolicyList, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.dsPolicyRuns, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.dsPolicyRun, System.ComponentModel.ISupportInitialize).EndInit()

@@ -4,10 +4,12 @@ Partial Public Class xfrmPolicyRunSetup
     Inherits DevExpress.XtraEditors.XtraForm
 
     ''' <summary>
-    ''' Fills the lists the pages pick from (policies, runs, the herd's bulls and cows, traits)
-    ''' and opens the run the form was started with, else the first run.
+    ''' Fills the lists the pages pick from (policies, runs, the herd's bulls and cows, traits),
+    ''' names the trait columns, and opens the first run; the policy the form was started with is
+    ''' the one a new run takes while no run is open.
     ''' </summary>
     Private Sub xfrmPolicyRunSetup_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        varGPMain.LoadResStrings("", Me)
         varGPMain.LoadQuickBreedPolicies(dsPolicyList)
         varGPMain.LoadQuickPolicyRuns(dsPolicyRuns)
         varGPMain.LoadQuickAnimals(dsBullList, False, True, True, False, True)
@@ -15,18 +17,50 @@ Partial Public Class xfrmPolicyRunSetup
         varGPMain.LoadQuickAnimals(dsQA, True, True, True, True)
         varGPMain.LoadQuickTraitList(dsTraitList)
 
-        varGPMain.SelectFirstxLU(xluPolicyRun, dsPolicyRuns, "ID", 0, -999, StartPolicyID)
+        ' The myostatin block levels that xfrmMyostatinInfo explains.
+        For Each perc As Integer In New Integer() {50, 75}
+            Dim r As DataRow = dsGenomPerc.Lists.NewRow()
+            r("ID") = perc
+            r("Name") = perc
+            dsGenomPerc.Lists.Rows.Add(r)
+        Next
+
+        ' Column colt{n} shows field t{n}, the trait whose DBFieldPos is n.
+        For t As Integer = 1 To 45
+            xabgvMatings.Columns.ColumnByName("colt" & t).Visible = False
+            xabgvMove.Columns.ColumnByName("colt" & t & "_3").Visible = False
+        Next
+        For Each trait As clDataProvider.TraitDef In varGPMain.TraitList
+            For Each col As DevExpress.XtraGrid.Columns.GridColumn In New DevExpress.XtraGrid.Columns.GridColumn() {xabgvMatings.Columns.ColumnByName("colt" & trait.DBFieldPos), xabgvMove.Columns.ColumnByName("colt" & trait.DBFieldPos & "_3")}
+                col.Caption = trait.Code
+                col.DisplayFormat.FormatString = "n" & trait.Decimals
+                col.Visible = trait.Visible
+            Next
+        Next
+
+        xnumInbreeding.Value = varGPMain.Settings.MaxRelation
+        xluPolicy.EditValue = StartPolicyID
+        varGPMain.SelectFirstxLU(xluPolicyRun, dsPolicyRuns)
+        If xluPolicyRun.EditValue Is Nothing Then LoadRun(-1)
         ActionStep = 1
+        xtabMain_SelectedPageChanged(Nothing, Nothing)
     End Sub
 
     ''' <summary>
-    ''' Opens the chosen run: its settings row, bulls, cows, blocked pairs and saved matings, and
-    ''' clears the results of the run shown before.
+    ''' Opens the chosen run, after asking to save the changes of the run shown before.
     ''' </summary>
     Private Sub xluPolicyRun_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles xluPolicyRun.EditValueChanged
-        If xluPolicyRun.EditValue Is Nothing OrElse IsDBNull(xluPolicyRun.EditValue) Then Exit Sub
+        If addingNewPolicy OrElse xluPolicyRun.EditValue Is Nothing OrElse IsDBNull(xluPolicyRun.EditValue) Then Exit Sub
+        If RunRow() IsNot Nothing AndAlso Not RunRow()("ID").Equals(xluPolicyRun.EditValue) Then AskSave()
+        LoadRun(xluPolicyRun.EditValue)
+    End Sub
 
-        CurPolicyRunID = xluPolicyRun.EditValue
+    ''' <summary>
+    ''' Fills the run's settings row, bulls, cows, blocked pairs and saved matings (none for
+    ''' run -1), shows its settings, and clears the results of the run shown before.
+    ''' </summary>
+    Private Sub LoadRun(ByVal runID As Object)
+        CurPolicyRunID = runID
         daPolicyRuns.SelectCommand.Parameters(0).Value = CurPolicyRunID
         daBulls.SelectCommand.Parameters(0).Value = CurPolicyRunID
         daCows.SelectCommand.Parameters(0).Value = CurPolicyRunID
@@ -48,11 +82,11 @@ Partial Public Class xfrmPolicyRunSetup
         dsDetails.Clear()
         daDetails.Fill(dsDetails)
 
-        If dsPolicyRun.Tables("PolicyRuns").Rows.Count > 0 Then
-            With dsPolicyRun.Tables("PolicyRuns").Rows(0)
-                xtxtName.EditValue = .Item("Name")
-                xluPolicy.EditValue = .Item("PolicyID")
-            End With
+        If RunRow() IsNot Nothing Then
+            xtxtName.EditValue = RunRow()("Name")
+            xluPolicy.EditValue = RunRow()("PolicyID")
+            SetHighLowBlocks(RunRow()("HighLowBlocks").ToString)
+            ShowRunSettings(RunRow())
         End If
 
         dsCalc.Clear()
@@ -61,6 +95,7 @@ Partial Public Class xfrmPolicyRunSetup
         dsCowMatings.Clear()
         dsEBVs.Clear()
 
+        ShowCounts()
         Saved = True
         lblModified.Visible = False
     End Sub
