@@ -28,6 +28,7 @@ Partial Public Class xfrmPolicyRunSetup
                 run("BlockSectionMin") = ""
                 run("CalcTicks") = Integer.MaxValue
                 dsPolicyRun.Tables("PolicyRuns").Rows.Add(run)
+                ShowRunSettings(run)
                 xbbiLoadDefault_ItemClick(Nothing, Nothing)
             End If
             SaveRunAs(f.xtxtName.Text)
@@ -476,6 +477,14 @@ Partial Public Class xfrmPolicyRunSetup
             r("PolicyRunID") = CurPolicyRunID
             r("Animal") = id
             r("IDnr") = listed(0)("IDnr")
+            ' Has calved and pregnant, as the run's cows are read: from the cow's details.
+            Dim details As New DataTable
+            daAnimalDetails.SelectCommand.Parameters(0).Value = id
+            daAnimalDetails.Fill(details)
+            If details.Rows.Count > 0 Then
+                r("Pregnant") = details.Rows(0)("Pregnant")
+                r("Cow") = details.Rows(0)("NumCalves") > 0
+            End If
             dsCows.PolicyRunCows.Rows.Add(r)
             Modified()
         Next
