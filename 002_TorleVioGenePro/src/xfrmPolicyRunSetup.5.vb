@@ -106,10 +106,18 @@ Partial Public Class xfrmPolicyRunSetup
     ''' whether it was chosen. The calculation table form calls this too (sender 1, e Nothing).
     ''' </summary>
     Friend Sub xbbiPrintList2_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles xbbiPrintList2.ItemClick
+        PrintCampCard(frmShowCrystal.ReportTypes.CampCard)
+    End Sub
+
+    ''' <summary>
+    ''' The camp card of every cow, or with CampCardNotMated of the cows not mated only.
+    ''' </summary>
+    Private Sub PrintCampCard(ByVal repType As frmShowCrystal.ReportTypes)
         Dim ds As New dsRepBullSelection
         Dim nBulls As Integer = bulls.AnimalDetails.Rows.Count
 
         For Each cDB As DataRow In dsCalc.Calc.Rows
+            If repType = frmShowCrystal.ReportTypes.CampCardNotMated AndAlso cDB("Mated") = True Then Continue For
             Dim newRow As DataRow = ds.RepBullSelection.NewRow()
             newRow("IDnr") = xrluAnimal2.GetDisplayText(cDB("Cow"))
             Dim order As New List(Of Integer)
@@ -132,7 +140,7 @@ Partial Public Class xfrmPolicyRunSetup
         extra.Add(xtxtName.Text)
         extra.Add(xluPolicy.Text)
         extra.Add(xnumMaxBulls.Value)
-        Dim frm As New frmShowCrystal(frmShowCrystal.ReportTypes.CampCard, CurPolicyRunID, frmShowCrystal.ShowType.Show, , , , ds, extra)
+        Dim frm As New frmShowCrystal(repType, CurPolicyRunID, frmShowCrystal.ShowType.Show, , , , ds, extra)
     End Sub
 
 End Class
