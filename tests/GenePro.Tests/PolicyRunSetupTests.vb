@@ -6,7 +6,7 @@ Imports Xunit
 ' pages list the run's animals.
 Public Class PolicyRunSetupTests
 
-    Private Shared Function Exec(con As Common.DbConnection, sql As String, ParamArray values() As Object) As Object
+    Friend Shared Function Exec(con As Common.DbConnection, sql As String, ParamArray values() As Object) As Object
         Dim cmd = con.CreateCommand()
         cmd.CommandText = sql
         For Each v In values
@@ -55,7 +55,7 @@ Public Class PolicyRunSetupTests
         End Using
     End Sub
 
-    Private Shared Sub Press(frm As Form, button As String)
+    Friend Shared Sub Press(frm As Form, button As String)
         DirectCast(frm.Controls.Find(button, True)(0), Button).PerformClick()
     End Sub
 

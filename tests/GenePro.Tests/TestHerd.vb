@@ -16,12 +16,17 @@ Public Class TestHerd
     Public ReadOnly HostDB As String
     Public ReadOnly GPMain As clGPCommonMain
 
-    Public Sub New(Optional lang As clGPCommonMain.LangTypes = clGPCommonMain.LangTypes.English)
+    ''' <param name="hostSql">SQL run on the host database after the herd is made.</param>
+    Public Sub New(Optional lang As clGPCommonMain.LangTypes = clGPCommonMain.LangTypes.English, Optional hostSql As String = Nothing)
         DataPath = Path.Combine(Path.GetTempPath(), "gp" & Guid.NewGuid.ToString("N")) & "/"
         Directory.CreateDirectory(DataPath & "GenePro/Data")
         HostDB = DataPath & "host.db"
         Sqlite(HostDB, Path.Combine(RepoRoot, "stubs/host/hostdb.sql"))
         Sqlite(HostDB, Path.Combine(GeneProDir, "herd.sql"))
+        If hostSql IsNot Nothing Then
+            File.WriteAllText(DataPath & "host.sql", hostSql)
+            Sqlite(HostDB, DataPath & "host.sql")
+        End If
 
         Dim gpd = DataPath & "GenePro/Data/BeefPro.GPD"
         File.Copy(Path.Combine(RepoRoot, "002_TorleVioGenePro/src/bin/Release/net48/templates/template1.GPD"), gpd)
