@@ -56,6 +56,12 @@ Namespace DevExpress.XtraTreeList.Nodes
                 Return New TreeListNodes(MyBase.Nodes)
             End Get
         End Property
+
+        ''' <summary>The value of the node's row in the named field.</summary>
+        Public Function GetValue(ByVal fieldName As String) As Object
+            Dim p = TypeDescriptor.GetProperties(DataRow).Find(fieldName, True)
+            Return If(p Is Nothing, Nothing, p.GetValue(DataRow))
+        End Function
     End Class
 
     Public Class TreeListNodes
@@ -86,6 +92,10 @@ Namespace DevExpress.XtraTreeList.Nodes
 End Namespace
 
 Namespace DevExpress.XtraTreeList
+
+    Public Class TreeListHitInfo
+        Public Property Node As TreeListNode
+    End Class
 
     Public Class TreeList
         Inherits TreeView
@@ -143,6 +153,20 @@ Namespace DevExpress.XtraTreeList
         Public Sub SetFocusedNode(ByVal node As TreeListNode)
             SelectedNode = node
         End Sub
+
+        Public Property FocusedNode As TreeListNode
+            Get
+                Return TryCast(SelectedNode, TreeListNode)
+            End Get
+            Set(ByVal value As TreeListNode)
+                SelectedNode = value
+            End Set
+        End Property
+
+        ''' <summary>What lies at pt (in the tree's coordinates): the node there, if any.</summary>
+        Public Function CalcHitInfo(ByVal pt As Point) As TreeListHitInfo
+            Return New TreeListHitInfo With {.Node = TryCast(GetNodeAt(pt), TreeListNode)}
+        End Function
 
         Public Property TopVisibleNodeIndex As Integer
             Get

@@ -277,6 +277,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Sub ExpandAllGroups()
         End Sub
 
+        Public Sub CollapseAllGroups()
+        End Sub
+
         Public Sub UpdateSummary()
             mSummaryDirty = True
             If GridControl IsNot Nothing Then GridControl.Footer.Invalidate()
