@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 '''<summary>
-'''DataSet type of xfrmPolicyRunSetup.dsDetails; no code reads a table from it.
+'''DataSet type of xfrmPolicyRunSetup.dsDetails; daDetails.Fill makes its table PolicyRunDetails.
 '''</summary>
 <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
  Global.System.ComponentModel.ToolboxItem(true)>  _

@@ -35,7 +35,7 @@ Partial Public Class xfrmPolicyRunSetup
     ''' Field initializers run before InitializeComponent, so the matings grid does not exist yet
     ''' here. The constructor replaces this instance once the grid is created.
     ''' </summary>
-    Private MatingsMenu As New clMatingsPopupMenu(Nothing)
+    Private WithEvents MatingsMenu As New clMatingsPopupMenu(Nothing)
 
 #End Region
 

@@ -60,6 +60,7 @@ Partial Public Class xfrmPolicyRunSetup
         dsBullMatings.Clear()
         dsCowMatings.Clear()
         dsEBVs.Clear()
+        ShowSavedMatings()
 
         Saved = True
         lblModified.Visible = False
