@@ -6,7 +6,7 @@ Imports Xunit
 ' pages list the run's animals.
 Public Class PolicyRunSetupTests
 
-    Private Shared Function Exec(con As Common.DbConnection, sql As String, ParamArray values() As Object) As Object
+    Friend Shared Function Exec(con As Common.DbConnection, sql As String, ParamArray values() As Object) As Object
         Dim cmd = con.CreateCommand()
         cmd.CommandText = sql
         For Each v In values

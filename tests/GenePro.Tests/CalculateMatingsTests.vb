@@ -1,0 +1,133 @@
+Imports System.Reflection
+Imports DevExpress.XtraEditors
+Imports DevExpress.XtraTreeList
+Imports DevExpress.XtraTreeList.Nodes
+Imports TorleVio.GenePro
+Imports Xunit
+
+' Calculate on a run of bulls B001 and B003 (calc.sql) and cows C001, C002, C003, each bull at
+' most one cow, B001 x C002 blocked, C003 B001's daughter (25% over the 6.25% limit). The policy
+' wants calving ease 3.5: the progeny by B001 are 2.0, 2.5, 3.5 and by B003 1.0, 1.5, 2.5.
+' Without the block B001 would take C002, without the limit C003, without the maximum B003
+' would take two cows; so B001 gets C001 and B003 its best-scoring cow C003.
+Public Class CalculateMatingsTests
+
+    Private Shared Function Animal(con As Common.DbConnection, code As String) As Integer
+        Return CInt(PolicyRunSetupTests.Exec(con, "SELECT ID FROM Animals WHERE IDnr = ?", code))
+    End Function
+
+    ''' <summary>Makes the run on the herd with calc.sql; ids are the animals' GenePro IDs.</summary>
+    Private Shared Function MakeRun(herd As TestHerd, ByRef ids As Dictionary(Of String, Integer)) As Integer
+        TestHerd.Sqlite(herd.HostDB, IO.Path.Combine(TestHerd.GeneProDir, "calc.sql"))
+        herd.Sync()
+        Dim runID As Integer
+        ids = New Dictionary(Of String, Integer)
+        Using con As Common.DbConnection = herd.GPMain.GetNewCon()
+            For Each code In {"B001", "B003", "C001", "C002", "C003"}
+                ids(code) = Animal(con, code)
+            Next
+            PolicyRunSetupTests.Exec(con, "INSERT INTO BreedPolicies (Name, SourceType, UseEBVIndexes) VALUES (?, ?, ?)", "Calving", CInt(herd.GPMain.SourceType), False)
+            Dim policyID = CInt(PolicyRunSetupTests.Exec(con, "SELECT Max(ID) FROM BreedPolicies"))
+            PolicyRunSetupTests.Exec(con, "INSERT INTO BreedPolicyTraits (PolicyID, TraitNum, Used, Optimal, MinVal, MaxVal, Priority, MinPropability, Warn) VALUES (?, 1, ?, 3.5, 0, 6, 1, 0, ?)", policyID, True, False)
+            PolicyRunSetupTests.Exec(con, "INSERT INTO PolicyRuns (PolicyID, Name, HerdID) VALUES (?, ?, ?)", policyID, "Spring run", herd.GPMain.ActiveDB)
+            runID = CInt(PolicyRunSetupTests.Exec(con, "SELECT Max(ID) FROM PolicyRuns"))
+            For Each b In {"B001", "B003"}
+                PolicyRunSetupTests.Exec(con, "INSERT INTO PolicyRunBulls (PolicyRunID, Animal, MaxMatings, UseOnCow, UseOnHeifer) VALUES (?, ?, 1, ?, ?)", runID, ids(b), True, True)
+            Next
+            For Each c In {"C001", "C002", "C003"}
+                PolicyRunSetupTests.Exec(con, "INSERT INTO PolicyRunCows (PolicyRunID, Animal, BullUsed) VALUES (?, ?, -1)", runID, ids(c))
+            Next
+            PolicyRunSetupTests.Exec(con, "INSERT INTO PolicyRunBlocks (PolicyRunID, Bull, Cow) VALUES (?, ?, ?)", runID, ids("B001"), ids("C002"))
+        End Using
+        Return runID
+    End Function
+
+    ''' <summary>Opens the wizard on the run and clicks Calculate; the LP dialog closes by itself.</summary>
+    Private Shared Function Calculate(herd As TestHerd, ByRef ids As Dictionary(Of String, Integer)) As xfrmPolicyRunSetup
+        Dim frm As New xfrmPolicyRunSetup(MakeRun(herd, ids))
+        frm.Show()
+        Page(frm, "xtabCalc")
+        DirectCast(frm.Controls.Find("xnumP1", True)(0), SpinEdit).Value = 9
+        DirectCast(frm.Controls.Find("xchkApproach1", True)(0), CheckEdit).Checked = True
+        DirectCast(frm.Controls.Find("xchkInbreed", True)(0), CheckEdit).Checked = True
+        DirectCast(frm.Controls.Find("xnumInbreeding", True)(0), SpinEdit).Value = 6.25D
+        Using TestHerd.AnswerDialogs()
+            DirectCast(frm.Controls.Find("xbtnCalc", True)(0), Button).PerformClick()
+        End Using
+        Return frm
+    End Function
+
+    Friend Shared Sub Page(frm As Form, name As String)
+        Dim tabs = DirectCast(frm.Controls.Find("xtabMain", True)(0), DevExpress.XtraTab.XtraTabControl)
+        tabs.SelectedTabPage = DirectCast(frm.Controls.Find(name, True)(0), DevExpress.XtraTab.XtraTabPage)
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>The bulls tree's used bulls, each with its cows.</summary>
+    Private Shared Function Matings(frm As Form) As Dictionary(Of Integer, Integer())
+        Dim tree = DirectCast(frm.Controls.Find("xtlBulls", True)(0), TreeList)
+        Return tree.Nodes(0).Nodes.Cast(Of TreeListNode).ToDictionary(
+            Function(n) CInt(n.GetValue("ID")), Function(n) n.Nodes.Cast(Of TreeListNode).Select(Function(c) CInt(c.GetValue("ID"))).ToArray())
+    End Function
+
+    <Fact>
+    Public Sub CalculateKeepsTheBlockTheMaximumAndTheInbreedingLimitAndTakesTheBestPair()
+        Dim ids As Dictionary(Of String, Integer) = Nothing
+        Using frm = Calculate(New TestHerd, ids)
+            Dim pairs = Matings(frm)
+            Assert.Equal({ids("C001")}, pairs(ids("B001")))
+            Assert.Equal({ids("C003")}, pairs(ids("B003")))
+            Assert.Equal("1", frm.Controls.Find("lblFemaleNotUsed", True)(0).Text)
+
+            ' The raw table marks the blocked pair and the related one.
+            DirectCast(frm.Controls.Find("xbtnShowRawData", True)(0), Button).PerformClick()
+            Using table = Application.OpenForms.OfType(Of xfrmPolicyRunTable).Single()
+                Dim calc = MainWindowTests.Grid(table, "GridControl1")
+                Dim row = Function(cow As String) Enumerable.Range(0, calc.RowCount).Select(Function(h) calc.GetDataRow(h)).Single(Function(r) CInt(r("Cow")) = ids(cow))
+                Assert.Equal(256, row("C002")("b1err"))
+                Assert.Equal(1, row("C003")("b1err"))
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub MovingACowOntoAnotherBullChangesTheBullsCounts()
+        Dim ids As Dictionary(Of String, Integer) = Nothing
+        Using frm = Calculate(New TestHerd, ids)
+            Page(frm, "xtabMatings")
+            Dim mouseUp = GetType(Control).GetMethod("OnMouseUp", BindingFlags.Instance Or BindingFlags.NonPublic)
+
+            ' Pick C003's calf up in the matings grid and let go of it on B001 in the bulls tree.
+            Dim calves = MainWindowTests.Grid(frm, "xGVMatings")
+            calves.FocusedRowHandle = Enumerable.Range(0, calves.RowCount).Single(Function(h) Not calves.GetDataRow(h)("Male") AndAlso CInt(calves.GetDataRow(h)("Animal")) = ids("C003"))
+            mouseUp.Invoke(frm.Controls.Find("xGVMatings", True)(0), {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+            Dim tree = DirectCast(frm.Controls.Find("xtlBulls", True)(0), TreeList)
+            Dim b001 = tree.Nodes(0).Nodes.Cast(Of TreeListNode).Single(Function(n) CInt(n.GetValue("ID")) = ids("B001"))
+            Dim at = New Point(b001.Bounds.X + 2, b001.Bounds.Y + b001.Bounds.Height \ 2)
+            mouseUp.Invoke(tree, {New MouseEventArgs(MouseButtons.Left, 1, at.X, at.Y, 0)})
+
+            Assert.Equal({ids("C001"), ids("C003")}, Matings(frm)(ids("B001")).OrderBy(Function(a) a))
+            Assert.False(Matings(frm).ContainsKey(ids("B003")))
+            Assert.Equal("1", frm.Controls.Find("lblMaleUsed", True)(0).Text)
+            Assert.Equal("1", frm.Controls.Find("lblMaleNotUsed", True)(0).Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ARunOpensWithItsSavedMatings()
+        Dim herd As New TestHerd
+        Dim ids As Dictionary(Of String, Integer) = Nothing
+        Dim runID = MakeRun(herd, ids)
+        Using con As Common.DbConnection = herd.GPMain.GetNewCon()
+            PolicyRunSetupTests.Exec(con, "INSERT INTO PolicyRunDetails (PolicyRunID, Cow, Bull) VALUES (?, ?, ?)", runID, ids("C002"), ids("B003"))
+            PolicyRunSetupTests.Exec(con, "UPDATE PolicyRunCows SET BullUsed = ? WHERE Animal = ?", ids("B003"), ids("C002"))
+        End Using
+        Using frm As New xfrmPolicyRunSetup(runID)
+            frm.Show()
+            Assert.Equal({ids("B003")}, Matings(frm).Keys)
+            Assert.Equal({ids("C002")}, Matings(frm)(ids("B003")))
+            Assert.Equal("2", frm.Controls.Find("lblFemaleNotUsed", True)(0).Text)
+        End Using
+    End Sub
+
+End Class
