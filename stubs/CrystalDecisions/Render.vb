@@ -33,7 +33,7 @@ Namespace CrystalDecisions
 
         Private Function Cell(ByVal v As Object) As String
             If v Is Nothing OrElse IsDBNull(v) Then Return ""
-            Return Replace(Replace(CStr(v), vbCr, " "), vbLf, " ")
+            Return CStr(v).Replace(vbCr, " ").Replace(vbLf, " ")
         End Function
 
         Public Function TextLines(ByVal r As ReportDocument) As List(Of String)
