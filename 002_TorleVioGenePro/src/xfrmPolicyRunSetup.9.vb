@@ -6,6 +6,15 @@ Partial Public Class xfrmPolicyRunSetup
 #Region " Reports "
 
     ''' <summary>
+    ''' The reports of the results can be printed once the run has them.
+    ''' </summary>
+    Private Sub EnableReports(ByVal sender As Object, ByVal e As DevExpress.XtraTab.TabPageChangedEventArgs) Handles xtabMain.SelectedPageChanged
+        For Each item As BarItem In New BarItem() {xbbiPrintMatingList, xbbiPrintMatingListLandscape, xbbiPrintList2, xbbiPrintUnpaired, xbbiPrintSummary}
+            item.Enabled = dsCalc.Calc.Rows.Count > 0
+        Next
+    End Sub
+
+    ''' <summary>
     ''' Prints the run's breeding policy: its traits with their limits and averages.
     ''' </summary>
     Private Sub xbtnPrint_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles xbtnPrint.Click
