@@ -7,7 +7,10 @@ Imports Xunit
 ' The reports of a mating run, shown from the run wizard, exported to a file and mailed.
 Public Class ReportTests
 
-    ''' <summary>Makes the policy "Easy calving" and its run "Spring run" of B001 on C001 and C002.</summary>
+    ''' <summary>
+    ''' Makes the policy "Easy calving" (calving ease 3.5) and its run "Spring run" of B001 on C001
+    ''' and C002.
+    ''' </summary>
     Private Shared Function MakeRun(herd As TestHerd) As Integer
         Dim policyID As Integer
         Using con As Common.DbConnection = herd.GPMain.GetNewCon()
@@ -15,6 +18,7 @@ Public Class ReportTests
             Dim animal = Function(code As String) CInt(exec("SELECT ID FROM Animals WHERE IDnr = ?", {code}))
             exec("INSERT INTO BreedPolicies (Name, SourceType, UseEBVIndexes) VALUES (?, ?, ?)", {"Easy calving", CInt(herd.GPMain.SourceType), False})
             policyID = CInt(exec("SELECT Max(ID) FROM BreedPolicies", {}))
+            exec("INSERT INTO BreedPolicyTraits (PolicyID, TraitNum, Used, Optimal, MinVal, MaxVal, Priority, MinPropability, Warn) VALUES (?, 1, ?, 3.5, 0, 6, 1, 0, ?)", {policyID, True, False})
             exec("INSERT INTO PolicyRuns (PolicyID, Name, HerdID) VALUES (?, ?, ?)", {policyID, "Spring run", herd.GPMain.ActiveDB})
             Dim runID = CInt(exec("SELECT Max(ID) FROM PolicyRuns", {}))
             exec("INSERT INTO PolicyRunBulls (PolicyRunID, Animal, MaxMatings, UseOnCow, UseOnHeifer) VALUES (?, ?, ?, ?, ?)", {runID, animal("B001"), 10, True, True})
@@ -120,6 +124,38 @@ Public Class ReportTests
         Finally
             listener.Stop()
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub TheMatingListOfACalculatedRunIsExportedWithTheRunsPairs()
+        Dim herd As New TestHerd
+        herd.Sync()
+        Dim policyID = MakeRun(herd)
+        Dim file = herd.DataPath & "matings.xls"
+        Using frm As New xfrmPolicyRunSetup(policyID)
+            frm.Show()
+            CalculateMatingsTests.Page(frm, "xtabCalc")
+            Using TestHerd.AnswerDialogs()
+                PolicyRunSetupTests.Press(frm, "xbtnCalc")
+            End Using
+            Using TestHerd.AnswerDialogs(ExportReport(
+                Sub(f)
+                    f.Controls.Find("xtxtFileName", True)(0).Text = file
+                    DirectCast(f.Controls.Find("rdoExcel", True)(0), RadioButton).Checked = True
+                End Sub))
+                DirectCast(GetType(xfrmPolicyRunSetup).GetProperty("xbbiPrintMatingList", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(frm), DevExpress.XtraBars.BarItem).PerformClick()
+            End Using
+        End Using
+
+        ' The mating list's rows, tab-separated under the column names: each calf's row names its
+        ' dam (FarmCode) and its sire (SireID, the bull's Animal).
+        Dim lines = IO.File.ReadAllLines(file)
+        Dim head = Array.IndexOf(lines, "AnimalDetails") + 1
+        Dim cols = lines(head).Split(ControlChars.Tab).ToList()
+        Dim rows = lines.Skip(head + 1).TakeWhile(Function(l) l <> "").Select(Function(l) l.Split(ControlChars.Tab)).ToList()
+        Dim code = rows.Where(Function(c) c(cols.IndexOf("FarmCode")) <> "").ToDictionary(Function(c) c(cols.IndexOf("Animal")), Function(c) c(cols.IndexOf("FarmCode")))
+        Dim pairs = rows.Where(Function(c) c(cols.IndexOf("sortPos")) = "5").Select(Function(c) code(c(cols.IndexOf("SireID"))) & " x " & c(cols.IndexOf("FarmCode")))
+        Assert.Equal({"B001 x C001", "B001 x C002"}, pairs.OrderBy(Function(p) p))
     End Sub
 
 End Class
