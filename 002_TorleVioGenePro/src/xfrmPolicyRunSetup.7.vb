@@ -34,6 +34,7 @@ Partial Public Class xfrmPolicyRunSetup
             If Not SolveMatings() Then Exit Sub
             ShowProgressMessage(11)
             ShowMatings()
+            KeepMatings()
             With dsPolicyRun.Tables("PolicyRuns").Rows(0)
                 .Item("CalcDate") = Now
                 .Item("CalcTicks") = CDbl(Now.Ticks)
@@ -61,7 +62,6 @@ Partial Public Class xfrmPolicyRunSetup
         ShowMatings()
         ' Showing them writes the same bulls back; nothing has changed since the run was opened.
         dsCows.AcceptChanges()
-        dsDetails.AcceptChanges()
     End Sub
 
     ''' <summary>Fills bulls, cows and the cow-by-bull table dsCalc.Calc (one row a cow, b1..b30 the bulls).</summary>
@@ -293,7 +293,7 @@ Partial Public Class xfrmPolicyRunSetup
         Return True
     End Function
 
-    ''' <summary>Shows the chosen matings (Calc b{n}ao) on the results pages and keeps them in dsDetails.</summary>
+    ''' <summary>Shows the chosen matings (Calc b{n}ao) on the results pages.</summary>
     Private Sub ShowMatings()
         dsMatingList.Clear()
         dsBullMatings.Clear()
@@ -309,17 +309,27 @@ Partial Public Class xfrmPolicyRunSetup
             PostCalcMatings(New OleDb.OleDbCommand("", con), False)
         End Using
 
-        ' The matings saved with the run: one PolicyRunDetails row a cow and her bull. The average
-        ' probability is that of the chosen pairs' total probabilities (i).
-        For Each det As DataRow In dsDetails.Tables("PolicyRunDetails").Select()
-            det.Delete()
-        Next
+        ' The average probability is that of the chosen pairs' total probabilities (i).
         Dim sumP As Double = 0, nP As Integer = 0
         For Each cDB As DataRow In dsCalc.Calc.Rows
             For b As Integer = 1 To bulls.AnimalDetails.Rows.Count
                 If cDB("b" & b & "ao") = 1 Then
                     sumP += cDB("b" & b & "i")
                     nP += 1
+                End If
+            Next
+        Next
+        lblAvgProp.Text = If(nP > 0, Format(sumP / nP, "0.0"), "")
+    End Sub
+
+    ''' <summary>Puts the chosen matings into dsDetails, to be saved with the run: one PolicyRunDetails row a cow and her bull.</summary>
+    Private Sub KeepMatings()
+        For Each det As DataRow In dsDetails.Tables("PolicyRunDetails").Select()
+            det.Delete()
+        Next
+        For Each cDB As DataRow In dsCalc.Calc.Rows
+            For b As Integer = 1 To bulls.AnimalDetails.Rows.Count
+                If cDB("b" & b & "ao") = 1 Then
                     Dim det As DataRow = dsDetails.Tables("PolicyRunDetails").NewRow()
                     det("PolicyRunID") = CurPolicyRunID
                     det("Cow") = cDB("Cow")
@@ -328,7 +338,6 @@ Partial Public Class xfrmPolicyRunSetup
                 End If
             Next
         Next
-        lblAvgProp.Text = If(nP > 0, Format(sumP / nP, "0.0"), "")
     End Sub
 
     ''' <summary>The run's policy traits, when the policy's page has not loaded them.</summary>
@@ -442,13 +451,12 @@ Partial Public Class xfrmPolicyRunSetup
         For b As Integer = 0 To bulls.AnimalDetails.Rows.Count - 1
             Dim d As Integer = varGPMain.GetDSItemPos(dsMatingList, bulls.AnimalDetails.Rows(b)("Animal"), "Animal", 0)
             If d < 0 Then Continue For
-            daAnimalDetails.SelectCommand.Parameters(0).Value = lastDamID
-            daAnimalDetails.Fill(dsMoveMating)
-            Dim calfPos As Integer = dsMoveMating.AnimalDetails.Rows.Count - 1
-            Dim calf As DataRow = dsMoveMating.AnimalDetails.Rows(calfPos)
-            ' Each calf row gets its own key, so the next fill of the same cow adds a row.
+            ' A copy of the cow's details under a key of its own becomes the calf's row.
+            Dim calf As DataRow = dsMoveMating.AnimalDetails.NewRow()
+            calf.ItemArray = cows.AnimalDetails.Rows(co).ItemArray
             calf("ID") = -(b + 1)
-            SetCalfBreedValues(d, calfPos, True, True)
+            dsMoveMating.AnimalDetails.Rows.Add(calf)
+            SetCalfBreedValues(d, dsMoveMating.AnimalDetails.Rows.Count - 1, True, True)
             calf("Relation") = dsCalc.Calc.Rows(co)("b" & (b + 1) & "r")
             calf("Inbreed") = calf("Relation")
             calf("MyostatinCarrierPerc") = ConvertMyostatinToPerc(calf("GenomMyostatin"))
@@ -516,6 +524,7 @@ Partial Public Class xfrmPolicyRunSetup
             dsCalc.Calc.Rows(co)("b" & (b + 1) & "ao") = IIf(bulls.AnimalDetails.Rows(b)("Animal") = bullID, 1, 0)
         Next
         ShowMatings()
+        KeepMatings()
         xtabMain.SelectedTabPage = page
         MatingMoved = True
         Saved = False
