@@ -211,7 +211,8 @@ Partial Public Class xfrmPolicyRunSetup
 
     ''' <summary>
     ''' Writes the linear programme (lp_format) and solves it: a binary M{cow}_{bull} for every pair
-    ''' without a blocking error; each cow at most one bull (exactly one with "mate every cow"),
+    ''' without a blocking error; each cow at most one bull (exactly one with "mate every cow"; a
+    ''' cow that no bull may have stays unmated);
     ''' each bull at most its MaxMatings; with "use at most this many bulls" a binary U{bull} marks
     ''' a bull used; with "total cost above" the insemination costs are capped. The objective gives
     ''' each mating K less its LP cost, K being more than all costs together, so as many cows as
