@@ -44,7 +44,9 @@ Public Class CalculateMatingsTests
 
     ''' <summary>Opens the wizard on the run and clicks Calculate; the LP dialog closes by itself.</summary>
     Private Shared Function Calculate(herd As TestHerd, ByRef ids As Dictionary(Of String, Integer)) As xfrmPolicyRunSetup
-        Dim frm As New xfrmPolicyRunSetup(MakeRun(herd, ids))
+        Dim runID = MakeRun(herd, ids)
+        ' The wizard starts on a policy and opens its first run.
+        Dim frm As New xfrmPolicyRunSetup(CInt(herd.Scalar("SELECT PolicyID FROM PolicyRuns WHERE ID=" & runID)))
         frm.Show()
         Page(frm, "xtabCalc")
         DirectCast(frm.Controls.Find("xnumP1", True)(0), SpinEdit).Value = 9
@@ -114,19 +116,20 @@ Public Class CalculateMatingsTests
     End Sub
 
     <Fact>
-    Public Sub ARunOpensWithItsSavedMatings()
+    Public Sub SavedResultsShowAgainWhenTheRunIsReopened()
         Dim herd As New TestHerd
         Dim ids As Dictionary(Of String, Integer) = Nothing
-        Dim runID = MakeRun(herd, ids)
-        Using con As Common.DbConnection = herd.GPMain.GetNewCon()
-            PolicyRunSetupTests.Exec(con, "INSERT INTO PolicyRunDetails (PolicyRunID, Cow, Bull) VALUES (?, ?, ?)", runID, ids("C002"), ids("B003"))
-            PolicyRunSetupTests.Exec(con, "UPDATE PolicyRunCows SET BullUsed = ? WHERE Animal = ?", ids("B003"), ids("C002"))
+        Using frm = Calculate(herd, ids)
+            Using TestHerd.AnswerDialogs()
+                DirectCast(frm.Controls.Find("xbtnSave", True)(0), Button).PerformClick()
+            End Using
         End Using
-        Using frm As New xfrmPolicyRunSetup(runID)
+        Assert.Equal(CLng(ids("B003")), CLng(herd.Scalar("SELECT C.BullUsed FROM PolicyRunCows C, Animals A WHERE C.Animal=A.ID AND A.IDnr='C003'")))
+        Using frm As New xfrmPolicyRunSetup(CInt(herd.Scalar("SELECT Max(ID) FROM BreedPolicies")))
             frm.Show()
-            Assert.Equal({ids("B003")}, Matings(frm).Keys)
-            Assert.Equal({ids("C002")}, Matings(frm)(ids("B003")))
-            Assert.Equal("2", frm.Controls.Find("lblFemaleNotUsed", True)(0).Text)
+            Assert.Equal({ids("C001")}, Matings(frm)(ids("B001")))
+            Assert.Equal({ids("C003")}, Matings(frm)(ids("B003")))
+            Assert.Equal("1", frm.Controls.Find("lblFemaleNotUsed", True)(0).Text)
         End Using
     End Sub
 
