@@ -126,13 +126,13 @@ Partial Class xfrmTraits
         Me.xbtnAdd.Name = "xbtnAdd"
         Me.xbtnAdd.Size = New System.Drawing.Size(110, 24)
         Me.xbtnAdd.TabIndex = 3
-        Me.xbtnAdd.Tag = "skip"
+        Me.xbtnAdd.Tag = "481"
         Me.xbtnAdd.Text = "New Policy"
         Me.xbtnDelete.Location = New System.Drawing.Point(440, 4)
         Me.xbtnDelete.Name = "xbtnDelete"
         Me.xbtnDelete.Size = New System.Drawing.Size(110, 24)
         Me.xbtnDelete.TabIndex = 4
-        Me.xbtnDelete.Tag = "skip"
+        Me.xbtnDelete.Tag = "482"
         Me.xbtnDelete.Text = "Delete Policy"
         '
         'xGCTraits
