@@ -94,6 +94,7 @@ Partial Public Class xfrmPolicyRunSetup
         dsBullMatings.Clear()
         dsCowMatings.Clear()
         dsEBVs.Clear()
+        ShowSavedMatings()
 
         ShowCounts()
         Saved = True
