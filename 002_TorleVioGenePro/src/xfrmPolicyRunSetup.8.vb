@@ -50,10 +50,10 @@ Partial Public Class xfrmPolicyRunSetup
             Dim chosen As New Dictionary(Of String, Object)
             Dim best As List(Of Integer) = BestBulls(cDB)
             For k As Integer = 1 To 3
-                chosen("Bull" & k) = IIf(k <= best.Count, bulls.AnimalDetails.Rows(best(k - 1) - 1)("Animal"), -1)
+                chosen("Bull" & k) = If(k <= best.Count, bulls.AnimalDetails.Rows(best(k - 1) - 1)("Animal"), -1)
             Next
             Dim cowPos As Integer = varGPMain.GetDSItemPos(dsCows, cDB("Cow"), "Animal", 0)
-            chosen("Choice") = IIf(cowPos >= 0, dsCows.PolicyRunCows.Rows(cowPos)("BullUsed"), -1)
+            chosen("Choice") = If(cowPos >= 0, dsCows.PolicyRunCows.Rows(cowPos)("BullUsed"), -1)
 
             For Each col As String In chosen.Keys
                 Dim bull As Object() = HostAnimal(cmd, chosen(col))
@@ -71,17 +71,26 @@ Partial Public Class xfrmPolicyRunSetup
     End Sub
 
     ''' <summary>
-    ''' The calculation's bulls for the cow (their numbers n in the Calc columns b{n}), best first:
-    ''' highest total probability (b{n}i), as the camp card ranks them.
+    ''' The bulls the cow may have (their numbers n in the Calc columns b{n}), best first as the
+    ''' calculation ranks her choices: lowest score (b{n}lp) first.
     ''' </summary>
     Private Function BestBulls(ByVal cDB As DataRow) As List(Of Integer)
         Dim order As New List(Of Integer)
         For b As Integer = 1 To bulls.AnimalDetails.Rows.Count
-            order.Add(b)
+            If (cDB("b" & b & "err") And Not WarnOnlyErrors) = 0 Then order.Add(b)
         Next
-        order.Sort(Function(x, y) CDbl(IIf(IsDBNull(cDB("b" & y & "i")), 0, cDB("b" & y & "i"))).CompareTo(CDbl(IIf(IsDBNull(cDB("b" & x & "i")), 0, cDB("b" & x & "i")))))
+        order.Sort(Function(x, y) CDbl(cDB("b" & x & "lp")).CompareTo(CDbl(cDB("b" & y & "lp"))))
         Return order
     End Function
+
+    ''' <summary>
+    ''' Posting and exporting work on the calculated matings, so their items are enabled once
+    ''' there are some (a calculation, or a run opened with its matings, shows the results page).
+    ''' </summary>
+    Private Sub EnablePostItems(ByVal sender As Object, ByVal e As DevExpress.XtraTab.TabPageChangedEventArgs) Handles xtabMain.SelectedPageChanged
+        xbbiPostMatings.Enabled = dsCalc.Calc.Rows.Count > 0
+        xbtnExportBullSelection.Enabled = xbbiPostMatings.Enabled
+    End Sub
 
     Private Function HostAnimalCommand() As OleDbCommand
         Dim cmd As New OleDbCommand("SELECT A.DBID, D.RegNumber FROM Animals A LEFT JOIN AnimalDetails D ON D.Animal = A.ID WHERE A.ID = ?", varGPMain.GetNewCon())
