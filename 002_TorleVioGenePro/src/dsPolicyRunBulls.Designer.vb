@@ -522,6 +522,8 @@ Public Class dsPolicyRunBulls
             MyBase.Columns.Add(Me.columnErrorStr)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnID}, true))
             Me.columnID.AutoIncrement = true
+            Me.columnID.AutoIncrementSeed = -1
+            Me.columnID.AutoIncrementStep = -1
             Me.columnID.AllowDBNull = false
             Me.columnID.Unique = true
             Me.columnInsemCost.DefaultValue = CType(0,Double)

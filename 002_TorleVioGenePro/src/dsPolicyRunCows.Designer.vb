@@ -497,6 +497,8 @@ Partial Public Class dsPolicyRunCows
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnID}, true))
             Me.columnBullUsed.DefaultValue = CType(-1,Integer)
             Me.columnID.AutoIncrement = true
+            Me.columnID.AutoIncrementSeed = -1
+            Me.columnID.AutoIncrementStep = -1
             Me.columnID.AllowDBNull = false
             Me.columnID.Unique = true
             Me.column_Error.DefaultValue = CType(false,Boolean)

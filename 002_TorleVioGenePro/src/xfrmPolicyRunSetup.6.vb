@@ -175,6 +175,17 @@ Partial Public Class xfrmPolicyRunSetup
     End Function
 
     ''' <summary>
+    ''' A row just inserted takes the ID that the database gave it, so that a later save updates
+    ''' and deletes it by that ID.
+    ''' </summary>
+    Private Sub da_RowUpdated(ByVal sender As Object, ByVal e As OleDbRowUpdatedEventArgs) Handles daBulls.RowUpdated, daCows.RowUpdated, daBlocks.RowUpdated, daDetails.RowUpdated
+        If e.StatementType <> StatementType.Insert OrElse e.Status <> UpdateStatus.Continue Then Exit Sub
+        Dim idCmd As New OleDbCommand("SELECT @@IDENTITY", oleCon)
+        idCmd.Transaction = transMain
+        e.Row("ID") = idCmd.ExecuteScalar()
+    End Sub
+
+    ''' <summary>
     ''' Asks to save the open run when it has changes, and saves it on yes.
     ''' </summary>
     Private Sub AskSave()

@@ -84,12 +84,15 @@ Partial Public Class xfrmPolicyRunSetup
     End Function
 
     ''' <summary>
-    ''' Posting and exporting work on the calculated matings, so their items are enabled once
-    ''' there are some (a calculation, or a run opened with its matings, shows the results page).
+    ''' Posting, exporting and the Commands menu's results and table work on the calculated
+    ''' matings, so their items are enabled once there are some (a calculation, or a run opened
+    ''' with its matings, shows the results page).
     ''' </summary>
     Private Sub EnablePostItems(ByVal sender As Object, ByVal e As DevExpress.XtraTab.TabPageChangedEventArgs) Handles xtabMain.SelectedPageChanged
         xbbiPostMatings.Enabled = dsCalc.Calc.Rows.Count > 0
         xbtnExportBullSelection.Enabled = xbbiPostMatings.Enabled
+        xbbiShowResults.Enabled = xbbiPostMatings.Enabled
+        xbbiPolicyRunTable.Enabled = xbbiPostMatings.Enabled
     End Sub
 
     Private Function HostAnimalCommand() As OleDbCommand

@@ -15,6 +15,15 @@ Partial Public Class xfrmPolicyRunSetup
     End Sub
 
     ''' <summary>
+    ''' Reload Saved Matings: the run as saved, with its saved matings, replaces what is on
+    ''' screen; changes not saved are lost, after a question.
+    ''' </summary>
+    Private Sub xbtnReload_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles xbtnReload.Click
+        If RunRow() Is Nothing OrElse Not (Saved OrElse varGPMain.Confirm(clGPCommonMain.ConfirmTypes.ReloadPolicyRun)) Then Exit Sub
+        LoadRun(CurPolicyRunID)
+    End Sub
+
+    ''' <summary>
     ''' Prints the run's breeding policy: its traits with their limits and averages.
     ''' </summary>
     Private Sub xbtnPrint_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles xbtnPrint.Click

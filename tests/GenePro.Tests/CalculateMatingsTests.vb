@@ -96,22 +96,67 @@ Public Class CalculateMatingsTests
     Public Sub MovingACowOntoAnotherBullChangesTheBullsCounts()
         Dim ids As Dictionary(Of String, Integer) = Nothing
         Using frm = Calculate(New TestHerd, ids)
-            Page(frm, "xtabMatings")
-            Dim mouseUp = GetType(Control).GetMethod("OnMouseUp", BindingFlags.Instance Or BindingFlags.NonPublic)
-
-            ' Pick C003's calf up in the matings grid and let go of it on B001 in the bulls tree.
-            Dim calves = MainWindowTests.Grid(frm, "xGVMatings")
-            calves.FocusedRowHandle = Enumerable.Range(0, calves.RowCount).Single(Function(h) Not calves.GetDataRow(h)("Male") AndAlso CInt(calves.GetDataRow(h)("Animal")) = ids("C003"))
-            mouseUp.Invoke(frm.Controls.Find("xGVMatings", True)(0), {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
-            Dim tree = DirectCast(frm.Controls.Find("xtlBulls", True)(0), TreeList)
-            Dim b001 = tree.Nodes(0).Nodes.Cast(Of TreeListNode).Single(Function(n) CInt(n.GetValue("ID")) = ids("B001"))
-            Dim at = New Point(b001.Bounds.X + 2, b001.Bounds.Y + b001.Bounds.Height \ 2)
-            mouseUp.Invoke(tree, {New MouseEventArgs(MouseButtons.Left, 1, at.X, at.Y, 0)})
-
+            MoveCow(frm, ids("C003"), ids("B001"))
             Assert.Equal({ids("C001"), ids("C003")}, Matings(frm)(ids("B001")).OrderBy(Function(a) a))
             Assert.False(Matings(frm).ContainsKey(ids("B003")))
             Assert.Equal("1", frm.Controls.Find("lblMaleUsed", True)(0).Text)
             Assert.Equal("1", frm.Controls.Find("lblMaleNotUsed", True)(0).Text)
+        End Using
+    End Sub
+
+    ''' <summary>Picks the cow's calf up in the matings grid and lets go of it on the bull in the bulls tree.</summary>
+    Private Shared Sub MoveCow(frm As Form, cow As Integer, bull As Integer)
+        Page(frm, "xtabMatings")
+        Dim mouseUp = GetType(Control).GetMethod("OnMouseUp", BindingFlags.Instance Or BindingFlags.NonPublic)
+        Dim calves = MainWindowTests.Grid(frm, "xGVMatings")
+        calves.FocusedRowHandle = Enumerable.Range(0, calves.RowCount).Single(Function(h) Not calves.GetDataRow(h)("Male") AndAlso CInt(calves.GetDataRow(h)("Animal")) = cow)
+        mouseUp.Invoke(frm.Controls.Find("xGVMatings", True)(0), {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+        Dim tree = DirectCast(frm.Controls.Find("xtlBulls", True)(0), TreeList)
+        Dim node = tree.Nodes(0).Nodes.Cast(Of TreeListNode).Single(Function(n) CInt(n.GetValue("ID")) = bull)
+        mouseUp.Invoke(tree, {New MouseEventArgs(MouseButtons.Left, 1, node.Bounds.X + 2, node.Bounds.Y + node.Bounds.Height \ 2, 0)})
+    End Sub
+
+    ''' <summary>Clicks the button, answering any dialog.</summary>
+    Friend Shared Sub Click(frm As Form, button As String)
+        Using TestHerd.AnswerDialogs()
+            DirectCast(frm.Controls.Find(button, True)(0), Button).PerformClick()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ARunSavesAgainAfterAHandMoveAndACalculation()
+        Dim herd As New TestHerd
+        Dim ids As Dictionary(Of String, Integer) = Nothing
+        Using frm = Calculate(herd, ids)
+            Click(frm, "xbtnSave")
+            MoveCow(frm, ids("C003"), ids("B001"))
+            Click(frm, "xbtnSave")
+            Assert.Equal(2L, CLng(herd.Scalar("SELECT Count(*) FROM PolicyRunDetails WHERE Bull=" & ids("B001"))))
+            Page(frm, "xtabCalc")
+            Click(frm, "xbtnCalc")
+            Click(frm, "xbtnSave")
+        End Using
+        Assert.Equal(1L, CLng(herd.Scalar("SELECT Count(*) FROM PolicyRunDetails WHERE Bull=" & ids("B001") & " AND Cow=" & ids("C001"))))
+        Assert.Equal(1L, CLng(herd.Scalar("SELECT Count(*) FROM PolicyRunDetails WHERE Bull=" & ids("B003") & " AND Cow=" & ids("C003"))))
+        Assert.Equal(2L, CLng(herd.Scalar("SELECT Count(*) FROM PolicyRunDetails")))
+    End Sub
+
+    <Fact>
+    Public Sub ReloadShowsTheSavedMatingsAndTheCommandsItemsOpenTheResults()
+        Dim ids As Dictionary(Of String, Integer) = Nothing
+        Using frm = Calculate(New TestHerd, ids)
+            Click(frm, "xbtnSave")
+            MoveCow(frm, ids("C003"), ids("B001"))
+            Page(frm, "xtabResults")
+            Click(frm, "xbtnReload")
+            Assert.Equal({ids("C003")}, Matings(frm)(ids("B003")))
+
+            Dim item = Function(name As String) DirectCast(GetType(xfrmPolicyRunSetup).GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frm), DevExpress.XtraBars.BarItem)
+            Page(frm, "xtabCalc")
+            item("xbbiShowResults").PerformClick()
+            Assert.Equal("xtabResults", DirectCast(frm.Controls.Find("xtabMain", True)(0), DevExpress.XtraTab.XtraTabControl).SelectedTabPage.Name)
+            item("xbbiPolicyRunTable").PerformClick()
+            Application.OpenForms.OfType(Of xfrmPolicyRunTable).Single().Dispose()
         End Using
     End Sub
 
