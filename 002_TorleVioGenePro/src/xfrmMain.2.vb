@@ -63,12 +63,12 @@ Partial Public Class xfrmMain
 
 		If didStart = False Or restart = True Then
 			' A new herd is synced at the first start; on a restart the user is asked, unless the
-			' herd was just emptied.
+			' herd was just emptied or is not the one the data provider reads.
 			Dim syncNow As Boolean = (didStart = False And varGPMain.data.IsNewHerd)
 			didStart = True
 			restart = False
 
-			If syncNow OrElse (Not didEmpty AndAlso varGPMain.Confirm(clGPCommonMain.ConfirmTypes.SyncData)) Then
+			If syncNow OrElse (Not didEmpty AndAlso varGPMain.ActiveDB = varGPMain.data.GetHerdID AndAlso varGPMain.Confirm(clGPCommonMain.ConfirmTypes.SyncData)) Then
 				Using frm As New xfrmSync
 					frm.ShowDialog(Me)
 				End Using
@@ -923,7 +923,8 @@ Partial Public Class xfrmMain
 
 	''' <summary>
 	''' Starts the window again on the active herd, as its first start did: the herd's lists are
-	''' reloaded and, unless it was just emptied, a sync from the host is offered.
+	''' reloaded and, unless it was just emptied or is not the herd the host's data is read for, a
+	''' sync from the host is offered.
 	''' </summary>
 	Private Sub RestartOnHerd()
 

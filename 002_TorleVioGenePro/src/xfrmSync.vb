@@ -152,7 +152,7 @@ Public Class xfrmSync
                     ' An existing animal whose DBID is not in the source is removed along with its
                     ' references.
                     If Not lahs.ContainsKey(la(i)(1)) Then
-                        Me.DeleteOldAnimal(mycmd, CInt(la(i)(1)))
+                        Me.DeleteOldAnimal(mycmd, CInt(la(i)(0)))
                     End If
                     ' Repaints only every 25 rows to keep the loop fast.
                     If ((i Mod 25) = 0) Then

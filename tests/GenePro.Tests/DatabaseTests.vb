@@ -29,6 +29,19 @@ Public Class DatabaseTests
     End Sub
 
     <Fact>
+    Public Sub SyncRemovesOnlyTheAnimalThatLeftTheHost()
+        Dim herd As New TestHerd
+        ' An animal outside the herd comes first, so that the herd's IDs differ from its DBIDs.
+        herd.Scalar("INSERT INTO Animals (HerdID, DBID, IDnr, DamID, SireID) VALUES (-1, -2, 'AI-BULL', -1, -1)")
+        herd.Sync()
+        IO.File.WriteAllText(herd.DataPath & "left.sql", "DELETE FROM StudData WHERE FarmCode='C002';")
+        TestHerd.Sqlite(herd.HostDB, herd.DataPath & "left.sql")
+        herd.Sync()
+        Assert.Equal(3L, CLng(herd.Scalar("SELECT Count(*) FROM Animals WHERE DBID>0")))
+        Assert.Equal(0L, CLng(herd.Scalar("SELECT Count(*) FROM Animals WHERE IDnr='C002'")))
+    End Sub
+
+    <Fact>
     Public Sub CompactAndRepairKeepsTheDataAndLeavesNoCopies()
         Dim herd As New TestHerd
         herd.Sync()

@@ -18,7 +18,7 @@ Public Class HerdToolsTests
     End Function
 
     <Fact>
-    Public Sub ChangeHerdListsTheChosenHerdsAnimals()
+    Public Sub ChangeHerdListsTheChosenHerdsAnimalsAndLeavesBothHerdsAsTheyWere()
         Dim herd As New TestHerd
         herd.Scalar("INSERT INTO Herds (SourceType, Name) VALUES (1, 'Second herd')")
         Dim second = CInt(herd.Scalar("SELECT Max(ID) FROM Herds"))
@@ -29,10 +29,8 @@ Public Class HerdToolsTests
                          If TypeOf f Is xfrmSelectHerd Then
                              Control(Of DevExpress.XtraEditors.LookUpEdit)(f, "xluHerd").EditValue = second
                              Control(Of Button)(f, "xbtnSave").PerformClick()
-                         ElseIf f.GetType().Name = "MessageBoxForm" Then
-                             ' No sync of the host's herd into the second herd.
-                             f.DialogResult = DialogResult.No
                          Else
+                             ' Any sync offered is accepted: none may copy the host's herd into the second.
                              Return False
                          End If
                          Return True
@@ -45,6 +43,8 @@ Public Class HerdToolsTests
                 Assert.EndsWith("Second herd", frm.Text)
             End Using
         End Using
+        Assert.Equal(1L, CLng(herd.Scalar("SELECT Count(*) FROM Animals WHERE HerdID=" & second)))
+        Assert.Equal(4L, CLng(herd.Scalar("SELECT Count(*) FROM Animals WHERE DBID>0 AND HerdID=" & herd.GPMain.data.GetHerdID)))
     End Sub
 
     <Fact>
