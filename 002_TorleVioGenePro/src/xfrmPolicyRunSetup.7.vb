@@ -98,6 +98,8 @@ Partial Public Class xfrmPolicyRunSetup
         Next
         Dim weights() As Decimal = {xnumP1.Value, xnumP2.Value, xnumP3.Value, xnumP4.Value, xnumP5.Value}
         Dim blocked As New HashSet(Of String)
+        ' Each trait's own blocks of the settings page, as "TraitNum:L" and "TraitNum:H".
+        Dim highLow As New List(Of String)(GetHighLowBlocks().Split(";"c))
         For Each bl As DataRow In dsBlocks.PolicyRunBlocks.Select()
             blocked.Add(bl("Bull") & "_" & bl("Cow"))
         Next
@@ -132,10 +134,14 @@ Partial Public Class xfrmPolicyRunSetup
                     If Not heifer And Not NzBool(runBulls(b)("UseOnCow")) Then errs = errs Or 4
                     If blocked.Contains(bull("Animal") & "_" & cow("Animal")) Then errs = errs Or 256
                     If xchkBlockPregnant.Checked And NzBool(runCows(co)("Pregnant")) Then errs = errs Or 2048
-                    ' Myostatin: the share of calves that carry it, from each parent's share passed on.
+                    ' A bull whose breed section ranks below the cow's; a section not ranked is not compared.
+                    Dim bullSec As String = bull("PriSection").ToString, cowSec As String = cow("PriSection").ToString
+                    If xchkBlockSection.Checked AndAlso SectionRank.ContainsKey(bullSec) AndAlso SectionRank.ContainsKey(cowSec) AndAlso SectionRank(bullSec) < SectionRank(cowSec) Then errs = errs Or 8192
+                    ' Myostatin: the share of calves that carry it, from each parent's share passed on;
+                    ' the pair is blocked at the chosen share and above (xfrmMyostatinInfo).
                     Dim myoBull As Integer = ConvertMyostatinToPerc(bull("GenomMyostatin"))
                     Dim myoCalf As Double = 100 - (100 - myoBull) * (100 - ConvertMyostatinToPerc(cow("GenomMyostatin"))) / 100
-                    If xchkMyostatinPerc.Checked AndAlso IsNumeric(xluMyostatinPerc.EditValue) AndAlso myoCalf > CDbl(xluMyostatinPerc.EditValue) Then errs = errs Or 16384
+                    If xchkMyostatinPerc.Checked AndAlso IsNumeric(xluMyostatinPerc.EditValue) AndAlso myoCalf >= CDbl(xluMyostatinPerc.EditValue) Then errs = errs Or 16384
                     If xchkMyostatinHeifer.Checked And heifer And myoBull > 0 Then errs = errs Or 32768
 
                     ' Per policy trait: the progeny's expected value is the mean of its parents' breeding
@@ -168,8 +174,8 @@ Partial Public Class xfrmPolicyRunSetup
                         Else
                             p = IIf(mean >= minVal And mean <= maxVal, 1, 0)
                         End If
-                        If xchkMinBreedValue.Checked And mean < minVal Then errs = errs Or 64
-                        If xchkMaxBreedValue.Checked And mean > maxVal Then errs = errs Or 128
+                        If (xchkMinBreedValue.Checked Or highLow.Contains(t("TraitNum") & ":L")) And mean < minVal Then errs = errs Or 64
+                        If (xchkMaxBreedValue.Checked Or highLow.Contains(t("TraitNum") & ":H")) And mean > maxVal Then errs = errs Or 128
                         If xchkMinTraitProp.Checked And p * 100 < xnumMinTraitProp.Value Then errs = errs Or 1024
 
                         Dim w As Double = weights(Min(Max(CInt(t("Priority")), 1), 5) - 1)

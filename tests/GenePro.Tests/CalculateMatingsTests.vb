@@ -16,8 +16,8 @@ Public Class CalculateMatingsTests
         Return CInt(PolicyRunSetupTests.Exec(con, "SELECT ID FROM Animals WHERE IDnr = ?", code))
     End Function
 
-    ''' <summary>Makes the run on the herd with calc.sql; ids are the animals' GenePro IDs.</summary>
-    Private Shared Function MakeRun(herd As TestHerd, ByRef ids As Dictionary(Of String, Integer)) As Integer
+    ''' <summary>Makes the run on the herd with calc.sql, then runs runSql on GenePro's database; ids are the animals' GenePro IDs.</summary>
+    Private Shared Function MakeRun(herd As TestHerd, ByRef ids As Dictionary(Of String, Integer), runSql() As String) As Integer
         TestHerd.Sqlite(herd.HostDB, IO.Path.Combine(TestHerd.GeneProDir, "calc.sql"))
         herd.Sync()
         Dim runID As Integer
@@ -38,13 +38,16 @@ Public Class CalculateMatingsTests
                 PolicyRunSetupTests.Exec(con, "INSERT INTO PolicyRunCows (PolicyRunID, Animal, BullUsed) VALUES (?, ?, -1)", runID, ids(c))
             Next
             PolicyRunSetupTests.Exec(con, "INSERT INTO PolicyRunBlocks (PolicyRunID, Bull, Cow) VALUES (?, ?, ?)", runID, ids("B001"), ids("C002"))
+            For Each statement In runSql
+                PolicyRunSetupTests.Exec(con, statement)
+            Next
         End Using
         Return runID
     End Function
 
     ''' <summary>Opens the wizard on the run and clicks Calculate; the LP dialog closes by itself.</summary>
-    Private Shared Function Calculate(herd As TestHerd, ByRef ids As Dictionary(Of String, Integer)) As xfrmPolicyRunSetup
-        Dim runID = MakeRun(herd, ids)
+    Private Shared Function Calculate(herd As TestHerd, ByRef ids As Dictionary(Of String, Integer), ParamArray runSql() As String) As xfrmPolicyRunSetup
+        Dim runID = MakeRun(herd, ids, runSql)
         ' The wizard starts on a policy and opens its first run.
         Dim frm As New xfrmPolicyRunSetup(CInt(herd.Scalar("SELECT PolicyID FROM PolicyRuns WHERE ID=" & runID)))
         frm.Show()
@@ -101,6 +104,61 @@ Public Class CalculateMatingsTests
             Assert.False(Matings(frm).ContainsKey(ids("B003")))
             Assert.Equal("1", frm.Controls.Find("lblMaleUsed", True)(0).Text)
             Assert.Equal("1", frm.Controls.Find("lblMaleNotUsed", True)(0).Text)
+        End Using
+    End Sub
+
+    ''' <summary>The error bits of each pair of the raw table, by cow and bull code.</summary>
+    Private Shared Function Errors(frm As Form, ids As Dictionary(Of String, Integer)) As Dictionary(Of String, Integer)
+        DirectCast(frm.Controls.Find("xbtnShowRawData", True)(0), Button).PerformClick()
+        Dim errs As New Dictionary(Of String, Integer)
+        Using table = Application.OpenForms.OfType(Of xfrmPolicyRunTable).Single()
+            Dim calc = MainWindowTests.Grid(table, "GridControl1")
+            For h = 0 To calc.RowCount - 1
+                Dim cow = ids.Single(Function(k) k.Value = CInt(calc.GetDataRow(h)("Cow"))).Key
+                errs(cow & "B001") = calc.GetDataRow(h)("b1err")
+                errs(cow & "B003") = calc.GetDataRow(h)("b2err")
+            Next
+        End Using
+        Return errs
+    End Function
+
+    ' B003 carries myostatin; at 50% its calves by the clean cows (50%
+    ' carriers) are blocked, so it is left unused.
+    <Fact>
+    Public Sub TheMyostatinLimitBlocksPairsAtTheChosenShare()
+        Dim ids As Dictionary(Of String, Integer) = Nothing
+        Using frm = Calculate(New TestHerd, ids, "UPDATE PolicyRuns SET BlockMyostatin=True, BlockMyostatinPerc=50",
+                              "UPDATE AnimalDetails SET GenomMyostatin=1 WHERE Animal IN (SELECT ID FROM Animals WHERE IDnr='B003')")
+            Dim errs = Errors(frm, ids)
+            Assert.False(Matings(frm).ContainsKey(ids("B003")))
+            Assert.Equal(16384, errs("C001B003") And 16384)
+            Assert.Equal(0, errs("C001B001") And 16384)
+        End Using
+    End Sub
+
+    ' C003 is of section C (rank 22), both bulls of A (20): no bull may have her.
+    <Fact>
+    Public Sub TheSectionRuleBlocksABullOfALowerSection()
+        Dim ids As Dictionary(Of String, Integer) = Nothing
+        Using frm = Calculate(New TestHerd, ids, "UPDATE PolicyRuns SET BlockSection=True",
+                              "UPDATE AnimalDetails SET PriSection='C' WHERE Animal IN (SELECT ID FROM Animals WHERE IDnr='C003')")
+            Dim errs = Errors(frm, ids)
+            Assert.Equal(8192, errs("C003B003"))
+            Assert.Equal(0, errs("C001B003") And 8192)
+            Assert.False(Matings(frm).Values.Any(Function(c) c.Contains(ids("C003"))))
+        End Using
+    End Sub
+
+    ' With calving ease's own Block low and a minimum of 1.2, B003 x C001 (1.0) is below it; Block
+    ' high with a maximum of 3.0 blocks B001 x C003 (3.5).
+    <Fact>
+    Public Sub ATraitsOwnBlocksStopProgenyBelowItsMinimumAndAboveItsMaximum()
+        Dim ids As Dictionary(Of String, Integer) = Nothing
+        Using frm = Calculate(New TestHerd, ids, "UPDATE PolicyRuns SET HighLowBlocks='1:L;1:H'", "UPDATE BreedPolicyTraits SET MinVal=1.2, MaxVal=3")
+            Dim errs = Errors(frm, ids)
+            Assert.Equal(64, errs("C001B003") And 64)
+            Assert.Equal(128, errs("C003B001") And 128)
+            Assert.Equal(0, errs("C002B003") And 192)
         End Using
     End Sub
 
