@@ -39,6 +39,8 @@ Namespace CrystalDecisions.Windows.Forms
 
         Public Sub Zoom(ByVal ZoomLevel As Integer)
             pText.Font = New Font(FontFamily.GenericMonospace, 9.0F * ZoomLevel / 100)
+            ' Mono gives a text box its own height back when its font changes; dock it again.
+            PerformLayout()
         End Sub
 
         ''' <summary>

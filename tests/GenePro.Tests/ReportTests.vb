@@ -53,6 +53,20 @@ Public Class ReportTests
                End Function
     End Function
 
+    ''' <summary>Calculates the run of the policy in its wizard, then opens Print › Mating List.</summary>
+    Private Shared Sub PrintMatingList(policyID As Integer, answer As Func(Of Form, Boolean))
+        Using frm As New xfrmPolicyRunSetup(policyID)
+            frm.Show()
+            CalculateMatingsTests.Page(frm, "xtabCalc")
+            Using TestHerd.AnswerDialogs()
+                PolicyRunSetupTests.Press(frm, "xbtnCalc")
+            End Using
+            Using TestHerd.AnswerDialogs(answer)
+                DirectCast(GetType(xfrmPolicyRunSetup).GetProperty("xbbiPrintMatingList", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(frm), DevExpress.XtraBars.BarItem).PerformClick()
+            End Using
+        End Using
+    End Sub
+
     ''' <summary>Accepts one message, speaking just enough SMTP, and returns its text.</summary>
     Private Shared Function ReceiveOneMail(listener As TcpListener) As String
         Dim data As New Text.StringBuilder
@@ -132,20 +146,11 @@ Public Class ReportTests
         herd.Sync()
         Dim policyID = MakeRun(herd)
         Dim file = herd.DataPath & "matings.xls"
-        Using frm As New xfrmPolicyRunSetup(policyID)
-            frm.Show()
-            CalculateMatingsTests.Page(frm, "xtabCalc")
-            Using TestHerd.AnswerDialogs()
-                PolicyRunSetupTests.Press(frm, "xbtnCalc")
-            End Using
-            Using TestHerd.AnswerDialogs(ExportReport(
-                Sub(f)
-                    f.Controls.Find("xtxtFileName", True)(0).Text = file
-                    DirectCast(f.Controls.Find("rdoExcel", True)(0), RadioButton).Checked = True
-                End Sub))
-                DirectCast(GetType(xfrmPolicyRunSetup).GetProperty("xbbiPrintMatingList", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(frm), DevExpress.XtraBars.BarItem).PerformClick()
-            End Using
-        End Using
+        PrintMatingList(policyID, ExportReport(
+            Sub(f)
+                f.Controls.Find("xtxtFileName", True)(0).Text = file
+                DirectCast(f.Controls.Find("rdoExcel", True)(0), RadioButton).Checked = True
+            End Sub))
 
         ' The mating list's rows, tab-separated under the column names: each calf's row names its
         ' dam (FarmCode) and its sire (SireID, the bull's Animal).
@@ -156,6 +161,26 @@ Public Class ReportTests
         Dim code = rows.Where(Function(c) c(cols.IndexOf("FarmCode")) <> "").ToDictionary(Function(c) c(cols.IndexOf("Animal")), Function(c) c(cols.IndexOf("FarmCode")))
         Dim pairs = rows.Where(Function(c) c(cols.IndexOf("sortPos")) = "5").Select(Function(c) code(c(cols.IndexOf("SireID"))) & " x " & c(cols.IndexOf("FarmCode")))
         Assert.Equal({"B001 x C001", "B001 x C002"}, pairs.OrderBy(Function(p) p))
+    End Sub
+
+    <Fact>
+    Public Sub TheMatingListViewerFillsItsPageWithTheRunsLines()
+        Dim herd As New TestHerd
+        herd.Sync()
+        Dim viewer As Control = Nothing, page As TextBox = Nothing
+        ' The viewer is looked at once it is active, after its first activation zoomed it.
+        PrintMatingList(MakeRun(herd),
+            Function(f As Form)
+                If Not TypeOf f Is frmShowCrystal Then Return False
+                If Form.ActiveForm Is f Then
+                    viewer = f.Controls.Find("crMain", True)(0)
+                    page = viewer.Controls.OfType(Of TextBox).Single()
+                    f.Close()
+                End If
+                Return True
+            End Function)
+        Assert.Equal(viewer.ClientSize, page.Size)
+        Assert.Contains("B001", page.Text)
     End Sub
 
 End Class
