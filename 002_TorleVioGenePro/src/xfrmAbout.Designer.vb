@@ -122,7 +122,7 @@ Partial Class xfrmAbout
     Me.xlnkLicence.TabStop = True
     Me.xlnkLicence.Tag = "167"
     Me.xlnkLicence.Text = "View Licence"
-    Me.xlnkLicence.TextAlign = System.Drawing.ContentAlignment.BottomRight
+    Me.xlnkLicence.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
     '
     'xhl
     '

@@ -137,4 +137,20 @@ Public Class HerdToolsTests
         Assert.EndsWith("Registered to: not registered", version)
     End Sub
 
+    <Fact>
+    Public Sub AClickOnViewLicenceShowsTheLicence()
+        Dim herd As New TestHerd
+        Using frm As New xfrmAbout
+            frm.Show()
+            Dim link = Control(Of LinkLabel)(frm, "xlnkLicence")
+            ' A mouse click on the link's first letters, where it is drawn.
+            Dim click As New MouseEventArgs(MouseButtons.Left, 1, 5, link.Height \ 2, 0)
+            For Each handler In {"OnMouseDown", "OnMouseUp"}
+                GetType(LinkLabel).GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(link, {click})
+            Next
+            Assert.Equal("Licence Agreement:", Control(Of Label)(frm, "lbl1").Text)
+            Assert.True(Control(Of DevExpress.XtraEditors.MemoEdit)(frm, "txtLicence").Visible)
+        End Using
+    End Sub
+
 End Class
