@@ -890,12 +890,11 @@ Public Class ucChart
                             sc = p("series")
                             ' sc indexes mColor and mPolicy, so series numbers must lie between 0
                             ' and 45.
+                            ' Both pens stroke in the series color. A pen given a brush keeps no
+                            ' reference to it, so a collected brush would leave the pen pointing at
+                            ' freed memory.
                             Pen1.Color = mColor(sc)
-                            Pen2.Color = Color.Black
-                            ' Assigning Brush after Color makes the pens stroke with the series
-                            ' brush, so Pen2's black is replaced by the series color.
-                            Pen1.Brush = New System.Drawing.SolidBrush(mColor(sc))
-                            Pen2.Brush = New System.Drawing.SolidBrush(mColor(sc))
+                            Pen2.Color = mColor(sc)
                             ' Policy lines are drawn once per series, when it begins, and only
                             ' when that series' maximum and minimum differ. A series with no
                             ' policy set (both 0) draws none.

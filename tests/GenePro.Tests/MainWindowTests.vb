@@ -153,6 +153,25 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub TraitsByYearAfterTheInbreedingTabPaintsWithoutEndingTheProcess()
+        Dim herd As New TestHerd
+        Using TestHerd.AnswerDialogs()
+            Using frm = OpenOnGenerations(herd)
+                Dim tabs = DirectCast(frm.Controls.Find("xtabMain", True)(0), DevExpress.XtraTab.XtraTabControl)
+                ' Forty switches: the crash needed a collection in the middle of a paint.
+                For i = 1 To 40
+                    tabs.SelectedTabPage = DirectCast(frm.Controls.Find("xtabInbreeding", True)(0), DevExpress.XtraTab.XtraTabPage)
+                    frm.Refresh()
+                    tabs.SelectedTabPage = DirectCast(frm.Controls.Find("xtabTraitsByYear", True)(0), DevExpress.XtraTab.XtraTabPage)
+                    frm.Refresh()
+                Next
+                ' The paint sets the top of the Y axis: C003's 4.
+                Assert.Equal("4", frm.Controls.Find("y5", True)(0).Text)
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ExitClosesTheWindowOnceConfirmed()
         Dim herd As New TestHerd
         Using TestHerd.AnswerDialogs()
