@@ -148,7 +148,8 @@ Partial Public Class xfrmMain
 
 	Private Sub xchkGShowGeneral_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles xchkGShowGeneral.CheckedChanged
 
-		xGBGeneral.Visible = xchkGShowGeneral.Checked
+		' The animal's column stays in view; Male is the general band's other shown column.
+		colMale.Visible = xchkGShowGeneral.Checked
 		xGBExtra.Visible = xchkGShowGeneral.Checked
 
 	End Sub

@@ -153,6 +153,21 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub WithoutGeneralInformationEachRowStillShowsItsAnimal()
+        Dim herd As New TestHerd
+        Using TestHerd.AnswerDialogs()
+            Using frm = OpenOnGenerations(herd)
+                DirectCast(frm.Controls.Find("xchkGShowGeneral", True)(0), DevExpress.XtraEditors.CheckEdit).Checked = False
+                Application.DoEvents()
+                Dim shown = frm.Controls.Find("GridControl1", True)(0).Controls.OfType(Of DataGridView).Single().Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.DataPropertyName).ToArray()
+                Assert.Equal("FarmCode", shown(0))
+                Assert.DoesNotContain("Male", shown)
+                Assert.DoesNotContain("Birthdate", shown)
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TraitsByYearAfterTheInbreedingTabPaintsWithoutEndingTheProcess()
         Dim herd As New TestHerd
         Using TestHerd.AnswerDialogs()
