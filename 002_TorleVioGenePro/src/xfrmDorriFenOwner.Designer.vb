@@ -46,6 +46,7 @@ Partial Class xfrmDorriFenOwner
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(384, 16)
         Me.Label1.TabIndex = 0
+        Me.Label1.Tag = "485"
         Me.Label1.Text = "Owner or breeder of the herd's animals:"
         '
         'xluOwner
@@ -68,6 +69,7 @@ Partial Class xfrmDorriFenOwner
         Me.xchkUseEBVIndexes.Properties.Caption = "Use EBV indexes"
         Me.xchkUseEBVIndexes.Size = New System.Drawing.Size(384, 20)
         Me.xchkUseEBVIndexes.TabIndex = 2
+        Me.xchkUseEBVIndexes.Tag = "486"
         '
         'xchkEmptyHerd
         '
@@ -76,6 +78,7 @@ Partial Class xfrmDorriFenOwner
         Me.xchkEmptyHerd.Properties.Caption = "Empty the herd before syncing"
         Me.xchkEmptyHerd.Size = New System.Drawing.Size(384, 20)
         Me.xchkEmptyHerd.TabIndex = 3
+        Me.xchkEmptyHerd.Tag = "487"
         '
         'xbtnOK
         '
@@ -107,6 +110,7 @@ Partial Class xfrmDorriFenOwner
         Me.MinimizeBox = False
         Me.Name = "xfrmDorriFenOwner"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Tag = "484"
         Me.Text = "Select Owner"
         CType(Me.xluOwner.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.xchkUseEBVIndexes.Properties, System.ComponentModel.ISupportInitialize).EndInit()

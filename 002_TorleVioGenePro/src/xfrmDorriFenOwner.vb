@@ -9,6 +9,7 @@ Public Class xfrmDorriFenOwner
 
         'This call is required by the Windows Form Designer.
         InitializeComponent()
+        varGPMain.LoadResStrings("", Me)
 
         cmd.CommandText = "SELECT ID, Name FROM Owners ORDER BY Name"
         varGPMain.LoadDataset(dsOwners, cmd, 0, False, True, "")

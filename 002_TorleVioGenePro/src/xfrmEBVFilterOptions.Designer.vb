@@ -46,6 +46,7 @@ Partial Class xfrmEBVFilterOptions
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(384, 32)
         Me.Label1.TabIndex = 0
+        Me.Label1.Tag = "489"
         Me.Label1.Text = "Tick the traits to show. Up and Down change the order in which they are shown."
         '
         'xclTraits
@@ -65,6 +66,7 @@ Partial Class xfrmEBVFilterOptions
         Me.xbtnUp.Name = "xbtnUp"
         Me.xbtnUp.Size = New System.Drawing.Size(72, 28)
         Me.xbtnUp.TabIndex = 2
+        Me.xbtnUp.Tag = "490"
         Me.xbtnUp.Text = "Up"
         '
         'xbtnDown
@@ -73,6 +75,7 @@ Partial Class xfrmEBVFilterOptions
         Me.xbtnDown.Name = "xbtnDown"
         Me.xbtnDown.Size = New System.Drawing.Size(72, 28)
         Me.xbtnDown.TabIndex = 3
+        Me.xbtnDown.Tag = "491"
         Me.xbtnDown.Text = "Down"
         '
         'xbtnSave
@@ -115,6 +118,7 @@ Partial Class xfrmEBVFilterOptions
         Me.MinimizeBox = False
         Me.Name = "xfrmEBVFilterOptions"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.Tag = "488"
         Me.Text = "Traits Shown"
         CType(Me.xclTraits, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.dsTraits, System.ComponentModel.ISupportInitialize).EndInit()

@@ -8,6 +8,7 @@ Public Class xfrmEBVFilterOptions
 
         'This call is required by the Windows Form Designer.
         InitializeComponent()
+        varGPMain.LoadResStrings("", Me)
 
         ' All traits in ViewPos order: ID holds DBFieldPos, DisplayOrder is renumbered 1..n so
         ' that Up/Down can swap it.

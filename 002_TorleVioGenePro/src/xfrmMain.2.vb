@@ -9,6 +9,14 @@ Partial Public Class xfrmMain
 		varGPMain.LoadResStrings("", New ArrayList(New Object() {xGBGeneral, xGBExtra, xgbBLUP, colAnimal, colMale, colBirthdate, colDamID, colSireID, colInbreed, colRegNumber, colPriSection}))
 		varGPMain.LoadResStrings("", New ArrayList(New Object() {xbmFile, xbmActions, xbmOptions, xbmAbout, xbbiChangeHerd, xbbiCompact, xbbiBackup, xbbiEmptyHerd, xbbiEmptyDatabase, xbbiFExit, xbbiBreedingPolicies, xbbiCalcMatings, xbbiEditAnimals, xbbiCalcInbreeding, xbbiCalcRelationsships, xbbiRecalcRelations, xbciFilterEBVType, xbciFilterEBVs, xbbiManual, xbbiRegistration, xbbiAbout}))
 		varGPMain.LoadResStrings("", New ArrayList(New Object() {xtabAnimals, xtabTraitsByYear, xtabAllGraph, xtabGraphSingle, xtabInbreeding, GridBand2, colAverages, colLegend, colX, colNumAnimals, colYMin, colYMid, colYMax, colStdDev, colLegend2, colX2, colNumAnimals2, colYMin2, colYMid2, colYMax2, colStdDev2, xgbInbreeeding, colYear, colNuminYear, colNumInbred, colPercInbred, colAVGInbreed}))
+		' The charts' series; the inbreeding ones are named as the table's columns.
+		xcSingleTrait.Series(0).Name = varGPMain("cr1_9")
+		xcSingleTrait.Series(1).Name = varGPMain("cr1_5")
+		xcSingleTrait.Series(2).Name = varGPMain("cr1_11")
+		xcIB.Series(0).Name = varGPMain("475")
+		xcAvgIB.Series(0).Name = varGPMain("476")
+		xcIBDist.Series(0).Name = varGPMain("464")
+		xcRel.Series(0).Name = varGPMain("483")
 		Me.Text = varGPMain.appName & " - " & varGPMain.herdName
 
 		varGPMain.LoadQuickTraitList(dsTraitList, False)

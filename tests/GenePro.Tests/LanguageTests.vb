@@ -34,4 +34,26 @@ Public Class LanguageTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AfrikaansReachesTheOwnerDialogTheTraitOptionsAndTheChartSeries()
+        Dim herd As New TestHerd(clGPCommonMain.LangTypes.Afrikaans)
+        Using frm As New xfrmEBVFilterOptions
+            Assert.Equal("Eienskappe wat gewys word", frm.Text)
+            Assert.Equal("Op", frm.Controls.Find("xbtnUp", True)(0).Text)
+        End Using
+        Dim owner As String = Nothing
+        Using TestHerd.AnswerDialogs(Function(f)
+                                         If TypeOf f Is xfrmDorriFenOwner Then owner = f.Text
+                                         Return False
+                                     End Function)
+            Call New Activator().Show(False)
+            Using main = Application.OpenForms.OfType(Of xfrmMain).Single()
+                MainWindowTests.WaitFor(Function() owner IsNot Nothing)
+                Assert.Equal("Kies eienaar", owner)
+                Assert.Equal("Bul-koei-pare", DirectCast(main.Controls.Find("xcRel", True)(0), DevExpress.XtraCharts.ChartControl).Series(0).Name)
+                main.Close()
+            End Using
+        End Using
+    End Sub
+
 End Class
