@@ -743,6 +743,28 @@ SkipRow:
         bsBPTraits.Filter = IIf(HasInvisible, "", "Visible=True")
     End Sub
 
+    ''' <summary>
+    ''' Puts each trait's columns (the prefixes' {prefix}{n}, n the trait's place in TraitList) into
+    ''' the band in the traits' view order, showing the trait's field under its code. Returns the
+    ''' trait numbers n in that order.
+    ''' </summary>
+    Public Function AddTraitColumns(ByVal view As DevExpress.XtraGrid.Views.BandedGrid.BandedGridView, ByVal band As DevExpress.XtraGrid.Views.BandedGrid.GridBand, ByVal prefixes() As String) As ICollection
+        Dim col As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+        Dim order As New SortedList
+        For t As Integer = 1 To UBound(TraitList) + 1
+            order.Add(TraitList(t - 1).ViewPos * 100 + t, t)
+        Next
+        For Each t As Integer In order.Values
+            For Each prefix As String In prefixes
+                col = view.Columns.ColumnByName(prefix & t)
+                col.FieldName = Mid(prefix, 4) & TraitList(t - 1).DBFieldPos
+                col.Caption = TraitList(t - 1).Code & IIf(prefix = "colt", "", " " & Mid(prefix, 4))
+                band.Columns.Add(col)
+            Next
+        Next
+        Return order.Values
+    End Function
+
 #End Region
 
 #Region "Access DB Functions"

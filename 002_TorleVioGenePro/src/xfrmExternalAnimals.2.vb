@@ -15,25 +15,10 @@ Partial Public Class xfrmExternalAnimals
     ''' </summary>
     Private Sub xfrmExternalAnimals_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
-        Dim col As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
-        Dim order As New SortedList
-
         varGPMain.LoadResStrings("", Me)
         varGPMain.LoadResStrings("", New ArrayList(New Object() {xGBGeneral, xGBExtra, xGBBLUP, colAnimal, colMale, colBirthdate, colDamID, colSireID, colInbreed, colRegNumber, colPriSection}))
         xGBBLUP.Columns.Clear()
-        For t As Integer = 1 To UBound(varGPMain.TraitList) + 1
-            order.Add(varGPMain.TraitList(t - 1).ViewPos * 100 + t, t)
-        Next
-        For Each t As Integer In order.Values
-            With varGPMain.TraitList(t - 1)
-                For Each prefix As String In New String() {"colt", "cola"}
-                    col = xabgvMain.Columns.ColumnByName(prefix & t)
-                    col.FieldName = Mid(prefix, 4) & .DBFieldPos
-                    col.Caption = .Code & IIf(prefix = "colt", "", " " & Mid(prefix, 4))
-                    xGBBLUP.Columns.Add(col)
-                Next
-            End With
-        Next
+        varGPMain.AddTraitColumns(xabgvMain, xGBBLUP, New String() {"colt", "cola"})
         dsAnimals.Clear()
         daAnimals.Fill(dsAnimals)
 

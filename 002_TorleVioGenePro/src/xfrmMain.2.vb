@@ -502,7 +502,6 @@ Partial Public Class xfrmMain
 
 		Dim t As Integer
 		Dim col As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
-		Dim order As New SortedList
 
 		xgbBLUP.Columns.Clear()
 		For t = GridBand2.Columns.Count - 1 To 1 Step -1
@@ -516,18 +515,8 @@ Partial Public Class xfrmMain
 			Next
 		Next
 
-		For t = 1 To UBound(varGPMain.TraitList) + 1
-			order.Add(varGPMain.TraitList(t - 1).ViewPos * 100 + t, t)
-		Next
-
-		For Each t In order.Values
+		For Each t In varGPMain.AddTraitColumns(xabgvMain, xgbBLUP, New String() {"colt", "cola", "cols"})
 			With varGPMain.TraitList(t - 1)
-				For Each prefix As String In New String() {"colt", "cola", "cols"}
-					col = xabgvMain.Columns.ColumnByName(prefix & t)
-					col.FieldName = Mid(prefix, 4) & .DBFieldPos
-					col.Caption = .Code & IIf(prefix = "colt", "", " " & Mid(prefix, 4))
-					xgbBLUP.Columns.Add(col)
-				Next
 				col = xabgvMain.Columns.ColumnByName("colt" & t)
 				col.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
 				col.DisplayFormat.FormatString = "n" & .Decimals
