@@ -132,7 +132,6 @@ Partial Public Class xfrmPolicyRunSetup
         CopySettingsToRun(run)
 
         Dim adapters() As OleDbDataAdapter = {daPolicyRuns, daBulls, daCows, daBlocks, daDetails}
-        Dim isNew As Boolean = (run.RowState = DataRowState.Added)
         oleCon.Open()
         transMain = oleCon.BeginTransaction()
         Try
@@ -142,12 +141,6 @@ Partial Public Class xfrmPolicyRunSetup
                 da.DeleteCommand.Transaction = transMain
             Next
             daPolicyRuns.Update(dsPolicyRun, "PolicyRuns")
-            If isNew Then
-                Dim idCmd As New OleDbCommand("SELECT @@IDENTITY", oleCon)
-                idCmd.Transaction = transMain
-                run("ID") = idCmd.ExecuteScalar()
-                run.AcceptChanges()
-            End If
             CurPolicyRunID = run("ID")
             For Each ds As DataSet In New DataSet() {dsBulls, dsCows, dsBlocks, dsDetails}
                 For Each t As DataTable In ds.Tables
@@ -178,7 +171,7 @@ Partial Public Class xfrmPolicyRunSetup
     ''' A row just inserted takes the ID that the database gave it, so that a later save updates
     ''' and deletes it by that ID.
     ''' </summary>
-    Private Sub da_RowUpdated(ByVal sender As Object, ByVal e As OleDbRowUpdatedEventArgs) Handles daBulls.RowUpdated, daCows.RowUpdated, daBlocks.RowUpdated, daDetails.RowUpdated
+    Private Sub da_RowUpdated(ByVal sender As Object, ByVal e As OleDbRowUpdatedEventArgs) Handles daPolicyRuns.RowUpdated, daBulls.RowUpdated, daCows.RowUpdated, daBlocks.RowUpdated, daDetails.RowUpdated
         If e.StatementType <> StatementType.Insert OrElse e.Status <> UpdateStatus.Continue Then Exit Sub
         Dim idCmd As New OleDbCommand("SELECT @@IDENTITY", oleCon)
         idCmd.Transaction = transMain
