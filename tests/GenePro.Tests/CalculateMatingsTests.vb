@@ -56,9 +56,7 @@ Public Class CalculateMatingsTests
         DirectCast(frm.Controls.Find("xchkApproach1", True)(0), CheckEdit).Checked = True
         DirectCast(frm.Controls.Find("xchkInbreed", True)(0), CheckEdit).Checked = True
         DirectCast(frm.Controls.Find("xnumInbreeding", True)(0), SpinEdit).Value = 6.25D
-        Using TestHerd.AnswerDialogs()
-            DirectCast(frm.Controls.Find("xbtnCalc", True)(0), Button).PerformClick()
-        End Using
+        Click(frm, "xbtnCalc")
         Return frm
     End Function
 
@@ -85,13 +83,9 @@ Public Class CalculateMatingsTests
             Assert.Equal("1", frm.Controls.Find("lblFemaleNotUsed", True)(0).Text)
 
             ' The raw table marks the blocked pair and the related one.
-            DirectCast(frm.Controls.Find("xbtnShowRawData", True)(0), Button).PerformClick()
-            Using table = Application.OpenForms.OfType(Of xfrmPolicyRunTable).Single()
-                Dim calc = MainWindowTests.Grid(table, "GridControl1")
-                Dim row = Function(cow As String) Enumerable.Range(0, calc.RowCount).Select(Function(h) calc.GetDataRow(h)).Single(Function(r) CInt(r("Cow")) = ids(cow))
-                Assert.Equal(256, row("C002")("b1err"))
-                Assert.Equal(1, row("C003")("b1err"))
-            End Using
+            Dim errs = Errors(frm, ids)
+            Assert.Equal(256, errs("C002B001"))
+            Assert.Equal(1, errs("C003B001"))
         End Using
     End Sub
 
@@ -109,7 +103,7 @@ Public Class CalculateMatingsTests
 
     ''' <summary>The error bits of each pair of the raw table, by cow and bull code.</summary>
     Private Shared Function Errors(frm As Form, ids As Dictionary(Of String, Integer)) As Dictionary(Of String, Integer)
-        DirectCast(frm.Controls.Find("xbtnShowRawData", True)(0), Button).PerformClick()
+        PolicyRunSetupTests.Press(frm, "xbtnShowRawData")
         Dim errs As New Dictionary(Of String, Integer)
         Using table = Application.OpenForms.OfType(Of xfrmPolicyRunTable).Single()
             Dim calc = MainWindowTests.Grid(table, "GridControl1")
@@ -175,9 +169,9 @@ Public Class CalculateMatingsTests
     End Sub
 
     ''' <summary>Clicks the button, answering any dialog.</summary>
-    Friend Shared Sub Click(frm As Form, button As String)
+    Private Shared Sub Click(frm As Form, button As String)
         Using TestHerd.AnswerDialogs()
-            DirectCast(frm.Controls.Find(button, True)(0), Button).PerformClick()
+            PolicyRunSetupTests.Press(frm, button)
         End Using
     End Sub
 
@@ -209,11 +203,10 @@ Public Class CalculateMatingsTests
             Click(frm, "xbtnReload")
             Assert.Equal({ids("C003")}, Matings(frm)(ids("B003")))
 
-            Dim item = Function(name As String) DirectCast(GetType(xfrmPolicyRunSetup).GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frm), DevExpress.XtraBars.BarItem)
             Page(frm, "xtabCalc")
-            item("xbbiShowResults").PerformClick()
+            MainWindowTests.Click(frm, "xbbiShowResults")
             Assert.Equal("xtabResults", DirectCast(frm.Controls.Find("xtabMain", True)(0), DevExpress.XtraTab.XtraTabControl).SelectedTabPage.Name)
-            item("xbbiPolicyRunTable").PerformClick()
+            MainWindowTests.Click(frm, "xbbiPolicyRunTable")
             Application.OpenForms.OfType(Of xfrmPolicyRunTable).Single().Dispose()
         End Using
     End Sub
@@ -223,9 +216,7 @@ Public Class CalculateMatingsTests
         Dim herd As New TestHerd
         Dim ids As Dictionary(Of String, Integer) = Nothing
         Using frm = Calculate(herd, ids)
-            Using TestHerd.AnswerDialogs()
-                DirectCast(frm.Controls.Find("xbtnSave", True)(0), Button).PerformClick()
-            End Using
+            Click(frm, "xbtnSave")
         End Using
         Assert.Equal(CLng(ids("B003")), CLng(herd.Scalar("SELECT C.BullUsed FROM PolicyRunCows C, Animals A WHERE C.Animal=A.ID AND A.IDnr='C003'")))
         Using frm As New xfrmPolicyRunSetup(CInt(herd.Scalar("SELECT Max(ID) FROM BreedPolicies")))

@@ -88,8 +88,8 @@ Public Class MainWindowTests
         DirectCast(frm.Controls.Find(name, True)(0), DevExpress.XtraEditors.CheckEdit).Checked = True
     End Sub
 
-    Friend Shared Sub Click(frm As xfrmMain, barItem As String)
-        DirectCast(GetType(xfrmMain).GetProperty(barItem, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).GetValue(frm), DevExpress.XtraBars.BarItem).PerformClick()
+    Friend Shared Sub Click(frm As Form, barItem As String)
+        DirectCast(frm.GetType().GetProperty(barItem, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).GetValue(frm), DevExpress.XtraBars.BarItem).PerformClick()
     End Sub
 
     <Fact>

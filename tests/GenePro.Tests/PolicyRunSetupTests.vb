@@ -142,12 +142,11 @@ Public Class PolicyRunSetupTests
                 Dim inbreed = DirectCast(frm.Controls.Find("xchkInbreed", True)(0), DevExpress.XtraEditors.CheckEdit)
                 veryHigh.Value = 8
                 inbreed.Checked = False
-                Dim item = Function(name As String) DirectCast(GetType(xfrmPolicyRunSetup).GetProperty(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(frm), DevExpress.XtraBars.BarItem)
-                item("xbbiSaveDefault").PerformClick()
+                MainWindowTests.Click(frm, "xbbiSaveDefault")
                 Assert.Equal(8.0, CDbl(herd.Scalar("SELECT PriorityVeryHigh FROM GPSysInfo")))
                 veryHigh.Value = 2
                 inbreed.Checked = True
-                item("xbbiLoadDefault").PerformClick()
+                MainWindowTests.Click(frm, "xbbiLoadDefault")
                 Assert.Equal(8D, veryHigh.Value)
                 Assert.False(inbreed.Checked)
             End Using

@@ -66,14 +66,6 @@ Public Class PostMatingsTests
         Return rows
     End Function
 
-    Private Shared Sub Press(frm As Form, button As String)
-        DirectCast(frm.Controls.Find(button, True)(0), Button).PerformClick()
-    End Sub
-
-    Private Shared Sub Click(frm As xfrmPolicyRunSetup, item As String)
-        DirectCast(GetType(xfrmPolicyRunSetup).GetProperty(item, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(frm), DevExpress.XtraBars.BarItem).PerformClick()
-    End Sub
-
     ''' <summary>Types a date into the form's date box and leaves it, as a user does.</summary>
     Private Shared Sub TypeDate(frm As Form, box As String, value As Date)
         Dim dt = DirectCast(frm.Controls.Find(box, True)(0), DateEdit)
@@ -108,20 +100,20 @@ Public Class PostMatingsTests
                                     DirectCast(f.Controls.Find("xluCS", True)(0), LookUpEdit).EditValue = 10
                                     TypeDate(f, "xdtStart", startDate)
                                     TypeDate(f, "xdtEnd", endDate)
-                                    Press(f, "xbtnMoveToGroup")
-                                    Press(f, "xbtnSave")
+                                    PolicyRunSetupTests.Press(f, "xbtnMoveToGroup")
+                                    PolicyRunSetupTests.Press(f, "xbtnSave")
                                 End Sub},
             {"frmMoveToGroup", Sub(f)
                                    f.Controls.OfType(Of ComboBox).Single().SelectedValue = 20L
                                    f.Controls.OfType(Of Button).Single(Function(b) b.Text = "OK").PerformClick()
                                End Sub},
             {"xfrmPostChoices", Sub(f)
-                                    Press(f, "xbtnSave")
-                                    Press(f, "xbtnExit")
+                                    PolicyRunSetupTests.Press(f, "xbtnSave")
+                                    PolicyRunSetupTests.Press(f, "xbtnExit")
                                 End Sub}}
         Using frm = CalculatedRun(herd), answering = Answer(jobs, messages)
-            Click(frm, "xbbiPostMatings")
-            Click(frm, "xbtnExportBullSelection")
+            MainWindowTests.Click(frm, "xbbiPostMatings")
+            MainWindowTests.Click(frm, "xbtnExportBullSelection")
         End Using
 
         ' Host IDs: C001 1, C002 2, B001 3, B003 7; season 10 is "Spring". C001's best bull is
@@ -143,14 +135,14 @@ Public Class PostMatingsTests
         Dim typed As Object = Nothing
         Dim jobs As New Dictionary(Of String, Action(Of Form)) From {
             {"xfrmPostMatings", Sub(f)
-                                    Press(f, "xbtnSelectNone")
-                                    Press(f, "xbtnMoveToGroup")
+                                    PolicyRunSetupTests.Press(f, "xbtnSelectNone")
+                                    PolicyRunSetupTests.Press(f, "xbtnMoveToGroup")
                                     TypeDate(f, "xdtStart", Registered.AddDays(1))
                                     typed = DirectCast(f.Controls.Find("xdtStart", True)(0), DateEdit).EditValue
-                                    Press(f, "xbtnExit")
+                                    PolicyRunSetupTests.Press(f, "xbtnExit")
                                 End Sub}}
         Using frm = CalculatedRun(herd), answering = Answer(jobs, messages)
-            Click(frm, "xbbiPostMatings")
+            MainWindowTests.Click(frm, "xbbiPostMatings")
         End Using
 
         Dim err = Function(what As clGPCommonMain.ErrMsgTypes) Replace(herd.GPMain.getResString("errmsg_" & CInt(what)), "[NL]", vbNewLine)

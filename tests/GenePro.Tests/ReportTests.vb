@@ -62,7 +62,7 @@ Public Class ReportTests
                 PolicyRunSetupTests.Press(frm, "xbtnCalc")
             End Using
             Using TestHerd.AnswerDialogs(answer)
-                DirectCast(GetType(xfrmPolicyRunSetup).GetProperty("xbbiPrintMatingList", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(frm), DevExpress.XtraBars.BarItem).PerformClick()
+                MainWindowTests.Click(frm, "xbbiPrintMatingList")
             End Using
         End Using
     End Sub
