@@ -1,4 +1,4 @@
-#Region "Imports"
+﻿#Region "Imports"
 Imports System.IO
 Imports System.Math
 Imports System.Globalization
@@ -388,11 +388,12 @@ Partial Public Class xfrmPolicyRunSetup
         xtabMain.SelectedTabPage = xtabResults
     End Sub
 
-    ''' <summary>The raw cow-by-bull table of the calculation.</summary>
+    ''' <summary>The raw cow-by-bull table of the calculation, a dialog of this form.</summary>
     Private Sub ShowPolicyRunTable(ByVal sender As Object, ByVal e As EventArgs) Handles xbtnShowRawData.Click
         If dsCalc.Calc.Rows.Count = 0 Then Exit Sub
-        Dim f As New xfrmPolicyRunTable(Me, dsCalc, bulls, xnumInbreeding.Value)
-        f.Show()
+        Using f As New xfrmPolicyRunTable(Me, dsCalc, bulls, xnumInbreeding.Value)
+            f.ShowDialog(Me)
+        End Using
     End Sub
 
     Private Sub xbbiPolicyRunTable_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles xbbiPolicyRunTable.ItemClick

@@ -103,17 +103,39 @@ Public Class CalculateMatingsTests
 
     ''' <summary>The error bits of each pair of the raw table, by cow and bull code.</summary>
     Private Shared Function Errors(frm As Form, ids As Dictionary(Of String, Integer)) As Dictionary(Of String, Integer)
-        PolicyRunSetupTests.Press(frm, "xbtnShowRawData")
-        Dim errs As New Dictionary(Of String, Integer)
-        Using table = Application.OpenForms.OfType(Of xfrmPolicyRunTable).Single()
-            Dim calc = MainWindowTests.Grid(table, "GridControl1")
-            For h = 0 To calc.RowCount - 1
-                Dim cow = ids.Single(Function(k) k.Value = CInt(calc.GetDataRow(h)("Cow"))).Key
-                errs(cow & "B001") = calc.GetDataRow(h)("b1err")
-                errs(cow & "B003") = calc.GetDataRow(h)("b2err")
-            Next
-        End Using
-        Return errs
+        Return InTable(Sub() PolicyRunSetupTests.Press(frm, "xbtnShowRawData"),
+                       Function(table)
+                           Dim errs As New Dictionary(Of String, Integer)
+                           Dim calc = MainWindowTests.Grid(table, "GridControl1")
+                           For h = 0 To calc.RowCount - 1
+                               Dim cow = ids.Single(Function(k) k.Value = CInt(calc.GetDataRow(h)("Cow"))).Key
+                               errs(cow & "B001") = calc.GetDataRow(h)("b1err")
+                               errs(cow & "B003") = calc.GetDataRow(h)("b2err")
+                           Next
+                           Return errs
+                       End Function)
+    End Function
+
+    ''' <summary>Opens the raw table, a dialog, through open; reads it with read from the dialog's loop, then presses its Exit.</summary>
+    Private Shared Function InTable(Of T)(open As Action, read As Func(Of xfrmPolicyRunTable, T)) As T
+        Dim result As T, err As Exception = Nothing
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   Dim table = Application.OpenForms.OfType(Of xfrmPolicyRunTable).FirstOrDefault()
+                                   If table Is Nothing OrElse Not table.Visible Then Return
+                                   timer.Stop()
+                                   Try
+                                       result = read(table)
+                                   Catch ex As Exception
+                                       err = ex
+                                   End Try
+                                   PolicyRunSetupTests.Press(table, "xbtnExit")
+                               End Sub
+        timer.Start()
+        open()
+        timer.Dispose()
+        If err IsNot Nothing Then Throw err
+        Return result
     End Function
 
     ' B003 carries myostatin; at 50% its calves by the clean cows (50%
@@ -206,8 +228,9 @@ Public Class CalculateMatingsTests
             Page(frm, "xtabCalc")
             MainWindowTests.Click(frm, "xbbiShowResults")
             Assert.Equal("xtabResults", DirectCast(frm.Controls.Find("xtabMain", True)(0), DevExpress.XtraTab.XtraTabControl).SelectedTabPage.Name)
-            MainWindowTests.Click(frm, "xbbiPolicyRunTable")
-            Application.OpenForms.OfType(Of xfrmPolicyRunTable).Single().Dispose()
+            Assert.Equal(3, InTable(Sub() MainWindowTests.Click(frm, "xbbiPolicyRunTable"), Function(table) MainWindowTests.Grid(table, "GridControl1").RowCount))
+            ' Exit closed the table.
+            Assert.Empty(Application.OpenForms.OfType(Of xfrmPolicyRunTable))
         End Using
     End Sub
 
