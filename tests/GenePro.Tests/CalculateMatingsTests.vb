@@ -178,6 +178,36 @@ Public Class CalculateMatingsTests
         End Using
     End Sub
 
+    ' Low, then High, ticked with the mouse on the Settings page's trait grid: both are saved with the run.
+    <Fact>
+    Public Sub LowThenHighTickedWithTheMouseAreSavedWithTheRun()
+        Dim herd As New TestHerd
+        Dim ids As Dictionary(Of String, Integer) = Nothing
+        Dim runID = MakeRun(herd, ids, {})
+        Using frm As New xfrmPolicyRunSetup(CInt(herd.Scalar("SELECT PolicyID FROM PolicyRuns WHERE ID=" & runID)))
+            frm.Show()
+            Page(frm, "xtabCalc")
+            Dim grid = DirectCast(frm.Controls.Find("xGCBlockHighLow", True)(0), DevExpress.XtraGrid.GridControl)
+            ClickCell(grid, "colBlockLow", 0)
+            ClickCell(grid, "colBlockHigh", 0)
+            Click(frm, "xbtnSave")
+        End Using
+        Assert.Equal("1:L;1:H", herd.Scalar("SELECT HighLowBlocks FROM PolicyRuns WHERE ID=" & runID))
+    End Sub
+
+    ''' <summary>A left click in the middle of the cell, through the grid's own mouse handling.</summary>
+    Friend Shared Sub ClickCell(grid As DevExpress.XtraGrid.GridControl, column As String, row As Integer)
+        Dim dgv = grid.Controls.OfType(Of DataGridView).Single()
+        Dim r = dgv.GetCellDisplayRectangle(dgv.Columns(column).Index, row, False)
+        Dim at As New MouseEventArgs(MouseButtons.Left, 1, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0)
+        dgv.Focus()
+        For Each handler In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
+            GetType(DataGridView).GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(dgv, {at})
+            Application.DoEvents()
+        Next
+        Application.DoEvents()
+    End Sub
+
     ''' <summary>Picks the cow's calf up in the matings grid and lets go of it on the bull in the bulls tree.</summary>
     Private Shared Sub MoveCow(frm As Form, cow As Integer, bull As Integer)
         Page(frm, "xtabMatings")

@@ -27,7 +27,11 @@ Namespace DevExpress.XtraGrid
         Public Const InvalidRowHandle As Integer = Integer.MinValue
         Friend ReadOnly Grid As New DataGridView
         Friend ReadOnly Footer As New Panel
-        Friend ReadOnly List As New BindingSource
+        ''' <summary>The rows shown: a BindingSource given as DataSource itself (a BindingSource over
+        ''' it would reset its rows at each change of the current row), else OwnList over the source.</summary>
+        Private ReadOnly OwnList As New BindingSource
+        Friend List As BindingSource = OwnList
+        Private mSource As Object
         Private mView As BaseView
         Private mDataMember As String = ""
         Private mInit As Integer
@@ -63,8 +67,12 @@ Namespace DevExpress.XtraGrid
             AddHandler Grid.DataError, Sub(s, e) e.ThrowException = False
             AddHandler Grid.MouseUp, Sub(s, e) OnMouseUp(New MouseEventArgs(e.Button, e.Clicks, e.X + Grid.Left, e.Y + Grid.Top, e.Delta))
             AddHandler Grid.MouseDown, Sub(s, e) OnMouseDown(New MouseEventArgs(e.Button, e.Clicks, e.X + Grid.Left, e.Y + Grid.Top, e.Delta))
-            AddHandler List.ListChanged, Sub(s, e) If View IsNot Nothing Then View.OnListChanged(e)
+            AddHandler List.ListChanged, AddressOf OnListChanged
             AddHandler Grid.CurrentCellChanged, Sub(s, e) If View IsNot Nothing Then View.OnFocusedRowChanged()
+        End Sub
+
+        Private Sub OnListChanged(ByVal sender As Object, ByVal e As ListChangedEventArgs)
+            If View IsNot Nothing Then View.OnListChanged(e)
         End Sub
 
         Private ReadOnly Property View As GridView
@@ -75,12 +83,20 @@ Namespace DevExpress.XtraGrid
 
         Public Property DataSource As Object
             Get
-                Return List.DataSource
+                Return mSource
             End Get
             Set(ByVal value As Object)
-                List.DataMember = ""
-                List.DataSource = value
-                If mDataMember <> "" Then List.DataMember = mDataMember
+                mSource = value
+                RemoveHandler List.ListChanged, AddressOf OnListChanged
+                List = If(mDataMember = "", TryCast(value, BindingSource), Nothing)
+                If List Is Nothing Then
+                    List = OwnList
+                    List.DataMember = ""
+                    List.DataSource = value
+                    If mDataMember <> "" Then List.DataMember = mDataMember
+                End If
+                AddHandler List.ListChanged, AddressOf OnListChanged
+                Grid.DataSource = List
                 If View IsNot Nothing Then View.OnDataSourceChanged()
             End Set
         End Property
@@ -91,7 +107,7 @@ Namespace DevExpress.XtraGrid
             End Get
             Set(ByVal value As String)
                 mDataMember = If(value, "")
-                If List.DataSource IsNot Nothing Then DataSource = List.DataSource
+                If mSource IsNot Nothing Then DataSource = mSource
             End Set
         End Property
 
