@@ -57,7 +57,8 @@ Partial Public Class xfrmPolicyRunSetup
 
     ''' <summary>
     ''' Fills the run's settings row, bulls, cows, blocked pairs and saved matings (none for
-    ''' run -1), shows its settings, and clears the results of the run shown before.
+    ''' run -1), shows its settings, and clears the results of the run shown before: the summary
+    ''' and the items that work on results follow this run's saved matings only.
     ''' </summary>
     Private Sub LoadRun(ByVal runID As Object)
         CurPolicyRunID = runID
@@ -94,7 +95,12 @@ Partial Public Class xfrmPolicyRunSetup
         dsBullMatings.Clear()
         dsCowMatings.Clear()
         dsEBVs.Clear()
+        dsResultSummary.Clear()
+        lblMaleUsed.Text = "0" : lblMaleNotUsed.Text = "0" : lblFemaleUsed.Text = "0" : lblFemaleNotUsed.Text = "0"
+        lblTotalCost.Text = "0" : lblAvgProp.Text = ""
         ShowSavedMatings()
+        EnablePostItems(Nothing, Nothing)
+        EnableReports(Nothing, Nothing)
 
         ShowCounts()
         Saved = True

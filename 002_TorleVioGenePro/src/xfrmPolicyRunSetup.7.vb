@@ -484,7 +484,10 @@ Partial Public Class xfrmPolicyRunSetup
     ''' the "not used" root: unpairs her); the right button on a mated cow offers to unpair her.
     ''' </summary>
     Private Sub xtlBulls_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles xtlBulls.MouseUp
-        Dim node As TreeListNode = xtlBulls.CalcHitInfo(e.Location).Node
+        Dim hit As DevExpress.XtraTreeList.TreeListHitInfo = xtlBulls.CalcHitInfo(e.Location)
+        ' A click on a node's expand button only opens or closes the node.
+        If hit.HitInfoType = DevExpress.XtraTreeList.HitInfoType.Button Then Exit Sub
+        Dim node As TreeListNode = hit.Node
         Dim wasDragging As Boolean = drag
         drag = False
         If node Is Nothing Then Exit Sub

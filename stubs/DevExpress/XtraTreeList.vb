@@ -93,8 +93,16 @@ End Namespace
 
 Namespace DevExpress.XtraTreeList
 
+    ''' <summary>What part of the tree a point is on: Button is a node's expand button.</summary>
+    Public Enum HitInfoType
+        None
+        Row
+        Button
+    End Enum
+
     Public Class TreeListHitInfo
         Public Property Node As TreeListNode
+        Public Property HitInfoType As HitInfoType
     End Class
 
     Public Class TreeList
@@ -163,9 +171,11 @@ Namespace DevExpress.XtraTreeList
             End Set
         End Property
 
-        ''' <summary>What lies at pt (in the tree's coordinates): the node there, if any.</summary>
+        ''' <summary>What lies at pt (in the tree's coordinates): the node there, if any, and whether pt is on its expand button.</summary>
         Public Function CalcHitInfo(ByVal pt As Point) As TreeListHitInfo
-            Return New TreeListHitInfo With {.Node = TryCast(GetNodeAt(pt), TreeListNode)}
+            Dim hit = HitTest(pt)
+            Dim kind = If(hit.Node Is Nothing, HitInfoType.None, If(hit.Location = TreeViewHitTestLocations.PlusMinus, HitInfoType.Button, HitInfoType.Row))
+            Return New TreeListHitInfo With {.Node = TryCast(GetNodeAt(pt), TreeListNode), .HitInfoType = kind}
         End Function
 
         Public Property TopVisibleNodeIndex As Integer

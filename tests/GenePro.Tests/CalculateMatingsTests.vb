@@ -47,16 +47,21 @@ Public Class CalculateMatingsTests
 
     ''' <summary>Opens the wizard on the run and clicks Calculate; the LP dialog closes by itself.</summary>
     Private Shared Function Calculate(herd As TestHerd, ByRef ids As Dictionary(Of String, Integer), ParamArray runSql() As String) As xfrmPolicyRunSetup
-        Dim runID = MakeRun(herd, ids, runSql)
-        ' The wizard starts on a policy and opens its first run.
-        Dim frm As New xfrmPolicyRunSetup(CInt(herd.Scalar("SELECT PolicyID FROM PolicyRuns WHERE ID=" & runID)))
-        frm.Show()
-        Page(frm, "xtabCalc")
+        Dim frm = Open(herd, ids, "xtabCalc", runSql)
         DirectCast(frm.Controls.Find("xnumP1", True)(0), SpinEdit).Value = 9
         DirectCast(frm.Controls.Find("xchkApproach1", True)(0), CheckEdit).Checked = True
         DirectCast(frm.Controls.Find("xchkInbreed", True)(0), CheckEdit).Checked = True
         DirectCast(frm.Controls.Find("xnumInbreeding", True)(0), SpinEdit).Value = 6.25D
         Click(frm, "xbtnCalc")
+        Return frm
+    End Function
+
+    ''' <summary>Makes the run and opens the wizard on its page; the wizard starts on a policy and opens its first run.</summary>
+    Private Shared Function Open(herd As TestHerd, ByRef ids As Dictionary(Of String, Integer), page As String, ParamArray runSql() As String) As xfrmPolicyRunSetup
+        Dim runID = MakeRun(herd, ids, runSql)
+        Dim frm As New xfrmPolicyRunSetup(CInt(herd.Scalar("SELECT PolicyID FROM PolicyRuns WHERE ID=" & runID)))
+        frm.Show()
+        CalculateMatingsTests.Page(frm, page)
         Return frm
     End Function
 
@@ -183,33 +188,83 @@ Public Class CalculateMatingsTests
     Public Sub LowThenHighTickedWithTheMouseAreSavedWithTheRun()
         Dim herd As New TestHerd
         Dim ids As Dictionary(Of String, Integer) = Nothing
-        Dim runID = MakeRun(herd, ids, {})
-        Using frm As New xfrmPolicyRunSetup(CInt(herd.Scalar("SELECT PolicyID FROM PolicyRuns WHERE ID=" & runID)))
-            frm.Show()
-            Page(frm, "xtabCalc")
-            Dim grid = DirectCast(frm.Controls.Find("xGCBlockHighLow", True)(0), DevExpress.XtraGrid.GridControl)
-            ClickCell(grid, "colBlockLow", 0)
-            ClickCell(grid, "colBlockHigh", 0)
+        Using frm = Open(herd, ids, "xtabCalc")
+            ClickCell(frm, "xGCBlockHighLow", "colBlockLow", 0)
+            ClickCell(frm, "xGCBlockHighLow", "colBlockHigh", 0)
             Click(frm, "xbtnSave")
         End Using
-        Assert.Equal("1:L;1:H", herd.Scalar("SELECT HighLowBlocks FROM PolicyRuns WHERE ID=" & runID))
+        Assert.Equal("1:L;1:H", herd.Scalar("SELECT HighLowBlocks FROM PolicyRuns"))
     End Sub
 
-    ''' <summary>A left click in the middle of the cell, through the grid's own mouse handling.</summary>
-    Friend Shared Sub ClickCell(grid As DevExpress.XtraGrid.GridControl, column As String, row As Integer)
-        Dim dgv = grid.Controls.OfType(Of DataGridView).Single()
-        Dim r = dgv.GetCellDisplayRectangle(dgv.Columns(column).Index, row, False)
+    ''' <summary>A left click in the middle of the grid's cell (of the row's indicator for column Nothing), through the grid's own mouse handling.</summary>
+    Private Shared Sub ClickCell(frm As Form, grid As String, column As String, row As Integer)
+        Dim dgv = frm.Controls.Find(grid, True)(0).Controls.OfType(Of DataGridView).Single()
+        Dim r = dgv.GetCellDisplayRectangle(If(column Is Nothing, -1, dgv.Columns(column).Index), row, False)
         Dim at As New MouseEventArgs(MouseButtons.Left, 1, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0)
         dgv.Focus()
         For Each handler In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
             GetType(DataGridView).GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(dgv, {at})
             Application.DoEvents()
         Next
-        Application.DoEvents()
     End Sub
 
-    ''' <summary>Picks the cow's calf up in the matings grid and lets go of it on the bull in the bulls tree.</summary>
-    Private Shared Sub MoveCow(frm As Form, cow As Integer, bull As Integer)
+    ' The wizard with the mouse: Remove after a click on the third cow's row indicator takes her out.
+    <Fact>
+    Public Sub RemoveAfterARowIndicatorClickRemovesThatRow()
+        Dim ids As Dictionary(Of String, Integer) = Nothing
+        Using frm = Open(New TestHerd, ids, "xtabFemales")
+            Dim cows = MainWindowTests.Grid(frm, "xGCCows")
+            Dim third = cows.GetDataRow(2)("Animal")
+            ClickCell(frm, "xGCCows", Nothing, 2)
+            PolicyRunSetupTests.Press(frm, "xbtnRemoveCows")
+            Assert.Equal(2, cows.RowCount)
+            Assert.DoesNotContain(third, Enumerable.Range(0, 2).Select(Function(h) cows.GetDataRow(h)("Animal")))
+        End Using
+    End Sub
+
+    ' A click on a bull's expand button, with C003 picked up in the matings grid, moves her nowhere.
+    <Fact>
+    Public Sub AClickOnATreesExpandButtonMovesNoCow()
+        Dim ids As Dictionary(Of String, Integer) = Nothing
+        Using frm = Calculate(New TestHerd, ids)
+            MoveCow(frm, ids("C003"), ids("B001"), onButton:=True)
+            Assert.Equal({ids("C001")}, Matings(frm)(ids("B001")))
+            Assert.Equal({ids("C003")}, Matings(frm)(ids("B003")))
+        End Using
+    End Sub
+
+    ' A new run made after a calculation shows no results, and the items that work on results are
+    ' disabled until it is calculated.
+    <Fact>
+    Public Sub ANewRunShowsNoResultsOfTheRunBefore()
+        Dim ids As Dictionary(Of String, Integer) = Nothing
+        Using frm = Calculate(New TestHerd, ids)
+            Dim named = False
+            Using TestHerd.AnswerDialogs(Function(f)
+                                             If Not TypeOf f Is xfrmNewPolicyRun OrElse named Then Return False
+                                             named = True
+                                             f.BeginInvoke(New MethodInvoker(Sub()
+                                                                                 f.Controls.Find("xtxtName", True)(0).Text = "Winter"
+                                                                                 PolicyRunSetupTests.Press(f, "xbtnOK")
+                                                                             End Sub))
+                                             Return True
+                                         End Function)
+                PolicyRunSetupTests.Press(frm, "xbtnAddPolicyRun")
+            End Using
+            Assert.Equal("Winter", frm.Controls.Find("xtxtName", True)(0).Text)
+            Assert.Equal(0, MainWindowTests.Grid(frm, "xGCMain").RowCount)
+            Assert.Equal("0", frm.Controls.Find("lblMaleUsed", True)(0).Text)
+            For Each item In {"xbbiPostMatings", "xbtnExportBullSelection", "xbbiShowResults", "xbbiPolicyRunTable", "xbbiPrintSummary"}
+                Assert.False(MainWindowTests.BarItem(frm, item).Enabled, item)
+            Next
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Picks the cow's calf up in the matings grid and lets go of it on the bull in the bulls tree
+    ''' (with onButton, on the bull's expand button).
+    ''' </summary>
+    Private Shared Sub MoveCow(frm As Form, cow As Integer, bull As Integer, Optional onButton As Boolean = False)
         Page(frm, "xtabMatings")
         Dim mouseUp = GetType(Control).GetMethod("OnMouseUp", BindingFlags.Instance Or BindingFlags.NonPublic)
         Dim calves = MainWindowTests.Grid(frm, "xGVMatings")
@@ -217,7 +272,9 @@ Public Class CalculateMatingsTests
         mouseUp.Invoke(frm.Controls.Find("xGVMatings", True)(0), {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
         Dim tree = DirectCast(frm.Controls.Find("xtlBulls", True)(0), TreeList)
         Dim node = tree.Nodes(0).Nodes.Cast(Of TreeListNode).Single(Function(n) CInt(n.GetValue("ID")) = bull)
-        mouseUp.Invoke(tree, {New MouseEventArgs(MouseButtons.Left, 1, node.Bounds.X + 2, node.Bounds.Y + node.Bounds.Height \ 2, 0)})
+        Dim y = node.Bounds.Y + node.Bounds.Height \ 2
+        Dim x = If(onButton, Enumerable.Range(0, node.Bounds.X).First(Function(px) tree.HitTest(px, y).Location = TreeViewHitTestLocations.PlusMinus), node.Bounds.X + 2)
+        mouseUp.Invoke(tree, {New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)})
     End Sub
 
     ''' <summary>Clicks the button, answering any dialog.</summary>

@@ -88,9 +88,13 @@ Public Class MainWindowTests
         DirectCast(frm.Controls.Find(name, True)(0), DevExpress.XtraEditors.CheckEdit).Checked = True
     End Sub
 
-    Friend Shared Sub Click(frm As Form, barItem As String)
-        DirectCast(frm.GetType().GetProperty(barItem, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).GetValue(frm), DevExpress.XtraBars.BarItem).PerformClick()
+    Friend Shared Sub Click(frm As Form, item As String)
+        BarItem(frm, item).PerformClick()
     End Sub
+
+    Friend Shared Function BarItem(frm As Form, item As String) As DevExpress.XtraBars.BarItem
+        Return DirectCast(frm.GetType().GetProperty(item, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).GetValue(frm), DevExpress.XtraBars.BarItem)
+    End Function
 
     <Fact>
     Public Sub MalesOnlyListsOnlyTheMales()

@@ -69,6 +69,11 @@ Namespace DevExpress.XtraGrid
             AddHandler Grid.MouseDown, Sub(s, e) OnMouseDown(New MouseEventArgs(e.Button, e.Clicks, e.X + Grid.Left, e.Y + Grid.Top, e.Delta))
             AddHandler List.ListChanged, AddressOf OnListChanged
             AddHandler Grid.CurrentCellChanged, Sub(s, e) If View IsNot Nothing Then View.OnFocusedRowChanged()
+            ' A click on a row's indicator focuses the row.
+            AddHandler Grid.MouseDown, Sub(s, e)
+                                           Dim hit = Grid.HitTest(e.X, e.Y)
+                                           If hit.Type = DataGridViewHitTestType.RowHeader AndAlso View IsNot Nothing Then View.FocusedRowHandle = hit.RowIndex
+                                       End Sub
         End Sub
 
         Private Sub OnListChanged(ByVal sender As Object, ByVal e As ListChangedEventArgs)
