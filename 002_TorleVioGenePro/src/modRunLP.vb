@@ -30,13 +30,22 @@ Module modRunLP
             Case lpsolve_msgmask.MSG_MILPFEASIBLE
                 ' Restarts the count for each new solve. Every improved solution then adds one.
                 SolutionCount = 1
-                frm.lblInfo.Text = varGPMain.getResString(267) & " (" & Round(get_objective(lp), 2) & "), " & varGPMain.getResString(269)
+                ShowInfo(varGPMain.getResString(267) & " (" & Round(get_objective(lp), 2) & "), " & varGPMain.getResString(269))
             Case lpsolve_msgmask.MSG_MILPBETTER
                 SolutionCount = SolutionCount + 1
-                frm.lblInfo.Text = varGPMain.getResString(268) & " (#" & SolutionCount & " = " & Round(get_objective(lp), 2) & "), " & varGPMain.getResString(269)
+                ShowInfo(varGPMain.getResString(268) & " (#" & SolutionCount & " = " & Round(get_objective(lp), 2) & "), " & varGPMain.getResString(269))
             Case lpsolve_msgmask.MSG_LPOPTIMAL
-                frm.lblInfo.Text = ""
+                ShowInfo("")
         End Select
+    End Sub
+    ''' <summary>
+    ''' lp_solve calls msgfunc on the solve thread; the text goes to the dialog's own thread, which
+    ''' owns the label. Set from the solve thread it raced the label's painting, and Mono answers an
+    ''' exception in a paint by closing every form, the wizard whose calculation runs among them.
+    ''' </summary>
+    Private Sub ShowInfo(ByVal text As String)
+        Dim dialog As xfrmRunLP = frm
+        dialog.BeginInvoke(New MethodInvoker(Sub() If Not dialog.IsDisposed Then dialog.lblInfo.Text = text))
     End Sub
     Public Sub Init()
         lpsolve = New lpsolve55
