@@ -1,4 +1,4 @@
-﻿#Region "Imports"
+#Region "Imports"
 Imports System.IO
 Imports System.Math
 Imports System.Globalization
