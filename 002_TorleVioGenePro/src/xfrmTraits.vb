@@ -15,6 +15,8 @@ Public Class xfrmTraits
     Public Sub New(ByVal PolicyID As Object)
         InitializeComponent()
         oleCon.ConnectionString = varGPMain.ConString
+        ' A change the grid makes to the focused trait shows in the distribution too.
+        AddHandler dsBPTraits.BreedPolicyTraits.ColumnChanged, AddressOf ShowTrait
         ReloadPolicies(PolicyID)
     End Sub
 
@@ -90,12 +92,14 @@ Public Class xfrmTraits
     Private Sub xucDist_RangesChanged(ByVal Use As Boolean, ByVal Warn As Boolean, ByVal Priority As Integer, ByVal min As Double, ByVal Optimal As Double, ByVal max As Double) Handles xucDist.RangesChanged
         Dim dr As DataRow = xGVTraits.GetDataRow(xGVTraits.FocusedRowHandle)
         If loading OrElse dr Is Nothing Then Exit Sub
+        loading = True
         dr("Used") = Use And dr("CanInclude")
         dr("Warn") = Warn
         dr("Priority") = Priority
         dr("MinVal") = min
         dr("Optimal") = Optimal
         dr("MaxVal") = max
+        loading = False
     End Sub
 
     ''' <summary>

@@ -37,4 +37,22 @@ Public Class BreedPolicyTests
         Assert.Equal(20L, CLng(herd.Scalar("SELECT Count(*) FROM BreedPolicyTraits")))
     End Sub
 
+    ' Include ticked with the mouse in the trait grid stays when a weight is then chosen in the side panel.
+    <Fact>
+    Public Sub IncludeTickedInTheGridStaysWhenAWeightIsChosenInThePanel()
+        Dim herd As New TestHerd
+        Using frm As New xfrmTraits(Nothing)
+            frm.Show()
+            frm.Controls.Find("xtxtName", True)(0).Text = "Panel"
+            DirectCast(frm.Controls.Find("xbtnAdd", True)(0), Button).PerformClick()
+            Application.DoEvents()
+            CalculateMatingsTests.ClickCell(frm, "xGCTraits", "colUsed", 1)
+            Dim weight = DirectCast(frm.Controls.Find("xluPriority", True)(0), ComboBox)
+            weight.SelectedIndex = weight.FindStringExact("High")
+            Dim row = MainWindowTests.Grid(frm, "xGCTraits").GetDataRow(1)
+            Assert.True(CBool(row("Used")))
+            Assert.Equal(2, CInt(row("Priority")))
+        End Using
+    End Sub
+
 End Class

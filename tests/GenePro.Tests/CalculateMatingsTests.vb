@@ -197,7 +197,7 @@ Public Class CalculateMatingsTests
     End Sub
 
     ''' <summary>A left click in the middle of the grid's cell (of the row's indicator for column Nothing), through the grid's own mouse handling.</summary>
-    Private Shared Sub ClickCell(frm As Form, grid As String, column As String, row As Integer)
+    Friend Shared Sub ClickCell(frm As Form, grid As String, column As String, row As Integer)
         Dim dgv = frm.Controls.Find(grid, True)(0).Controls.OfType(Of DataGridView).Single()
         Dim r = dgv.GetCellDisplayRectangle(If(column Is Nothing, -1, dgv.Columns(column).Index), row, False)
         Dim at As New MouseEventArgs(MouseButtons.Left, 1, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0)
