@@ -301,7 +301,7 @@ Public Class xucTraitDistribution
         If xnumMinPersentile.ContainsFocus Then SetPersentile(True, xnumMinPersentile.Value)
     End Sub
     Private Sub xnumMaxPersentile_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles xnumMaxPersentile.EditValueChanged
-        If xnumMaxPersentile.ContainsFocus Then SetPersentile(True, xnumMaxPersentile.Value)
+        If xnumMaxPersentile.ContainsFocus Then SetPersentile(False, xnumMaxPersentile.Value)
     End Sub
     Public Sub SetStdANDPercentile()
         Dim SetMin = False, SetMax = False

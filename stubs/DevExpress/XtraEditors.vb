@@ -488,12 +488,29 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
+        ' As in DevExpress, a click on a spin button takes the focus.
         Public Overrides Sub UpButton()
+            Focus()
             If Not Properties.ReadOnly Then MyBase.UpButton()
         End Sub
 
         Public Overrides Sub DownButton()
+            Focus()
             If Not Properties.ReadOnly Then MyBase.DownButton()
+        End Sub
+
+        ' Mono sets ChangingText before it writes the text; when the text stays the same, no
+        ' TextChanged clears it and the user's next key would not count as an edit.
+        Protected Overrides Sub UpdateEditText()
+            MyBase.UpdateEditText()
+            ChangingText = False
+        End Sub
+
+        ' What was typed counts while the box still has the focus, as in DevExpress, not only
+        ' once Mono takes it after the focus has gone.
+        Protected Overrides Sub OnLeave(ByVal e As EventArgs)
+            If UserEdit Then ValidateEditText()
+            MyBase.OnLeave(e)
         End Sub
 
         Protected Overrides Sub OnValueChanged(ByVal e As EventArgs)

@@ -55,4 +55,31 @@ Public Class BreedPolicyTests
         End Using
     End Sub
 
+    ' Numbers typed into the side panel's boxes and left with Tab reach the trait's row: a one-key
+    ' maximum; then 70 in the maximum's "% <" box, which sets the maximum aim to the value that
+    ' 30% of the cows reach (1.0 of CE Dir's 1.0, 2.0, 4.0) and leaves the minimum alone.
+    <Fact>
+    Public Sub NumbersTypedIntoThePanelReachTheTraitsRow()
+        Dim herd As New TestHerd
+        herd.Sync()
+        Using frm As New xfrmTraits(Nothing)
+            frm.Show()
+            frm.Controls.Find("xtxtName", True)(0).Text = "Typed"
+            DirectCast(frm.Controls.Find("xbtnAdd", True)(0), Button).PerformClick()
+            Application.DoEvents()
+            Dim type = Sub(name As String, text As String)
+                           Dim box = frm.Controls.Find(name, True)(0)
+                           box.Select()
+                           box.Controls.OfType(Of TextBox).Single().Text = text
+                           frm.SelectNextControl(box, True, True, True, True)
+                       End Sub
+            Dim row = MainWindowTests.Grid(frm, "xGCTraits").GetDataRow(0)
+            type("xnumMax", "3")
+            Assert.Equal(3.0, CDbl(row("MaxVal")))
+            type("xnumMaxPersentile", "70")
+            Assert.Equal(1.0, CDbl(row("MaxVal")))
+            Assert.Equal(0.0, CDbl(row("MinVal")))
+        End Using
+    End Sub
+
 End Class
