@@ -37,15 +37,21 @@ Public Class BreedPolicyTests
         Assert.Equal(20L, CLng(herd.Scalar("SELECT Count(*) FROM BreedPolicyTraits")))
     End Sub
 
+    ''' <summary>Opens the editor on a new policy of that name.</summary>
+    Private Shared Function NewPolicy(name As String) As xfrmTraits
+        Dim frm As New xfrmTraits(Nothing)
+        frm.Show()
+        frm.Controls.Find("xtxtName", True)(0).Text = name
+        DirectCast(frm.Controls.Find("xbtnAdd", True)(0), Button).PerformClick()
+        Application.DoEvents()
+        Return frm
+    End Function
+
     ' Include ticked with the mouse in the trait grid stays when a weight is then chosen in the side panel.
     <Fact>
     Public Sub IncludeTickedInTheGridStaysWhenAWeightIsChosenInThePanel()
         Dim herd As New TestHerd
-        Using frm As New xfrmTraits(Nothing)
-            frm.Show()
-            frm.Controls.Find("xtxtName", True)(0).Text = "Panel"
-            DirectCast(frm.Controls.Find("xbtnAdd", True)(0), Button).PerformClick()
-            Application.DoEvents()
+        Using frm = NewPolicy("Panel")
             CalculateMatingsTests.ClickCell(frm, "xGCTraits", "colUsed", 1)
             Dim weight = DirectCast(frm.Controls.Find("xluPriority", True)(0), ComboBox)
             weight.SelectedIndex = weight.FindStringExact("High")
@@ -62,11 +68,7 @@ Public Class BreedPolicyTests
     Public Sub NumbersTypedIntoThePanelReachTheTraitsRow()
         Dim herd As New TestHerd
         herd.Sync()
-        Using frm As New xfrmTraits(Nothing)
-            frm.Show()
-            frm.Controls.Find("xtxtName", True)(0).Text = "Typed"
-            DirectCast(frm.Controls.Find("xbtnAdd", True)(0), Button).PerformClick()
-            Application.DoEvents()
+        Using frm = NewPolicy("Typed")
             Dim type = Sub(name As String, text As String)
                            Dim box = frm.Controls.Find(name, True)(0)
                            box.Select()
