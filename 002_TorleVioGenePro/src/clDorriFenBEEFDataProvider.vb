@@ -121,6 +121,7 @@ Public Class clDorriFenBEEFDataProvider
             End If
             reader.Close()
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
         End Try
 
         'Is the debug herd active
@@ -443,10 +444,11 @@ Public Class clDorriFenBEEFDataProvider
         Next
 
         'Load the dummy data
-        For Dummy = 0 To AniList.Count - 1
+        Dim HerdParents As New ArrayList(AniList.Values)
+        For Dummy = 0 To HerdParents.Count - 1
             ' i = 0 takes the dam and i = 1 the sire. tmpSire holds either parent.
             For i = 0 To 1
-                tmpSire = AniList.GetByIndex(Dummy)(i)
+                tmpSire = HerdParents(Dummy)(i)
                 ' A parent missing from the herd is fetched by ID alone, with no databank filter.
                 ' Unknown IDs such as -1 are also queried once and then stored.
                 If Not AniList.ContainsKey(tmpSire) Then
@@ -1168,13 +1170,14 @@ Public Class clDorriFenBEEFDataProvider
 
 #Region " ShowGroupMove "
     Public Sub ShowGroupMove(ByRef form As Form, ByRef Anis As ArrayList) Implements clDataProvider.ShowGroupMove
+        Dim Cmd As OleDbCommand = Nothing
         Try
 
             Dim i As Integer
             Dim d As Integer
             Dim s As Integer
             Dim vList As New ArrayList
-            Dim Cmd As OleDbCommand = New OleDbCommand("", GetNewCon)
+            Cmd = New OleDbCommand("", GetNewCon)
             Dim rdr As OleDbDataReader
 
             'Create value list
@@ -1209,6 +1212,8 @@ Public Class clDorriFenBEEFDataProvider
             frm.Dispose()
         Catch ex As Exception
             MsgBox("Unable to initiate DorriFen Group Move Window" & vbNewLine & vbNewLine & ex.Message, MsgBoxStyle.Critical, "Error!")
+        Finally
+            If Cmd IsNot Nothing Then Cmd.Connection.Close()
         End Try
 
     End Sub
@@ -1283,6 +1288,7 @@ Public Class clDorriFenBEEFDataProvider
                 End With
             Next
             Trans.Commit()
+            PostChoices = True
 
             'Show success message
             varGPMain.ShowMessage(clGPCommonMain.MessageTypes.ActionSuccessfull, Nothing)
@@ -1295,6 +1301,7 @@ Public Class clDorriFenBEEFDataProvider
                 Trans.Rollback()
             Catch ex2 As Exception
             End Try
+            ChoiceCmd.Connection.Close()
             Return False
         End Try
         ChoiceCmd.Connection.Close()
