@@ -19,7 +19,7 @@ Public Class clDorriFenWebClient
         Dim result() As Char
         Dim strRes As String
         Dim strBuff As String
-        Dim MyHttpWResponse As HttpWebResponse
+        Dim MyHttpWResponse As HttpWebResponse = Nothing
         Dim StreamIN As IO.StreamReader
         Dim exp As Exception
 
@@ -55,6 +55,7 @@ Public Class clDorriFenWebClient
 
 
         Catch ex As Exception
+            If Not (MyHttpWResponse Is Nothing) Then MyHttpWResponse.Close()
             strRes = ""
             If ShowError Then varGPMain.ShowError(ex)
         End Try
@@ -79,7 +80,7 @@ Public Class clDorriFenWebClient
         Dim totalSize As Integer
         Dim frmM As New frmMessage
         Dim mRF As Net.HttpWebRequest
-        Dim MyHttpWResponse As HttpWebResponse
+        Dim MyHttpWResponse As HttpWebResponse = Nothing
         Dim instream As IO.Stream
         Dim streamIN As IO.BinaryReader
 
@@ -136,6 +137,7 @@ Public Class clDorriFenWebClient
         Catch ex As Exception
             If Not (fstreamOUT Is Nothing) Then fstreamOUT.Close()
             If Not (streamOUT Is Nothing) Then streamOUT.Close()
+            If Not (MyHttpWResponse Is Nothing) Then MyHttpWResponse.Close()
             msg = ""
         End Try
 
