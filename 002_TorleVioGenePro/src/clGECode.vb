@@ -59,16 +59,16 @@ Public Class BullChoiceSorter : Implements IComparer
         pDesc = Descending
     End Sub
     Public Function Compare(ByVal x As Object, ByVal y As Object) As Integer Implements IComparer.Compare
-        ' Any failure, such as a missing Difference member, a non-numeric value or a
-        ' difference beyond the Integer range, returns 0 and treats the pair as equal.
+        ' Any failure, such as a missing Difference member or a non-numeric value,
+        ' returns 0 and treats the pair as equal.
         Try
 
             If pDesc Then
-                ' CInt rounds the difference to a whole number, so scores closer than 0.5
-                ' compare as equal, e.g. 3.2 vs 3.6 gives 0.
-                Return CInt(CDbl(y.Difference) - CDbl(x.Difference))
+                ' The Difference values are compared directly, so scores that differ
+                ' by any amount keep their order.
+                Return CDbl(y.Difference).CompareTo(CDbl(x.Difference))
             Else
-                Return CInt(CDbl(x.Difference) - CDbl(y.Difference))
+                Return CDbl(x.Difference).CompareTo(CDbl(y.Difference))
             End If
 
         Catch
