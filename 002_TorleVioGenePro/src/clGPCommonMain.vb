@@ -79,6 +79,14 @@ Public Class clGPCommonMain
 
         ' ActiveDB reads this same field, so the herd name query below must come after it.
         mvar_herdID = data.GetHerdID
+        ' The upgrade to version 1 gave the policy runs herd ID 0, as the herd was not known yet.
+        If policyRunsNeedHerd Then
+            Dim updCmd As New OleDbCommand("UPDATE PolicyRuns SET HerdID=? WHERE HerdID=0", GetNewCon)
+            updCmd.Parameters.Add("HerdID", OleDbType.Integer).Value = ActiveDB
+            updCmd.ExecuteNonQuery()
+            updCmd.Connection.Close()
+            policyRunsNeedHerd = False
+        End If
 
         Dim dbCon As New OleDbCommand("SELECT Name FROM Herds WHERE ID=" & ActiveDB, GetNewCon)
         ' When no herd has this ID, ExecuteScalar returns Nothing and herdName becomes Nothing
@@ -176,7 +184,11 @@ Public Class clGPCommonMain
             End If
 
             If AlsoLCase Then
-                str = Replace(str, LCase(translatee), LCase(translate))
+                If Right(translatee, 1) = "~" Then
+                    str = Trim(Replace(str & " ", LCase(Mid(translatee, 1, Len(translatee) - 1)) & " ", LCase(translate) & " "))
+                Else
+                    str = Replace(str, LCase(translatee), LCase(translate))
+                End If
             End If
         Next
     End Sub
@@ -933,6 +945,7 @@ SkipRow:
     ''' </summary>
     Private cmd As OleDbCommand
     Private trans As OleDbTransaction
+    Private policyRunsNeedHerd As Boolean = False
 
     Private Function GetDBVer() As Integer
         ' Any failure here gives 0. The first query only checks for the OwnerAnimal column
@@ -993,6 +1006,7 @@ SkipRow:
         cmd.ExecuteNonQuery()
 
         EndDBVerUpdate(1)
+        policyRunsNeedHerd = True
     End Sub
 
     Private Sub UpdateDBToVer2()
@@ -1512,54 +1526,60 @@ SkipRow:
 
     Private Sub UpdateDB()
         Dim i As Integer
-        ' An exception from any step leaves this method early with that step's transaction
-        ' uncommitted. It also propagates out of the constructor.
+        ' An exception from any step rolls back that step's transaction and closes the
+        ' connection. It also propagates out of the constructor.
         cmd = New OleDbCommand("", GetNewCon)
+        Try
 
-        ' Each step below reads the version again, so one pass takes a database from any older
-        ' version up to 26. At version 24 the step to 25 runs, then the next line reads 25 and
-        ' runs the step to 26. A new step must be added after the last line, and the 26 here
-        ' raised with it. A database already above 26 matches no line and is left as it is.
-        If GetDBVer() <> 26 Then
-            If GetDBVer() = 0 Then UpdateDBToVer1()
-            If GetDBVer() = 1 Then UpdateDBToVer2()
-            If GetDBVer() = 2 Then UpdateDBToVer3()
-            If GetDBVer() = 3 Then UpdateDBToVer4()
-            If GetDBVer() = 4 Then UpdateDBToVer5()
-            If GetDBVer() = 5 Then UpdateDBToVer6()
-            If GetDBVer() = 6 Then UpdateDBToVer7()
-            If GetDBVer() = 7 Then UpdateDBToVer8()
-            If GetDBVer() = 8 Then UpdateDBToVer9()
-            If GetDBVer() = 9 Then UpdateDBToVer10()
-            If GetDBVer() = 10 Then UpdateDBToVer11()
-            If GetDBVer() = 11 Then UpdateDBToVer12()
-            If GetDBVer() = 12 Then UpdateDBToVer13()
-            If GetDBVer() = 13 Then UpdateDBToVer14()
-            If GetDBVer() = 14 Then UpdateDBToVer15()
-            If GetDBVer() = 15 Then UpdateDBToVer16()
-            If GetDBVer() = 16 Then UpdateDBToVer17()
-            If GetDBVer() = 17 Then UpdateDBToVer18()
-            If GetDBVer() = 18 Then UpdateDBToVer19()
-            If GetDBVer() = 19 Then UpdateDBToVer20()
-            If GetDBVer() = 20 Then UpdateDBToVer21()
-            If GetDBVer() = 21 Then UpdateDBToVer22()
-            If GetDBVer() = 22 Then UpdateDBToVer23()
-            If GetDBVer() = 23 Then UpdateDBToVer24()
-            If GetDBVer() = 24 Then UpdateDBToVer25()
-            If GetDBVer() = 25 Then UpdateDBToVer26()
-        End If
+            ' Each step below reads the version again, so one pass takes a database from any older
+            ' version up to 26. At version 24 the step to 25 runs, then the next line reads 25 and
+            ' runs the step to 26. A new step must be added after the last line, and the 26 here
+            ' raised with it. A database already above 26 matches no line and is left as it is.
+            If GetDBVer() <> 26 Then
+                If GetDBVer() = 0 Then UpdateDBToVer1()
+                If GetDBVer() = 1 Then UpdateDBToVer2()
+                If GetDBVer() = 2 Then UpdateDBToVer3()
+                If GetDBVer() = 3 Then UpdateDBToVer4()
+                If GetDBVer() = 4 Then UpdateDBToVer5()
+                If GetDBVer() = 5 Then UpdateDBToVer6()
+                If GetDBVer() = 6 Then UpdateDBToVer7()
+                If GetDBVer() = 7 Then UpdateDBToVer8()
+                If GetDBVer() = 8 Then UpdateDBToVer9()
+                If GetDBVer() = 9 Then UpdateDBToVer10()
+                If GetDBVer() = 10 Then UpdateDBToVer11()
+                If GetDBVer() = 11 Then UpdateDBToVer12()
+                If GetDBVer() = 12 Then UpdateDBToVer13()
+                If GetDBVer() = 13 Then UpdateDBToVer14()
+                If GetDBVer() = 14 Then UpdateDBToVer15()
+                If GetDBVer() = 15 Then UpdateDBToVer16()
+                If GetDBVer() = 16 Then UpdateDBToVer17()
+                If GetDBVer() = 17 Then UpdateDBToVer18()
+                If GetDBVer() = 18 Then UpdateDBToVer19()
+                If GetDBVer() = 19 Then UpdateDBToVer20()
+                If GetDBVer() = 20 Then UpdateDBToVer21()
+                If GetDBVer() = 21 Then UpdateDBToVer22()
+                If GetDBVer() = 22 Then UpdateDBToVer23()
+                If GetDBVer() = 23 Then UpdateDBToVer24()
+                If GetDBVer() = 24 Then UpdateDBToVer25()
+                If GetDBVer() = 25 Then UpdateDBToVer26()
+            End If
 
-        ' Runs on every start, whether or not an upgrade ran. It replaces NULLs with 0 in
-        ' trait columns t1 to t45 and a1 to a45, and expects all of those columns to exist.
-        For i = 1 To 45
-            cmd.CommandText = "UPDATE AnimalDetails SET t" & i & "=0 WHERE IsNull(t" & i & ")"
-            cmd.ExecuteNonQuery()
-            cmd.CommandText = "UPDATE AnimalDetails SET a" & i & "=0 WHERE IsNull(a" & i & ")"
-            cmd.ExecuteNonQuery()
-        Next
+            ' Runs on every start, whether or not an upgrade ran. It replaces NULLs with 0 in
+            ' trait columns t1 to t45 and a1 to a45, and expects all of those columns to exist.
+            For i = 1 To 45
+                cmd.CommandText = "UPDATE AnimalDetails SET t" & i & "=0 WHERE IsNull(t" & i & ")"
+                cmd.ExecuteNonQuery()
+                cmd.CommandText = "UPDATE AnimalDetails SET a" & i & "=0 WHERE IsNull(a" & i & ")"
+                cmd.ExecuteNonQuery()
+            Next
 
-        cmd.Connection.Close()
-        cmd = Nothing
+        Catch
+            If Not trans Is Nothing AndAlso Not trans.Connection Is Nothing Then trans.Rollback()
+            Throw
+        Finally
+            cmd.Connection.Close()
+            cmd = Nothing
+        End Try
     End Sub
 
 #End Region
