@@ -1,4 +1,5 @@
 Imports System.Data.OleDb
+Imports System.Collections.Generic
 
 Public Class clInbreed
 
@@ -64,6 +65,31 @@ Public Class clInbreed
         End If
     End Sub
 
+    ''' <summary>
+    ''' Returns the rows reordered so that every known parent comes before its offspring.
+    ''' </summary>
+    Private Function OrderParentsFirst(rows As ArrayList) As ArrayList
+        Dim ordered As New ArrayList
+        Dim placed As New HashSet(Of Integer)
+        Dim added As Boolean = True
+        While added And ordered.Count < rows.Count
+            added = False
+            For Each r As Object In rows
+                If Not placed.Contains(CInt(r(0))) AndAlso
+                   (CInt(r(1)) = -1 OrElse placed.Contains(CInt(r(1)))) AndAlso
+                   (CInt(r(2)) = -1 OrElse placed.Contains(CInt(r(2)))) Then
+                    ordered.Add(r)
+                    placed.Add(CInt(r(0)))
+                    added = True
+                End If
+            Next
+        End While
+        For Each r As Object In rows
+            If Not placed.Contains(CInt(r(0))) Then ordered.Add(r)
+        Next
+        Return ordered
+    End Function
+
     Public Function CalcNewInbreedPerc(
         ByRef cmd As OleDb.OleDbCommand,
         DamID As Integer,
@@ -98,15 +124,17 @@ Public Class clInbreed
             Dim parentSireID As Integer
             Dim reader As OleDb.OleDbDataReader
 
-            ' Oldest generation first, and each ID is kept only at its deepest position.
-            ' Parents therefore always come before their offspring, which the table below
-            ' depends on.
+            ' Oldest generation first, and each ID is kept once, with parents taken from any
+            ' copy that knows them. The rows are then ordered so parents always come before
+            ' their offspring, which the table below depends on.
             For j = Generations To 1 Step -1
                 For Each Row As Object In anis.Keys
                     If anis(Row)(0) = j Then
                         NoTree = False
                         For i = 0 To rows.Count - 1
                             If rows(i)(0) = anis(Row)(1) Then
+                                If rows(i)(1) = -1 Then rows(i)(1) = anis(Row)(2)
+                                If rows(i)(2) = -1 Then rows(i)(2) = anis(Row)(3)
                                 NoTree = True
                                 Exit For
                             End If
@@ -117,6 +145,8 @@ Public Class clInbreed
                     End If
                 Next
             Next
+
+            rows = OrderParentsFirst(rows)
 
             ' Sire and dam go last because they are the youngest rows. This lookup caches {-1,
             ' -1} when no row exists.
