@@ -118,50 +118,53 @@ Public Class clMAPIFileMailer
         ElseIf varGPMain.data.MailType = 1 Then
 
             'create mail
-            Dim sndMail As New System.Net.Mail.MailMessage()
+            Using sndMail As New System.Net.Mail.MailMessage()
 
-            'create smtp client
-            Dim smtp As New System.Net.Mail.SmtpClient(varGPMain.data.SMTPSettings.Host, _
-                                                       varGPMain.data.SMTPSettings.Port)
+                'create smtp client
+                Using smtp As New System.Net.Mail.SmtpClient(varGPMain.data.SMTPSettings.Host, _
+                                                               varGPMain.data.SMTPSettings.Port)
 
-            ' This must come before Credentials, because setting it to False afterwards clears
-            ' them.
-            smtp.UseDefaultCredentials = False
-            smtp.Credentials = New System.Net.NetworkCredential(varGPMain.data.SMTPSettings.UserName, _
-                                                                varGPMain.data.SMTPSettings.UserPW)
-            smtp.EnableSsl = varGPMain.data.SMTPSettings.UseSSL
+                    ' This must come before Credentials, because setting it to False afterwards clears
+                    ' them.
+                    smtp.UseDefaultCredentials = False
+                    smtp.Credentials = New System.Net.NetworkCredential(varGPMain.data.SMTPSettings.UserName, _
+                                                                        varGPMain.data.SMTPSettings.UserPW)
+                    smtp.EnableSsl = varGPMain.data.SMTPSettings.UseSSL
 
-            For i = 0 To Recipients.Length - 1
-                sndMail.To.Add(Recipients(i))
-            Next
+                    For i = 0 To Recipients.Length - 1
+                        sndMail.To.Add(Recipients(i))
+                    Next
 
-            ' An empty or malformed sender address throws here, before anything is sent.
-            sndMail.From = New System.Net.Mail.MailAddress(varGPMain.data.MyEMailAddr)
-            sndMail.Subject = Subject
-            sndMail.Body = Body
+                    ' An empty or malformed sender address throws here, before anything is sent.
+                    sndMail.From = New System.Net.Mail.MailAddress(varGPMain.data.MyEMailAddr)
+                    sndMail.Subject = Subject
+                    sndMail.Body = Body
 
-            If Not Attachments Is Nothing Then
-                For i = 0 To Attachments.Length - 1
-                    sndMail.Attachments.Add(New System.Net.Mail.Attachment(Attachments(i)))
-                Next
-            End If
+                    If Not Attachments Is Nothing Then
+                        For i = 0 To Attachments.Length - 1
+                            sndMail.Attachments.Add(New System.Net.Mail.Attachment(Attachments(i)))
+                        Next
+                    End If
 
-            ' A blank CC is skipped because adding an empty address throws; a comma-separated list
-            ' is accepted.
-            If Trim(varGPMain.data.SMTPSettings.CC) <> "" Then
-                sndMail.CC.Add(varGPMain.data.SMTPSettings.CC)
-            End If
+                    ' A blank CC is skipped because adding an empty address throws; a comma-separated list
+                    ' is accepted.
+                    If Trim(varGPMain.data.SMTPSettings.CC) <> "" Then
+                        sndMail.CC.Add(varGPMain.data.SMTPSettings.CC)
+                    End If
 
-            Try
-                smtp.Send(sndMail)
+                    Try
+                        smtp.Send(sndMail)
 
-                'Always show dialog
-                varGPMain.ShowMessage(clGPCommonMain.MessageTypes.MailSuccess)
+                        'Always show dialog
+                        varGPMain.ShowMessage(clGPCommonMain.MessageTypes.MailSuccess)
 
-            Catch ex As Exception
-                ' Callers get a plain Exception that holds only the message.
-                Throw New System.Exception(ex.Message)
-            End Try
+                    Catch ex As Exception
+                        ' Callers get a plain Exception that holds only the message.
+                        Throw New System.Exception(ex.Message)
+                    End Try
+
+                End Using
+            End Using
 
         End If
 
