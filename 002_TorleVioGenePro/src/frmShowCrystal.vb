@@ -82,8 +82,9 @@ Public Class frmShowCrystal
 
         ' The export dialog receives the report as built here, with its parameters and translated
         ' labels.
-        Dim iExp As New xfrmReportExport(pRepType, pID, oRpt)
-        iExp.ShowDialog(Me)
+        Using iExp As New xfrmReportExport(pRepType, pID, oRpt)
+            iExp.ShowDialog(Me)
+        End Using
     End Sub
 
     Public Sub ShowReport(RepType As ReportTypes, ID As Integer, _
@@ -110,6 +111,7 @@ Public Class frmShowCrystal
         Select Case Mode
             Case ShowType.Show
                 Me.ShowDialog()
+                Me.Dispose()
             Case ShowType.Print
                 ' An empty printer name leaves the report's own printer setting.
                 If Not (pPrinter Is Nothing) Then
@@ -136,6 +138,9 @@ Public Class frmShowCrystal
             Case ShowType.EMail
                 xbtnEmail_Click(Nothing, Nothing)
         End Select
+
+        oRpt.Close()
+        oRpt.Dispose()
 
     End Sub
 

@@ -19,6 +19,13 @@ Namespace CrystalDecisions.CrystalReports.Engine
             DataSource = dataSet
         End Sub
 
+        ''' <summary>
+        ''' Unloads the report: its data set is let go.
+        ''' </summary>
+        Public Sub Close()
+            DataSource = Nothing
+        End Sub
+
         Public Sub SetParameterValue(ByVal name As String, ByVal val As Object)
             For Each p As ParameterField In DataDefinition.ParameterFields
                 If String.Equals(p.Name, name, StringComparison.OrdinalIgnoreCase) Then
