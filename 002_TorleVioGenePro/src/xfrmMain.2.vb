@@ -718,137 +718,141 @@ Partial Public Class xfrmMain
 					Dim arrR As New SortedList
 
 					dbComB = New OleDb.OleDbCommand("", varGPMain.GetNewCon)
+					Try
 
-					Me.Cursor = Cursors.WaitCursor
-					If xchkMales.Checked <> xchkFemales.Checked Then s = "Male=" & IIf(xchkMales.Checked = True, "True", "False")
+						Me.Cursor = Cursors.WaitCursor
+						If xchkMales.Checked <> xchkFemales.Checked Then s = "Male=" & IIf(xchkMales.Checked = True, "True", "False")
 
-					Me.dsInbreed.Clear()
+						Me.dsInbreed.Clear()
 
-					' The table view lists years in ascending order.
-					Me.dsInbreed.Inbreed.DefaultView.Sort = "YEAR ASC"
+						' The table view lists years in ascending order.
+						Me.dsInbreed.Inbreed.DefaultView.Sort = "YEAR ASC"
 
-					' Each chart's SuspendLayout is paired with ResumeLayout once all rows are
-					' added.
-					xcIB.SuspendLayout()
-					dsIB.Clear()
+						' Each chart's SuspendLayout is paired with ResumeLayout once all rows are
+						' added.
+						xcIB.SuspendLayout()
+						dsIB.Clear()
 
-					xcAvgIB.SuspendLayout()
-					dsAvgIB.Clear()
+						xcAvgIB.SuspendLayout()
+						dsAvgIB.Clear()
 
-					xcIBDist.SuspendLayout()
-					dsIBDist.Clear()
+						xcIBDist.SuspendLayout()
+						dsIBDist.Clear()
 
-					xcRel.SuspendLayout()
-					dsRel.Clear()
+						xcRel.SuspendLayout()
+						dsRel.Clear()
 
-					For yr = xnumStartYearIB.EditValue To xnumEndYearIB.EditValue
-						numInbred = 0
-						numAnimals = 0
-						tot = 0
+						For yr = xnumStartYearIB.EditValue To xnumEndYearIB.EditValue
+							numInbred = 0
+							numAnimals = 0
+							tot = 0
 
-						' Active animals always count, and own animals also count when active-only
-						' is unchecked.
+							' Active animals always count, and own animals also count when active-only
+							' is unchecked.
+							dbComB.CommandText = "SELECT D.Inbreed FROM Animals A, AnimalDetails D WHERE " & _
+													"A.HerdID=" & varGPMain.ActiveDB & " AND A.ID=D.Animal AND Year(D.Birthdate)=" & yr & " AND (D.Active " & _
+													IIf(xchkActiveIB.Checked = True, "", "OR D.OwnerAnimal = TRUE") & ")" & _
+													IIf(s = "", "", " AND D." & s)
+							dbReadB = dbComB.ExecuteReader()
+							Do While dbReadB.Read
+								' An animal counts as inbred when its Inbreed value is above 0.
+								If dbReadB.GetDouble(0) > 0 Then numInbred += 1
+								numAnimals += 1
+								tot += dbReadB.GetDouble(0)
+							Loop
+							dbReadB.Close()
+
+							dr = dsIB.XYChart.NewXYChartRow()
+							dr.Item("X") = yr
+							' The chart percentage is rounded to a whole number, e.g. 3 of 8 gives 38,
+							' while the table keeps one decimal, 37.5.
+							dr.Item("Y") = IIf(numAnimals > 0, Math.Round((numInbred / numAnimals) * 100.0), 0)
+							dsIB.XYChart.Rows.Add(dr)
+
+							dr = dsAvgIB.XYChart.NewXYChartRow()
+							dr.Item("X") = yr
+							dr.Item("Y") = IIf(numAnimals > 0, Math.Round(tot / numAnimals, 1), 0)
+							dsAvgIB.XYChart.Rows.Add(dr)
+
+							dr = Me.dsInbreed.Inbreed.NewInbreedRow()
+							dr.Item("Year") = yr
+							dr.Item("NuminYear") = numAnimals
+							dr.Item("NumInbred") = numInbred
+							dr.Item("PercInbred") = IIf(numAnimals > 0, Math.Round((numInbred / numAnimals) * 100.0, 1), 0)
+							dr.Item("AVGInbreed") = IIf(numAnimals > 0, Math.Round(tot / numAnimals, 1), 0)
+							Me.dsInbreed.Inbreed.Rows.Add(dr)
+
+						Next
+
+						cntr = 0
 						dbComB.CommandText = "SELECT D.Inbreed FROM Animals A, AnimalDetails D WHERE " & _
-												"A.HerdID=" & varGPMain.ActiveDB & " AND A.ID=D.Animal AND Year(D.Birthdate)=" & yr & " AND (D.Active " & _
-												IIf(xchkActiveIB.Checked = True, "", "OR D.OwnerAnimal = TRUE") & ")" & _
-												IIf(s = "", "", " AND D." & s)
+													"A.HerdID=" & varGPMain.ActiveDB & " AND A.ID=D.Animal AND (D.Active " & _
+													IIf(xchkActiveIB.Checked = True, "", "OR D.OwnerAnimal = TRUE") & ")" & _
+													IIf(s = "", "", " AND D." & s)
 						dbReadB = dbComB.ExecuteReader()
 						Do While dbReadB.Read
-							' An animal counts as inbred when its Inbreed value is above 0.
-							If dbReadB.GetDouble(0) > 0 Then numInbred += 1
-							numAnimals += 1
-							tot += dbReadB.GetDouble(0)
+							' Bucket key is Floor(value + 1), so 0 goes to 1 and 3.7 to 4, and
+							' SortedList keeps the keys ascending for the chart.
+							If arr.Contains(System.Math.Floor(dbReadB.GetDouble(0) + 1)) = False Then arr.Add(System.Math.Floor(dbReadB.GetDouble(0) + 1), 0)
+							arr(System.Math.Floor(dbReadB.GetDouble(0) + 1)) += 1
+							If System.Math.Floor(dbReadB.GetDouble(0) + 1) > cntr Then cntr = System.Math.Floor(dbReadB.GetDouble(0) + 1)
 						Loop
 						dbReadB.Close()
 
-						dr = dsIB.XYChart.NewXYChartRow()
-						dr.Item("X") = yr
-						' The chart percentage is rounded to a whole number, e.g. 3 of 8 gives 38,
-						' while the table keeps one decimal, 37.5.
-						dr.Item("Y") = IIf(numAnimals > 0, Math.Round((numInbred / numAnimals) * 100.0), 0)
-						dsIB.XYChart.Rows.Add(dr)
+						For yr = 0 To arr.Count - 1
 
-						dr = dsAvgIB.XYChart.NewXYChartRow()
-						dr.Item("X") = yr
-						dr.Item("Y") = IIf(numAnimals > 0, Math.Round(tot / numAnimals, 1), 0)
-						dsAvgIB.XYChart.Rows.Add(dr)
+							dr = dsIBDist.XYChart.NewXYChartRow()
+							dr.Item("X") = arr.Keys(yr)
+							dr.Item("Y") = arr.Item(arr.Keys(yr))
+							dsIBDist.XYChart.Rows.Add(dr)
 
-						dr = Me.dsInbreed.Inbreed.NewInbreedRow()
-						dr.Item("Year") = yr
-						dr.Item("NuminYear") = numAnimals
-						dr.Item("NumInbred") = numInbred
-						dr.Item("PercInbred") = IIf(numAnimals > 0, Math.Round((numInbred / numAnimals) * 100.0, 1), 0)
-						dr.Item("AVGInbreed") = IIf(numAnimals > 0, Math.Round(tot / numAnimals, 1), 0)
-						Me.dsInbreed.Inbreed.Rows.Add(dr)
+						Next
 
-					Next
+						cntr = 0
+						' Bull-cow pairs both in the active herd, kept when the bull is active or a
+						' breeding bull or the cow is active; the sex and year filters do not apply
+						' here.
+						dbComB.CommandText = "SELECT R.Relationship FROM Animals A1, Animals A2, AnimalDetails DS, AnimalDetails DD, AnimalRelationships R WHERE " & _
+												"A1.HerdID=" & varGPMain.ActiveDB & " AND A1.ID=DS.Animal AND A1.ID=R.BullID AND " & _
+												"      A2.HerdID=" & varGPMain.ActiveDB & " AND A2.ID=DD.Animal AND A2.ID=R.CowID AND " & _
+												"      (DS.Active OR DS.BreedingBull OR DD.Active)"
+						dbReadB = dbComB.ExecuteReader()
 
-					cntr = 0
-					dbComB.CommandText = "SELECT D.Inbreed FROM Animals A, AnimalDetails D WHERE " & _
-												"A.HerdID=" & varGPMain.ActiveDB & " AND A.ID=D.Animal AND (D.Active " & _
-												IIf(xchkActiveIB.Checked = True, "", "OR D.OwnerAnimal = TRUE") & ")" & _
-												IIf(s = "", "", " AND D." & s)
-					dbReadB = dbComB.ExecuteReader()
-					Do While dbReadB.Read
-						' Bucket key is Floor(value + 1), so 0 goes to 1 and 3.7 to 4, and
-						' SortedList keeps the keys ascending for the chart.
-						If arr.Contains(System.Math.Floor(dbReadB.GetDouble(0) + 1)) = False Then arr.Add(System.Math.Floor(dbReadB.GetDouble(0) + 1), 0)
-						arr(System.Math.Floor(dbReadB.GetDouble(0) + 1)) += 1
-						If System.Math.Floor(dbReadB.GetDouble(0) + 1) > cntr Then cntr = System.Math.Floor(dbReadB.GetDouble(0) + 1)
-					Loop
-					dbReadB.Close()
+						Do While dbReadB.Read
+							' Same bucketing as the inbreeding distribution.
+							If arrR.Contains(System.Math.Floor(dbReadB.GetDouble(0) + 1)) = False Then arrR.Add(System.Math.Floor(dbReadB.GetDouble(0) + 1), 0)
+							arrR(System.Math.Floor(dbReadB.GetDouble(0) + 1)) += 1
+							If System.Math.Floor(dbReadB.GetDouble(0) + 1) > cntr Then cntr = System.Math.Floor(dbReadB.GetDouble(0) + 1)
+						Loop
+						dbReadB.Close()
 
-					For yr = 0 To arr.Count - 1
+						For yr = 0 To arrR.Count - 1
 
-						dr = dsIBDist.XYChart.NewXYChartRow()
-						dr.Item("X") = arr.Keys(yr)
-						dr.Item("Y") = arr.Item(arr.Keys(yr))
-						dsIBDist.XYChart.Rows.Add(dr)
+							dr = dsRel.XYChart.NewXYChartRow()
+							dr.Item("X") = arrR.Keys(yr)
+							dr.Item("Y") = arrR.Item(arrR.Keys(yr))
+							dsRel.XYChart.Rows.Add(dr)
 
-					Next
+						Next
 
-					cntr = 0
-					' Bull-cow pairs both in the active herd, kept when the bull is active or a
-					' breeding bull or the cow is active; the sex and year filters do not apply
-					' here.
-					dbComB.CommandText = "SELECT R.Relationship FROM Animals A1, Animals A2, AnimalDetails DS, AnimalDetails DD, AnimalRelationships R WHERE " & _
-											"A1.HerdID=" & varGPMain.ActiveDB & " AND A1.ID=DS.Animal AND A1.ID=R.BullID AND " & _
-											"      A2.HerdID=" & varGPMain.ActiveDB & " AND A2.ID=DD.Animal AND A2.ID=R.CowID AND " & _
-											"      (DS.Active OR DS.BreedingBull OR DD.Active)"
-					dbReadB = dbComB.ExecuteReader()
+						' Stored so that an unchanged refresh skips the queries.
+						lastMaleIB = xchkMales.Checked
+						lastFemaleIB = xchkFemales.Checked
+						lastStYearIB = xnumStartYearIB.EditValue
+						lastEndYearIB = xnumEndYearIB.EditValue
+						lastActiveIB = xchkActiveIB.Checked
 
-					Do While dbReadB.Read
-						' Same bucketing as the inbreeding distribution.
-						If arrR.Contains(System.Math.Floor(dbReadB.GetDouble(0) + 1)) = False Then arrR.Add(System.Math.Floor(dbReadB.GetDouble(0) + 1), 0)
-						arrR(System.Math.Floor(dbReadB.GetDouble(0) + 1)) += 1
-						If System.Math.Floor(dbReadB.GetDouble(0) + 1) > cntr Then cntr = System.Math.Floor(dbReadB.GetDouble(0) + 1)
-					Loop
-					dbReadB.Close()
+						xabgvInbreeding.BestFitColumns()
+					Finally
+						If dbReadB IsNot Nothing AndAlso Not dbReadB.IsClosed Then dbReadB.Close()
+						dbComB.Connection.Close()
 
-					For yr = 0 To arrR.Count - 1
+						xcIB.ResumeLayout()
+						xcAvgIB.ResumeLayout()
 
-						dr = dsRel.XYChart.NewXYChartRow()
-						dr.Item("X") = arrR.Keys(yr)
-						dr.Item("Y") = arrR.Item(arrR.Keys(yr))
-						dsRel.XYChart.Rows.Add(dr)
-
-					Next
-
-					' Stored so that an unchanged refresh skips the queries.
-					lastMaleIB = xchkMales.Checked
-					lastFemaleIB = xchkFemales.Checked
-					lastStYearIB = xnumStartYearIB.EditValue
-					lastEndYearIB = xnumEndYearIB.EditValue
-					lastActiveIB = xchkActiveIB.Checked
-
-					dbComB.Connection.Close()
-					xabgvInbreeding.BestFitColumns()
-
-					xcIB.ResumeLayout()
-					xcAvgIB.ResumeLayout()
-
-					xcIBDist.ResumeLayout()
-					xcRel.ResumeLayout()
+						xcIBDist.ResumeLayout()
+						xcRel.ResumeLayout()
+					End Try
 				End If
 			End If
 
@@ -1074,10 +1078,14 @@ Partial Public Class xfrmMain
 		dbCom.CommandText = "UPDATE AnimalDetails D, Animals A SET D.a1=100,D.a2=100,D.a3=100,D.a4=100,D.a5=100,D.a6=100,D.a7=100,D.a8=100,D.a9=100,D.a10=100,D.a11=100,D.a12=100,D.a13=100,D.a14=100,D.a15=100,D.a16=100,D.a17=100,D.a18=100,D.a19=100,D.a20=100,D.a21=100,D.a22=100,D.a23=100,D.a24=100,D.a25=100,D.a26=100,D.a27=100,D.a28=100,D.a29=100,D.a30=100,D.a31=100,D.a32=100,D.a33=100,D.a34=100,D.a35=100,D.a36=100,D.a37=100,D.a38=100,D.a39=100,D.a40=100 WHERE D.Animal=A.ID AND A.HerdID=" & varGPMain.ActiveDB
 		dbCom.ExecuteNonQuery()
 
-		dbCom.CommandText = "UPDATE AnimalRelationships SET RELATIONSHIP = 100;"
+		dbCom.CommandText = "UPDATE AnimalRelationships R, Animals A1, Animals A2 SET R.RELATIONSHIP = 100 WHERE A1.ID=R.BullID AND A1.HerdID=? AND A2.ID=R.CowID AND A2.HerdID=?"
+		dbCom.Parameters.Add("BullHerdID", OleDb.OleDbType.Integer).Value = varGPMain.ActiveDB
+		dbCom.Parameters.Add("CowHerdID", OleDb.OleDbType.Integer).Value = varGPMain.ActiveDB
 		dbCom.ExecuteNonQuery()
 
-		dbCom.CommandText = "UPDATE AnimalDetails SET Inbreed=100, BLUBInbreed=100"
+		dbCom.Parameters.Clear()
+		dbCom.CommandText = "UPDATE AnimalDetails D, Animals A SET D.Inbreed=100, D.BLUBInbreed=100 WHERE D.Animal=A.ID AND A.HerdID=?"
+		dbCom.Parameters.Add("HerdID", OleDb.OleDbType.Integer).Value = varGPMain.ActiveDB
 		dbCom.ExecuteNonQuery()
 
 		dbCom.Connection.Close()
