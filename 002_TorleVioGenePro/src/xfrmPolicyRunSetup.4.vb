@@ -165,8 +165,8 @@ Partial Public Class xfrmPolicyRunSetup
                         If iRow = 24 Then avPos = -1
                         ebvAv = -1000000
 
-                        ' When either parent lacks this trait, ebvAv stays at -1000000, and that
-                        ' value still goes into ebvs, ProgenyAvg and Count.
+                        ' When either parent lacks this trait, ebvAv stays at -1000000, and the
+                        ' pair is left out of ebvs, ProgenyAvg, Count and the range counts.
                         If Not IsDBNull(cow("t" & t)) And Not IsDBNull(bull("t" & t)) Then
                             'Progeny are avg of parent ebvs
                             ebvAv = 1 / 2 * (cow("t" & t) + bull("t" & t))
@@ -174,12 +174,15 @@ Partial Public Class xfrmPolicyRunSetup
                             ebvAv = ebvAv
                         End If
 
-                        r("ebvs") = r("ebvs") & ebvAv & ";"
-                        r("ProgenyAvg") = r("ProgenyAvg") + ebvAv
-                        r("Count") = r("Count") + 1
+                        If ebvAv <> -1000000 Then
+                            r("ebvs") = r("ebvs") & ebvAv & ";"
+                            r("ProgenyAvg") = r("ProgenyAvg") + ebvAv
+                            r("Count") = r("Count") + 1
+                        End If
 
                         If r("Used") Then
-                            If ebvAv < r("MinVal") Then
+                            If ebvAv = -1000000 Then
+                            ElseIf ebvAv < r("MinVal") Then
                                 r("NumBelow") = r("NumBelow") + 1
                             ElseIf ebvAv > r("MaxVal") Then
                                 r("NumAbove") = r("NumAbove") + 1
