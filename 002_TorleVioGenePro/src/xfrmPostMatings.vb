@@ -208,7 +208,7 @@ Public Class xfrmPostMatings
     End Sub
 
     Private Sub xdtStart_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles xdtStart.EditValueChanged
-        If xlumatingType.EditValue <= -2002 Then xdtEnd.EditValue = xdtEnd.EditValue
+        If xlumatingType.EditValue <= -2002 Then xdtEnd.EditValue = xdtStart.EditValue
         ' Keeps start no later than end. For example, start 10 Jul with end 1 Jul moves end to 10
         ' Jul. That change fires the end handler, which writes DateOut to the selected rows.
         If xdtStart.EditValue > xdtEnd.EditValue Then
