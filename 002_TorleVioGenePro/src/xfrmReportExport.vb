@@ -80,14 +80,14 @@ Public Class xfrmReportExport
 
   Private Sub rdoRich_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdoRich.CheckedChanged
     If Me.rdoRich.Checked Then
-      Me.sf.FilterIndex = 3
+      Me.sf.FilterIndex = IIf(Me.pRepType >= 100, 2, 3)
     End If
     Me.SetExtension()
   End Sub
 
   Private Sub rdoExcel_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdoExcel.CheckedChanged
     If Me.rdoExcel.Checked Then
-      Me.sf.FilterIndex = 4
+      Me.sf.FilterIndex = IIf(Me.pRepType >= 100, 3, 4)
     End If
     Me.SetExtension()
   End Sub
@@ -103,7 +103,7 @@ Public Class xfrmReportExport
     If Me.rdoHTML40.Checked Then
       ' HTML 3.2 and HTML 4.0 share filter index 5, so a browse that returns index 5 always
       ' selects HTML 4.0.
-      Me.sf.FilterIndex = 5
+      Me.sf.FilterIndex = IIf(Me.pRepType >= 100, 4, 5)
     End If
     Me.SetExtension()
   End Sub
@@ -148,7 +148,10 @@ Public Class xfrmReportExport
     ' file exports at once.
     If Me.sf.ShowDialog(Me) = DialogResult.OK Then
       Me.xtxtFileName.Text = Me.sf.FileName
-      Select Case Me.sf.FilterIndex
+      Dim fi As Integer = Me.sf.FilterIndex
+      ' The four-entry list has no Word entry, so its indices after PDF sit one lower.
+      If Me.pRepType >= 100 AndAlso fi > 1 Then fi += 1
+      Select Case fi
         Case 1
           Me.rdoPDF.Checked = True
         Case 2
@@ -206,11 +209,15 @@ Public Class xfrmReportExport
     Dim CrEMailMAPIDestOptions As New MicrosoftMailDestinationOptions()
 
     ' The folder is saved before the export runs, so it is remembered even if the export fails.
-    s = Path.GetDirectoryName(Me.xtxtFileName.Text)
-    If Directory.Exists(s) Then
-      My.Settings.DefExportFolder = s
-      My.Settings.Save()
-    End If
+    Try
+      s = Path.GetDirectoryName(Me.xtxtFileName.Text)
+      If Directory.Exists(s) Then
+        My.Settings.DefExportFolder = s
+        My.Settings.Save()
+      End If
+    Catch ex As ArgumentException
+    Catch ex As PathTooLongException
+    End Try
 
     If Me.xchkEMail.Checked Then
       Dim Cmmd As System.Data.OleDb.OleDbCommand = New System.Data.OleDb.OleDbCommand("", varGPMain.GetNewCon)
