@@ -152,12 +152,15 @@ Public Class xfrmSelectGroup
         Search.CommandText &= SearchMainTable & SearchPara
         ' anis is emptied first, so it holds only the IDs from this search, as Integers.
         anis.Clear()
-        Results = Search.ExecuteReader
-        While Results.Read
-            anis.Add(Results.GetInt32(0))
-        End While
-        Results.Close()
-        Search.Connection.Close()
+        Try
+            Results = Search.ExecuteReader
+            While Results.Read
+                anis.Add(Results.GetInt32(0))
+            End While
+        Finally
+            If Results IsNot Nothing Then Results.Close()
+            Search.Connection.Close()
+        End Try
         Me.DialogResult = DialogResult.OK
         Me.Close()
     End Sub
