@@ -125,7 +125,7 @@ Public Class clDorriFenSHEEPDataProvider
             End If
             rd.Close()
         Catch ex As Exception
-
+            If rd IsNot Nothing AndAlso Not rd.IsClosed Then rd.Close()
         End Try
 
         ' In debugging mode the Herds table is not touched, and herd 8 is used as if it already
@@ -344,13 +344,14 @@ Public Class clDorriFenSHEEPDataProvider
                 Row.AcceptChanges()
             End If
         Next j
-        ' Adds missing parents: for every animal, j=0 looks up the dam and j=1 the sire. VB
-        ' evaluates the For bound once, so entries added to SortList during the loop do not extend
-        ' it.
-        For i = 0 To SortList.Count - 1
+        ' Adds missing parents: for every animal, j=0 looks up the dam and j=1 the sire. The
+        ' animals are read from a copy, since entries added to SortList during the loop shift its
+        ' indices.
+        Dim HerdParents As New ArrayList(SortList.Values)
+        For i = 0 To HerdParents.Count - 1
             j = 0
             Do
-                AniID = SortList.GetByIndex(i)(j)
+                AniID = HerdParents(i)(j)
                 ' Unknown IDs are still queried once. When no row comes back they are recorded as
                 ' {-1, -1}, so the same ID is never fetched again.
                 If SortList.ContainsKey(AniID) = False Then
@@ -662,10 +663,11 @@ Public Class clDorriFenSHEEPDataProvider
 #End Region
 
     Public Sub ShowGroupMove(ByRef form As System.Windows.Forms.Form, ByRef Anis As ArrayList) Implements clDataProvider.ShowGroupMove
+        Dim ComStud As OleDbCommand = Nothing
         Try
             Dim i, j, k As Integer
             Dim Animals As New ArrayList
-            Dim ComStud As New OleDbCommand("", GetNewCon)
+            ComStud = New OleDbCommand("", GetNewCon)
             Dim rd As OleDbDataReader
             Dim asm As System.Reflection.Assembly
             Dim plugInForm As System.Windows.Forms.Form
@@ -700,6 +702,8 @@ Public Class clDorriFenSHEEPDataProvider
 
         Catch ex As Exception
             MsgBox("Unable to initiate DorriFen Group Move Window" & vbCrLf & vbCrLf & ex.Message, MsgBoxStyle.Critical, "Error!")
+        Finally
+            If ComStud IsNot Nothing Then ComStud.Connection.Close()
         End Try
     End Sub
 
@@ -768,6 +772,7 @@ Public Class clDorriFenSHEEPDataProvider
                 ComAccess.ExecuteNonQuery()
             Next
             TransComAccess.Commit()
+            PostChoices = True
             varGPMain.ShowMessage(MessageTypes.ActionSuccessfull, Nothing)
         Catch ex As Exception
             varGPMain.ShowError(ex)
@@ -777,6 +782,7 @@ Public Class clDorriFenSHEEPDataProvider
                 TransComAccess.Rollback()
             Catch
             End Try
+            ComAccess.Connection.Close()
             Return False
         End Try
         ComAccess.Connection.Close()
