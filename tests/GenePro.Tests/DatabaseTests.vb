@@ -29,6 +29,20 @@ Public Class DatabaseTests
     End Sub
 
     <Fact>
+    Public Sub SyncLoadsTheParentOutsideTheHerdOfItsLastAnimal()
+        ' B900 is in databank 2; C006, the herd's last animal, is its calf. Parents that are not
+        ' found (-1) are stored first in the sorted list of animals while it is walked.
+        Dim herd As New TestHerd(hostSql:=
+            "INSERT INTO StudData (ID, Databank, FarmCode, RegNumber, Birthdate, Male, InsemBull, DamFarmCode, SireFarmCode, Status, CalfSeason, Generation, SubSection) VALUES " &
+            "(5, 2, 'B900', 'R9', '2017-10-01', 1, 1, -1, -1, 1, 10, 1, 1), (6, 1, 'C006', 'R6', '2022-09-01', 0, 0, 2, 5, 1, 10, 1, 1);" &
+            "INSERT INTO StudDataCalced (Animal, CalfAmount) VALUES (5, 0), (6, 0);" &
+            "INSERT INTO StudDataExtra (Animal, OwnerID, BreederID) VALUES (5, 1, 1), (6, 1, 1);" &
+            "INSERT INTO BLUPBreedPlan (Animal, Databank, Context, BPCEaseADD, BPCEaseAcc) VALUES (5, 2, 0, 1.0, 50), (6, 1, 0, 2.0, 0);")
+        herd.Sync()
+        Assert.Equal("B900", herd.Scalar("SELECT S.IDnr FROM Animals A, Animals S WHERE A.IDnr='C006' AND S.ID=A.SireID"))
+    End Sub
+
+    <Fact>
     Public Sub SyncRemovesOnlyTheAnimalThatLeftTheHost()
         Dim herd As New TestHerd
         ' An animal outside the herd comes first, so that the herd's IDs differ from its DBIDs.

@@ -142,6 +142,20 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub AnAncestorReachedAtTwoDepthsKeepsItsParents()
+        ' X (104) is inbred by 1/8 (its parents are half-sibs by R) and sires S; through D4 it is
+        ' also D's ancestor five generations back, where its parents are not read. The calf of S
+        ' and D is inbred by (1 + 1/8) / 128.
+        Dim herd As New TestHerd
+        herd.Scalar("INSERT INTO Animals (ID, HerdID, DBID, IDnr, DamID, SireID) VALUES (101, 1, -1, 'R', -1, -1), (102, 1, -1, 'P', -1, 101), " &
+                    "(103, 1, -1, 'Q', -1, 101), (104, 1, -1, 'X', 103, 102), (105, 1, -1, 'S', -1, 104), (106, 1, -1, 'D4', -1, 104), " &
+                    "(107, 1, -1, 'D3', 106, -1), (108, 1, -1, 'D2', 107, -1), (109, 1, -1, 'D1', 108, -1), (110, 1, -1, 'D', 109, -1)")
+        Using con = herd.GPMain.GetNewCon
+            Assert.Equal(0.88, New clInbreed().CalcNewInbreedPerc(con.CreateCommand(), 110, 105, False))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub RelationshipsFillAnimalRelationshipsForEveryBullAndCow()
         Dim herd As New TestHerd
         Using TestHerd.AnswerDialogs()

@@ -129,6 +129,25 @@ Public Class PostMatingsTests
     End Sub
 
     <Fact>
+    Public Sub ForAHandMatingTheEndDateFollowsAnEarlierStart()
+        Dim herd As TestHerd = Nothing
+        Dim messages As New List(Of String)
+        Dim jobs As New Dictionary(Of String, Action(Of Form)) From {
+            {"xfrmPostMatings", Sub(f)
+                                    DirectCast(f.Controls.Find("xlumatingType", True)(0), LookUpEdit).EditValue = -2002
+                                    TypeDate(f, "xdtStart", Today.AddDays(40))
+                                    TypeDate(f, "xdtStart", Today.AddDays(7))
+                                    PolicyRunSetupTests.Press(f, "xbtnSave")
+                                End Sub}}
+        Using frm = CalculatedRun(herd), answering = Answer(jobs, messages)
+            MainWindowTests.Click(frm, "xbbiPostMatings")
+        End Using
+
+        Dim day = Today.AddDays(7).ToString("yyyy-MM-dd")
+        Assert.Equal({"-2002|" & day & "|" & day}, HostRows(herd, "SELECT DISTINCT InsemType, substr(DateIn, 1, 10), substr(DateOut, 1, 10) FROM Inseminations"))
+    End Sub
+
+    <Fact>
     Public Sub NoChosenMatingAndADateAfterTheRegistrationAreRefused()
         Dim herd As TestHerd = Nothing
         Dim messages As New List(Of String)
