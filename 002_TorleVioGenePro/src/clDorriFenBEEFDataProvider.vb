@@ -269,8 +269,8 @@ Public Class clDorriFenBEEFDataProvider
         Dim NotActiveDam As String = ""
         Dim Dummy As Integer
         Dim i As Integer
-        Dim tmpSire As Integer
-        Dim tmpDam As Integer
+        Dim ParentID As Integer
+        Dim RowsBefore As Integer
         Dim AniList As New SortedList
         Dim NewRow As DataRow
 #End Region
@@ -446,25 +446,25 @@ Public Class clDorriFenBEEFDataProvider
         'Load the dummy data
         Dim HerdParents As New ArrayList(AniList.Values)
         For Dummy = 0 To HerdParents.Count - 1
-            ' i = 0 takes the dam and i = 1 the sire. tmpSire holds either parent.
+            ' i = 0 takes the dam and i = 1 the sire.
             For i = 0 To 1
-                tmpSire = HerdParents(Dummy)(i)
+                ParentID = HerdParents(Dummy)(i)
                 ' A parent missing from the herd is fetched by ID alone, with no databank filter.
                 ' Unknown IDs such as -1 are also queried once and then stored.
-                If Not AniList.ContainsKey(tmpSire) Then
-                    ' tmpDam is only the row count before the load. A larger count afterwards
-                    ' means the parent was found and appended as the last row.
-                    tmpDam = ds.DPAnimals.Rows.Count
-                    Cmd.CommandText = Sql & " S.ID = " & tmpSire & NotActiveDam
+                If Not AniList.ContainsKey(ParentID) Then
+                    ' A larger row count after the load means the parent was found and appended
+                    ' as the last row.
+                    RowsBefore = ds.DPAnimals.Rows.Count
+                    Cmd.CommandText = Sql & " S.ID = " & ParentID & NotActiveDam
                     varGPMain.LoadDataset(ds, Cmd, 0, True, False, "")
                     'Add the alternate reference to AniList
-                    If tmpDam < ds.DPAnimals.Rows.Count Then
+                    If RowsBefore < ds.DPAnimals.Rows.Count Then
                         NewRow = ds.DPAnimals.Rows.Item(ds.DPAnimals.Rows.Count - 1)
-                        AniList.Add(tmpSire, New Integer() {NewRow.Item("DamID"), NewRow.Item("SireID")})
+                        AniList.Add(ParentID, New Integer() {NewRow.Item("DamID"), NewRow.Item("SireID")})
                     Else
                         ' Recording a parent that was not found as {-1, -1} stops it from being
                         ' queried again.
-                        AniList.Add(tmpSire, New Integer() {-1, -1})
+                        AniList.Add(ParentID, New Integer() {-1, -1})
                     End If
                 End If
             Next
