@@ -119,7 +119,7 @@ Public Class clInbreed
             Dim tmp_2 As String = ""
             Dim tmp1 As String = ""
             Dim tmp2 As String = ""
-            Dim NoTree As Boolean
+            Dim Listed As Boolean
             Dim parentDamID As Integer
             Dim parentSireID As Integer
             Dim reader As OleDb.OleDbDataReader
@@ -130,16 +130,16 @@ Public Class clInbreed
             For j = Generations To 1 Step -1
                 For Each Row As Object In anis.Keys
                     If anis(Row)(0) = j Then
-                        NoTree = False
+                        Listed = False
                         For i = 0 To rows.Count - 1
                             If rows(i)(0) = anis(Row)(1) Then
                                 If rows(i)(1) = -1 Then rows(i)(1) = anis(Row)(2)
                                 If rows(i)(2) = -1 Then rows(i)(2) = anis(Row)(3)
-                                NoTree = True
+                                Listed = True
                                 Exit For
                             End If
                         Next
-                        If NoTree = False Then
+                        If Listed = False Then
                             rows.Add(New Object() {anis(Row)(1), anis(Row)(2), anis(Row)(3)})
                         End If
                     End If
