@@ -14,7 +14,7 @@ Public Class DevisaTests
         TestHerd.Sqlite(db, Path.Combine(TestHerd.RepoRoot, "stubs/host/devisadb.sql"))
         TestHerd.Sqlite(db, Path.Combine(TestHerd.GeneProDir, "devisa.sql"))
         Dim gpd = dataPath & "GenePro/Data/Devisa.GPD"
-        File.Copy(Path.Combine(TestHerd.RepoRoot, "002_TorleVioGenePro/src/bin/Release/net48/templates/template1.GPD"), gpd)
+        File.Copy(Path.Combine(TestHerd.RepoRoot, "TorleVioGenePro/src/bin/Release/net48/templates/template1.GPD"), gpd)
         Return New clGPCommonMain(xfrmMain.Provider.DevisaMilk, clGPCommonMain.LangTypes.English, TestHerd.GeneProDir,
                                   "Provider=Microsoft.Jet.OLEDB.4.0;Password='';User ID=Admin;Data Source=" & gpd & "; Mode=ReadWrite",
                                   New clDevisaDataProvider(db, "", 1), gpd)

@@ -29,7 +29,7 @@ Public Class TestHerd
         End If
 
         Dim gpd = DataPath & "GenePro/Data/BeefPro.GPD"
-        File.Copy(Path.Combine(RepoRoot, "002_TorleVioGenePro/src/bin/Release/net48/templates/template1.GPD"), gpd)
+        File.Copy(Path.Combine(RepoRoot, "TorleVioGenePro/src/bin/Release/net48/templates/template1.GPD"), gpd)
         Dim provider As New clDorriFenBEEFDataProvider(DataPath, HostDB, "", 1)
         GPMain = New clGPCommonMain(xfrmMain.Provider.DorriFenBEEF, lang, GeneProDir,
                                     "Provider=Microsoft.Jet.OLEDB.4.0;Password='';User ID=Admin;Data Source=" & gpd & "; Mode=ReadWrite", provider, gpd)
