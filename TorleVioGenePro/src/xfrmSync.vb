@@ -99,8 +99,8 @@ Public Class xfrmSync
                     dr("Num") = varGPMain.TraitList(i).ViewPos
                     dr("Code") = varGPMain.TraitList(i).Code
                     dr("Name") = varGPMain.TraitList(i).Name
-                    dr("BreedAVG") = varGPMain.TraitList(i).HerdAvg
-                    dr("HerdAVG") = varGPMain.TraitList(i).BreedAvg
+                    dr("BreedAVG") = varGPMain.TraitList(i).BreedAvg
+                    dr("HerdAVG") = varGPMain.TraitList(i).HerdAvg
                     dr("CheckSum") = varGPMain.TraitList(i).BreedVar
                     dr.EndEdit()
                     dsTraits.Traits.Rows.Add(dr)

@@ -17,7 +17,12 @@ Public Class DatabaseTests
 
     <Fact>
     Public Sub SyncWritesTheHerdsAnimalsAndLinksParents()
-        Dim herd As New TestHerd
+        ' The context 1 row holds the herd's averages, the context 2 row the breed's.
+        Dim zeros = String.Concat(Enumerable.Repeat(", 0", 19))
+        Dim herd As New TestHerd(hostSql:="INSERT INTO BLUPBreedPlan (Animal, Databank, Context, BPCEaseADD, BPCEaseMAT, BPBADD, " &
+            "BPGLenBV, BPMatValueBV, BP200dMilkBV, BP200dBV, BP400dBV, BP600dBV, BPMatureCowBV, BPRibFatBV, BPRumpFatBV, BPEMABV, " &
+            "BPRBYBV, BPCCWeightBV, BPIMFBV, BPSCRBV, BPDaysToCalfBV, BPDocilityBV, BPNetFeedBV) VALUES " &
+            "(0, 1, 1, 1.5" & zeros & "), (0, 1, 2, 2.5" & zeros & ");")
         herd.Sync()
         Assert.Equal(4L, CLng(herd.Scalar("SELECT Count(*) FROM Animals WHERE DBID>0")))
         ' The calf's parents are relinked by a multi-table UPDATE from their host IDs.
@@ -25,6 +30,8 @@ Public Class DatabaseTests
         Assert.Equal(herd.Scalar("SELECT ID FROM Animals WHERE IDnr='B001'"), herd.Scalar("SELECT SireID FROM Animals WHERE IDnr='C003'"))
         ' The trait definitions go through the sync form's adapter.
         Assert.Equal(20L, CLng(herd.Scalar("SELECT Count(*) FROM Traits WHERE SourceType=1")))
+        Assert.Equal(1.5, CDbl(herd.Scalar("SELECT HerdAVG FROM Traits WHERE Code='" & herd.GPMain.TraitList(0).Code & "'")))
+        Assert.Equal(2.5, CDbl(herd.Scalar("SELECT BreedAVG FROM Traits WHERE Code='" & herd.GPMain.TraitList(0).Code & "'")))
         Assert.Equal(2.0, CDbl(herd.Scalar("SELECT D.t1 FROM Animals A, AnimalDetails D WHERE A.ID=D.Animal AND A.IDnr='C002'")))
     End Sub
 
