@@ -291,11 +291,11 @@ Public Class xfrmSync
             dr2("GenomRed") = IIf(IsDBNull(dr("GenomRed")), 0, dr("GenomRed"))
             dr2("GenomMyostatin") = IIf(IsDBNull(dr("GenomMyostatin")), 0, dr("GenomMyostatin"))
             ' A stored TypedBLUP flag is kept only while every accuracy for the loaded traits is
-            ' zero. Any nonzero accuracy clears it, and the trait values are then copied.
+            ' zero or empty. Any nonzero accuracy clears it, and the trait values are then copied.
             If dr2("TypedBLUP") Then
                 'GenePro2.1 bulls have TypedBLUP set with 0's
                 For i = 0 To UBound(varGPMain.TraitList)
-                    If dr("a" & (i + 1)) <> 0 Then
+                    If Not IsDBNull(dr("a" & (i + 1))) AndAlso dr("a" & (i + 1)) <> 0 Then
                         dr2("TypedBLUP") = False
                         Exit For
                     End If

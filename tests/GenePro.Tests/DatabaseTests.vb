@@ -50,6 +50,19 @@ Public Class DatabaseTests
     End Sub
 
     <Fact>
+    Public Sub SyncKeepsTheValuesOfATypedAnimalWhoseAccuraciesAreEmpty()
+        ' C003 has accuracy 0 for its one value; the host gives no other trait's accuracy.
+        Dim herd As New TestHerd
+        herd.Sync()
+        herd.Scalar("UPDATE AnimalDetails SET TypedBLUP=1, t1=9 WHERE Animal=(SELECT ID FROM Animals WHERE IDnr='C003')")
+        IO.File.WriteAllText(herd.DataPath & "reg.sql", "UPDATE StudData SET RegNumber='R4X' WHERE FarmCode='C003';")
+        TestHerd.Sqlite(herd.HostDB, herd.DataPath & "reg.sql")
+        herd.Sync()
+        Assert.Equal("R4X", herd.Scalar("SELECT D.RegNumber FROM Animals A, AnimalDetails D WHERE A.ID=D.Animal AND A.IDnr='C003'"))
+        Assert.Equal(9.0, CDbl(herd.Scalar("SELECT D.t1 FROM Animals A, AnimalDetails D WHERE A.ID=D.Animal AND A.IDnr='C003'")))
+    End Sub
+
+    <Fact>
     Public Sub SyncRemovesOnlyTheAnimalThatLeftTheHost()
         Dim herd As New TestHerd
         ' An animal outside the herd comes first, so that the herd's IDs differ from its DBIDs.
