@@ -320,8 +320,8 @@ Public Class xucTraitDistribution
             ' 80 and 90 give 70.
             lblPersentile.Text = (xnumMaxPersentile.Value - (100 - xnumMinPersentile.Value)) & varGPMain(2)
 
-            If Not xnumMinStd.ContainsFocus Then xnumMinStd.Value = Math.Round((vMean - xnumMin.Value) / Math.Sqrt(vVariance), 1)
-            If Not xnumMaxStd.ContainsFocus Then xnumMaxStd.Value = Math.Round((xnumMax.Value - vMean) / Math.Sqrt(vVariance), 1)
+            If vVariance > 0 AndAlso Not xnumMinStd.ContainsFocus Then xnumMinStd.Value = Math.Round((vMean - xnumMin.Value) / Math.Sqrt(vVariance), 1)
+            If vVariance > 0 AndAlso Not xnumMaxStd.ContainsFocus Then xnumMaxStd.Value = Math.Round((xnumMax.Value - vMean) / Math.Sqrt(vVariance), 1)
 
 
         End If

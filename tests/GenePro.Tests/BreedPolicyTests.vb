@@ -84,4 +84,16 @@ Public Class BreedPolicyTests
         End Using
     End Sub
 
+    ' When every cow has the same value the spread is 0, so no Std is worked out: the editor can
+    ' be resized, and its limits then reach the trait's row.
+    <Fact>
+    Public Sub TheEditorOfATraitWithoutSpreadCanBeResized()
+        Dim herd As New TestHerd(hostSql:="UPDATE BLUPBreedPlan SET BPCEaseADD=2.0;")
+        herd.Sync()
+        Using frm = NewPolicy("Even")
+            frm.Height += 40
+            Assert.Equal(2.0, CDbl(MainWindowTests.Grid(frm, "xGCTraits").GetDataRow(0)("MaxVal")))
+        End Using
+    End Sub
+
 End Class
