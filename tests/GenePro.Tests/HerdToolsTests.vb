@@ -71,6 +71,7 @@ Public Class HerdToolsTests
             dr("Male") = True
             dr("SireID") = herd.Scalar("SELECT ID FROM Animals WHERE IDnr='B001'")
             dr("t35") = 1.5
+            dr("t45") = 2.5
             animals.Rows.Add(dr)
             Control(Of Button)(frm, "xbtnSave").PerformClick()
             Assert.Equal(1, animals.Rows.Count)
@@ -78,6 +79,7 @@ Public Class HerdToolsTests
         Assert.True(CInt(herd.Scalar("SELECT DBID FROM Animals WHERE IDnr='AI-BULL'")) < -1)
         Assert.Equal(herd.Scalar("SELECT ID FROM Animals WHERE IDnr='B001'"), herd.Scalar("SELECT SireID FROM Animals WHERE IDnr='AI-BULL'"))
         Assert.Equal(1.5, CDbl(herd.Scalar("SELECT D.t35 FROM Animals A, AnimalDetails D WHERE A.ID=D.Animal AND A.IDnr='AI-BULL'")))
+        Assert.Equal(2.5, CDbl(herd.Scalar("SELECT D.t45 FROM Animals A, AnimalDetails D WHERE A.ID=D.Animal AND A.IDnr='AI-BULL'")))
         Dim ds As New dsQuickAnimals
         herd.GPMain.LoadQuickAnimals(ds, False, True, True, True)
         Assert.Contains("AI-BULL", ds.QuickAnimals.Select(Function(r) r("IDnr").ToString()))
