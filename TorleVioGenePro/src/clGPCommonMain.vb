@@ -757,8 +757,9 @@ SkipRow:
 
     ''' <summary>
     ''' Puts each trait's columns (the prefixes' {prefix}{n}, n the trait's place in TraitList) into
-    ''' the band in the traits' view order, showing the trait's field under its code. Returns the
-    ''' trait numbers n in that order.
+    ''' the band in the traits' view order, showing the trait's field under its code; a form with
+    ''' fewer columns than traits shows the traits it has columns for. Returns the trait numbers n
+    ''' in that order.
     ''' </summary>
     Public Function AddTraitColumns(ByVal view As DevExpress.XtraGrid.Views.BandedGrid.BandedGridView, ByVal band As DevExpress.XtraGrid.Views.BandedGrid.GridBand, ByVal prefixes() As String) As ICollection
         Dim col As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
@@ -769,6 +770,7 @@ SkipRow:
         For Each t As Integer In order.Values
             For Each prefix As String In prefixes
                 col = view.Columns.ColumnByName(prefix & t)
+                If col Is Nothing Then Continue For
                 col.FieldName = Mid(prefix, 4) & TraitList(t - 1).DBFieldPos
                 col.Caption = TraitList(t - 1).Code & IIf(prefix = "colt", "", " " & Mid(prefix, 4))
                 band.Columns.Add(col)

@@ -85,6 +85,17 @@ Public Class HerdToolsTests
         Assert.Contains("AI-BULL", ds.QuickAnimals.Select(Function(r) r("IDnr").ToString()))
     End Sub
 
+    ' An ARC herd has 42 traits, and the form has columns for 40 of them.
+    <Fact>
+    Public Sub AnimalsOutsideAnARCHerdOpenWithTheTraitsTheFormHasColumnsFor()
+        Dim herd As New TestHerd(hostSql:="UPDATE Databanks SET Service_BLUP=0;")
+        Using frm As New xfrmExternalAnimals
+            frm.Show()
+            Dim view = MainWindowTests.Grid(frm, "GridControl1")
+            Assert.Equal("t" & herd.GPMain.TraitList(39).DBFieldPos, view.Columns.ColumnByName("colt40").FieldName)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub CompactAndBackupLeaveReadableCopies()
         Dim herd As New TestHerd
