@@ -63,6 +63,15 @@ Public Class DatabaseTests
     End Sub
 
     <Fact>
+    Public Sub SyncOfAnARCHerdWritesTheTraitsPast40()
+        Dim herd As New TestHerd(hostSql:="UPDATE Databanks SET Service_BLUP=0;" &
+            "INSERT INTO BLUBValues (Animal, ZZ_Databank, ZZ_Context, STRTWTi, STRTWTBV, STRTWTACC) SELECT ID, 1, 0, 5, 5, 60 FROM StudData;")
+        herd.Sync()
+        Assert.Equal(5.0, CDbl(herd.Scalar("SELECT D.t41 FROM Animals A, AnimalDetails D WHERE A.ID=D.Animal AND A.IDnr='C001'")))
+        Assert.Equal(60L, CLng(herd.Scalar("SELECT D.a41 FROM Animals A, AnimalDetails D WHERE A.ID=D.Animal AND A.IDnr='C001'")))
+    End Sub
+
+    <Fact>
     Public Sub SyncRemovesOnlyTheAnimalThatLeftTheHost()
         Dim herd As New TestHerd
         ' An animal outside the herd comes first, so that the herd's IDs differ from its DBIDs.
